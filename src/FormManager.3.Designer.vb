@@ -1,0 +1,4 @@
+Partial Class FormManager
+    Inherits System.Windows.Forms.Form
+
+End Class

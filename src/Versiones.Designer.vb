@@ -1,0 +1,116 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Versiones
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.brwWebBrowser = New System.Windows.Forms.WebBrowser()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.LabelVersion = New System.Windows.Forms.Label()
+        Me.Command3 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'brwWebBrowser
+        '
+        Me.brwWebBrowser.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.brwWebBrowser.Location = New System.Drawing.Point(12, 92)
+        Me.brwWebBrowser.Name = "brwWebBrowser"
+        Me.brwWebBrowser.Size = New System.Drawing.Size(332, 162)
+        Me.brwWebBrowser.TabIndex = 23
+        Me.brwWebBrowser.Url = New System.Uri("http://descargas.example/VersionEventos.htm", System.UriKind.Absolute)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(22, 65)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(185, 16)
+        Me.Label2.TabIndex = 25
+        Me.Label2.Text = "Última versión en la Web:"
+        '
+        'LabelVersion
+        '
+        Me.LabelVersion.AutoSize = True
+        Me.LabelVersion.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelVersion.Location = New System.Drawing.Point(22, 26)
+        Me.LabelVersion.Margin = New System.Windows.Forms.Padding(6, 0, 3, 0)
+        Me.LabelVersion.MaximumSize = New System.Drawing.Size(0, 17)
+        Me.LabelVersion.Name = "LabelVersion"
+        Me.LabelVersion.Size = New System.Drawing.Size(70, 17)
+        Me.LabelVersion.TabIndex = 26
+        Me.LabelVersion.Text = "Versión"
+        Me.LabelVersion.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Command3
+        '
+        Me.Command3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Command3.BackColor = System.Drawing.SystemColors.Control
+        Me.Command3.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Command3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Command3.Location = New System.Drawing.Point(99, 326)
+        Me.Command3.Name = "Command3"
+        Me.Command3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Command3.Size = New System.Drawing.Size(159, 47)
+        Me.Command3.TabIndex = 28
+        Me.Command3.Text = "Descargar Directo en Escritorio"
+        Me.Command3.UseVisualStyleBackColor = False
+        '
+        'Button1
+        '
+        Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.Button1.BackColor = System.Drawing.SystemColors.Control
+        Me.Button1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button1.Location = New System.Drawing.Point(99, 273)
+        Me.Button1.Name = "Button1"
+        Me.Button1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Button1.Size = New System.Drawing.Size(159, 47)
+        Me.Button1.TabIndex = 29
+        Me.Button1.Text = "Descargar Via Web Browser"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'Versiones
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(367, 392)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Command3)
+        Me.Controls.Add(Me.LabelVersion)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.brwWebBrowser)
+        Me.Name = "Versiones"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Versiones"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Public WithEvents brwWebBrowser As System.Windows.Forms.WebBrowser
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LabelVersion As System.Windows.Forms.Label
+    Public WithEvents Command3 As System.Windows.Forms.Button
+    Public WithEvents Button1 As System.Windows.Forms.Button
+End Class
