@@ -19,7 +19,7 @@ Partial Public Class UCCalendar
     Public TextBoxArray(41) As TextBox
     Public PicArray(41) As Panel
 
-    Private IsDirty As Boolean = False
+    Friend IsDirty As Boolean = False
     ''' <summary>
     ''' Starts True so handlers that fire while InitializeComponent builds the controls can tell
     ''' setup is still running; the constructor clears it only after that call returns.

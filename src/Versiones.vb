@@ -28,13 +28,13 @@ Public Class Versiones
 
         If DirLocal <> "" Then
             ' Inicia el conteo de tiempo.
-            Start = Timer
+            Start = DateAndTime.Timer
 
             'Descarga el archivo
             My.Computer.Network.DownloadFile(New Uri(archivoHTTP), ArchivoDestino, "", "", True, 500, True)
 
             ' Finaliza el conteo de tiempo.
-            MsgBox("Descarga completa en: " & Format((Timer - Start) \ 60, "0") & " min. " & Format((Timer - Start) Mod 60, "0") & " seg.")
+            MsgBox("Descarga completa en: " & Format((DateAndTime.Timer - Start) \ 60, "0") & " min. " & Format((DateAndTime.Timer - Start) Mod 60, "0") & " seg.")
         End If
     End Sub
 End Class

@@ -16,6 +16,7 @@ Module inicio
     ''' returned.
     ''' </summary>
     Public Function Vsn(ByRef Drive As String) As Integer
+        On Error Resume Next
         Dim vsn_ As Integer, RetVal As Integer
         Dim sName As String
         Dim ssysName As String
@@ -52,15 +53,15 @@ Module inicio
         dat = GetSetting(MSDN, MSDN, "Config")
         If dat = "" Then
             dat = Microsoft.VisualBasic.Format(Now.Month, "00").ToString & Microsoft.VisualBasic.Format(Now.Year, "00").ToString.Substring(2, 2) & Microsoft.VisualBasic.Format(Now.Day, "00").ToString
-            dat = Encriptador.Encript(dat1:=dat, Metodo:=1)
-            dat = Encriptador.Encript(dat1:=dat, Metodo:=0)
-            Encriptador.EscribeClave0002(ClaveAlta:=dat)
+            dat = Encriptador.Encript(dat, 1)
+            dat = Encriptador.Encript(dat, 0)
+            Encriptador.EscribeClave0002(dat)
             ' The key is read back after writing it, so the rest of the routine works from the
             ' stored value.
             dat = Encriptador.LeeClave0002()
         End If
-        dat1 = Encriptador.Decript(dat1:=dat, Metodo:=0)
-        dat = Encriptador.Decript(dat1:=dat1, Metodo:=1)
+        dat1 = Encriptador.Decript(dat, 0)
+        dat = Encriptador.Decript(dat1, 1)
 
         If reg = "" Then
             ' Prefixing "20" limits years to 2000–2099. FechaPrueba changes only while
@@ -72,8 +73,8 @@ Module inicio
         ' The Integer serial is converted to a string implicitly. Because it is encrypted into
         ' registro and compared with reg, a registration holds only for this C: volume.
         disk = Vsn("C:\")
-        dat1 = Encriptador.Encriptar(dat1:=disk, Metodo:=1)
-        registro = Encriptador.Encriptar(dat1:=dat1, Metodo:=0)
+        dat1 = Encriptador.Encriptar(disk, 1)
+        registro = Encriptador.Encriptar(dat1, 0)
         If dat <> "" Then
             Fecha = New Date(CInt("20" & dat.Substring(2, 2)), CInt(dat.Substring(0, 2)), CInt(dat.Substring(4, 2)))
             ' The licence expires 365 days after the first-run date.
@@ -104,11 +105,11 @@ Module inicio
                     Registrar.ShowDialog()
                     reg = GetSetting(NOMBREPrograma, Sigla, "REG")
                     dat = Encriptador.LeeClave0002()
-                    dat1 = Encriptador.Decript(dat1:=dat, Metodo:=0)
-                    dat = Encriptador.Decript(dat1:=dat1, Metodo:=1)
+                    dat1 = Encriptador.Decript(dat, 0)
+                    dat = Encriptador.Decript(dat1, 1)
                     disk = Vsn("C:\")
-                    dat1 = Encriptador.Encriptar(dat1:=disk, Metodo:=1)
-                    registro = Encriptador.Encriptar(dat1:=dat1, Metodo:=0)
+                    dat1 = Encriptador.Encriptar(disk, 1)
+                    registro = Encriptador.Encriptar(dat1, 0)
                     ' If the checks still fail after registering, End terminates the whole
                     ' process.
                     If (reg = "" And Now > FechaFija) Or (reg <> registro And (Now > FechaFija And dat = "")) Or
@@ -227,11 +228,11 @@ Module inicio
     Public Sub Mensualidad()
         ' With Sunday as the first day, Weekday gives 1 for Sunday and 7 for Saturday, so this
         ' branch matches the 1st only on a weekday.
-        If Day(Now) = 1 And Not (Weekday(Now, FirstDayOfWeek.Sunday) = 7 Or Weekday(Now, FirstDayOfWeek.Sunday) = 1) Then
+        If Now.Day = 1 And Not (Weekday(Now, FirstDayOfWeek.Sunday) = 7 Or Weekday(Now, FirstDayOfWeek.Sunday) = 1) Then
             Mensajes()
-        ElseIf Day(DateAdd(DateInterval.Day, -1, Now)) = 1 And Weekday(Now, FirstDayOfWeek.Sunday) = 1 And (Day(Now) = 2 And Weekday(Now, FirstDayOfWeek.Sunday) = 2) Then
+        ElseIf DateAdd(DateInterval.Day, -1, Now).Day = 1 And Weekday(Now, FirstDayOfWeek.Sunday) = 1 And (Now.Day = 2 And Weekday(Now, FirstDayOfWeek.Sunday) = 2) Then
             Mensajes()
-        ElseIf Day(DateAdd(DateInterval.Day, -1, Now)) = 2 And Weekday(Now, FirstDayOfWeek.Sunday) = 1 And (Day(Now) = 3 And Weekday(Now, FirstDayOfWeek.Sunday) = 2) Then
+        ElseIf DateAdd(DateInterval.Day, -1, Now).Day = 2 And Weekday(Now, FirstDayOfWeek.Sunday) = 1 And (Now.Day = 3 And Weekday(Now, FirstDayOfWeek.Sunday) = 2) Then
             Mensajes()
         End If
     End Sub
