@@ -221,7 +221,7 @@ Module Encriptador
         Dim Valor As String
         Dim i As Integer
         Dim NC As Integer
-        While True
+        While BinaryString <> ""
             NC = 1  'numero de caracter
             While NC <= 8
                 Valor = Mid(BinaryString, NC, 1) 'se evalua el uno y el cero

@@ -1,0 +1,83 @@
+Imports System.Reflection
+Imports System.IO
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program as its start does, on a blank database, and answers the dialogs it opens:
+''' each open modal window is handed to Responder, and message boxes are answered with Respuesta
+''' after their text is kept in Mensajes.
+''' </summary>
+Public Class Programa
+    Implements IDisposable
+
+    Public Shared ReadOnly Carpeta As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+    Public ReadOnly Mensajes As New List(Of String)
+    Public Property Respuesta As DialogResult = DialogResult.OK
+    Public Property Responder As Func(Of Form, Boolean) = Function(f) False
+    Public ReadOnly Ventana As Global.EventosNet.Principal
+    Private WithEvents Reloj As New Timer With {.Interval = 50}
+
+    ''' <summary>Opens Principal on a blank database with the registry sections cleared, the
+    ''' login answered as administrator with the given password.</summary>
+    Public Sub New(Optional clave As String = "", Optional nuevaBase As Boolean = True)
+        If nuevaBase Then File.Copy(Path.Combine(Carpeta, "Vacia.accdb"), Path.Combine(Carpeta, "Eventos.accdb"), True)
+        Reloj.Start()
+        Dim intentos As Integer = 0
+        
+        Responder = Function(f)
+                        Dim login = TryCast(f, Global.EventosNet.FrmLogin)
+                        If login Is Nothing Then Return False
+                        If intentos > 0 Then login.cmdCancel.PerformClick() : Return True
+                        intentos += 1
+                        login.txtPassword.Text = clave
+                        login.cmdOK.PerformClick()
+                        Return True
+                    End Function
+        Ventana = Global.EventosNet.My.Forms.Principal
+        Ventana.Show()
+        Application.DoEvents()
+        Responder = Function(f) False
+    End Sub
+
+    Public Shared Sub BorrarRegistro()
+        For Each seccion In {"EventosNet", "ENCfg"}
+            Try
+                DeleteSetting(seccion)
+            Catch
+            End Try
+        Next
+        Global.EventosNet.My.Settings.A0001 = ""
+        Global.EventosNet.My.Settings.A0002 = ""
+        Global.EventosNet.My.Settings.Save()
+    End Sub
+
+    Private Sub Reloj_Tick(sender As Object, e As EventArgs) Handles Reloj.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Mensajes.Add(CStr(campo?.GetValue(f)))
+                f.DialogResult = Respuesta
+            ElseIf f.Modal Then
+                Responder.Invoke(f)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Waits, answering dialogs, until the condition holds.</summary>
+    Public Sub Esperar(condicion As Func(Of Boolean), Optional segundos As Integer = 10)
+        Dim fin = Now.AddSeconds(segundos)
+        While Not condicion() AndAlso Now < fin
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Reloj.Stop()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        Global.EventosNet.inicio.dbConnection.Close()
+    End Sub
+End Class
