@@ -37,6 +37,7 @@ Public Class Programa
         Ventana = Global.EventosNet.My.Forms.Principal
         Ventana.Show()
         Application.DoEvents()
+        Application.RaiseIdle(EventArgs.Empty)
         Responder = Function(f) False
     End Sub
 
@@ -64,10 +65,23 @@ Public Class Programa
         Next
     End Sub
 
+    ''' <summary>Clicks the item with the mouse, as a user would (xdotool on the display).</summary>
+    Public Sub Clic(item As ToolStripItem)
+        Dim centro = item.Owner.PointToScreen(New Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2))
+        Dim xdotool = Process.Start("xdotool", $"mousemove {centro.X} {centro.Y} click 1")
+        Esperar(Function() xdotool.HasExited)
+        For i = 1 To 20
+            Application.RaiseIdle(EventArgs.Empty)
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
     ''' <summary>Waits, answering dialogs, until the condition holds.</summary>
     Public Sub Esperar(condicion As Func(Of Boolean), Optional segundos As Integer = 10)
         Dim fin = Now.AddSeconds(segundos)
         While Not condicion() AndAlso Now < fin
+            Application.RaiseIdle(EventArgs.Empty)
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         End While
@@ -77,6 +91,7 @@ Public Class Programa
         Reloj.Stop()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
+            f.Dispose()
         Next
         Global.EventosNet.inicio.dbConnection.Close()
     End Sub
