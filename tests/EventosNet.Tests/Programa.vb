@@ -65,9 +65,35 @@ Public Class Programa
         Next
     End Sub
 
+    ''' <summary>Saves rows through the program's data set and table adapters: each row is the
+    ''' table's name followed by column and value pairs.</summary>
+    Public Shared Sub Sembrar(ParamArray filas As Object()())
+        Dim ds As New Global.EventosNet.EventosDataSet
+        For Each fila In filas
+            Dim r = ds.Tables(CStr(fila(0))).NewRow()
+            For i = 1 To fila.Length - 1 Step 2
+                r(CStr(fila(i))) = fila(i + 1)
+            Next
+            ds.Tables(CStr(fila(0))).Rows.Add(r)
+        Next
+        Dim m As New Global.EventosNet.EventosDataSetTableAdapters.TableAdapterManager With {
+            .ClientesTableAdapter = New Global.EventosNet.EventosDataSetTableAdapters.ClientesTableAdapter,
+            .EventosTableAdapter = New Global.EventosNet.EventosDataSetTableAdapters.EventosTableAdapter,
+            .PagosTableAdapter = New Global.EventosNet.EventosDataSetTableAdapters.PagosTableAdapter}
+        m.UpdateAll(ds)
+    End Sub
+
+    ''' <summary>Clicks the control at the point with the mouse, as a user would.</summary>
+    Public Sub Clic(control As Control, punto As Point)
+        Mover(control.PointToScreen(punto))
+    End Sub
+
     ''' <summary>Clicks the item with the mouse, as a user would (xdotool on the display).</summary>
     Public Sub Clic(item As ToolStripItem)
-        Dim centro = item.Owner.PointToScreen(New Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2))
+        Mover(item.Owner.PointToScreen(New Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2)))
+    End Sub
+
+    Private Sub Mover(centro As Point)
         Dim xdotool = Process.Start("xdotool", $"mousemove {centro.X} {centro.Y} click 1")
         Esperar(Function() xdotool.HasExited)
         For i = 1 To 20
