@@ -56,6 +56,7 @@ Partial Public Class FormManager
             Me.ClientesTableAdapter.Fill(Me.EventosDataSet.Clientes)
             Me.EventosTableAdapter.Fill(Me.EventosDataSet.Eventos)
             Me.PagosTableAdapter.Fill(Me.EventosDataSet.Pagos)
+            ValidacionMono.Ajustar(Me)
             If inicio.IDEvento <> 0 Then
                 Dim Evento As DataRow = Me.EventosDataSet.Eventos.Rows.Find(inicio.IDEvento)
                 ClientesBindingSource.Position = ClientesBindingSource.Find("Id Cliente", Evento("Id Cliente"))
@@ -159,8 +160,10 @@ Partial Public Class FormManager
         Dim Personas As Decimal = Numero(Mayores.Text) + Numero(Menores.Text) + Numero(Brindis.Text) + Numero(Impuestos.Text)
         Dim Total As Decimal = Personas + Numero(Precio_SalonTextBox.Text) + Numero(Precio_OtrosTextBox.Text) + Numero(SADAICTextBox.Text) +
             Numero(AADICAPIFTextBox.Text) + Numero(Precio_Otros_4TextBox.Text) + Numero(Precio_Otros_5TextBox.Text)
-        Precio_Total_PersonasTextBox.Text = Personas
-        TotalTextBox.Text = Total
+        ' The two are bound: they are written only when they change, so that the row's update
+        ' doesn't raise this again.
+        If Numero(Precio_Total_PersonasTextBox.Text) <> Personas Then Precio_Total_PersonasTextBox.Text = Personas
+        If Numero(TotalTextBox.Text) <> Total Then TotalTextBox.Text = Total
         SaldoTextBox.Text = Total - Numero(Pagado.Text)
     End Sub
 
@@ -173,12 +176,14 @@ Partial Public Class FormManager
         End If
         Try
             Dim SaldoAnterior As Decimal = Numero(SaldoTextBox.Text)
-            Dim Fila As DataRowView = CType(PagosBindingSource.AddNew(), DataRowView)
+            Dim Fila As DataRow = Me.EventosDataSet.Pagos.NewRow()
             Fila("Id Pago") = SiguienteId(PagosdbAdapter, PagosdbDatatable)
+            Fila("Id Evento") = CInt(IdTextBox.Text)
             Fila("Fecha Pago") = Now
             Fila("Saldo Anterior") = SaldoAnterior
             Fila("Pago") = CDec(Pago.Text)
             Fila("Saldo") = SaldoAnterior - CDec(Pago.Text)
+            Me.EventosDataSet.Pagos.Rows.Add(Fila)
             Guardar()
             Pago.Text = ""
             CargaPagado()

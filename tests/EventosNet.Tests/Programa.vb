@@ -13,9 +13,11 @@ Public Class Programa
 
     Public Shared ReadOnly Carpeta As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
     Public ReadOnly Mensajes As New List(Of String)
+    Public ReadOnly Errores As New List(Of String)
     Public Property Respuesta As DialogResult = DialogResult.OK
     Public Property Responder As Func(Of Form, Boolean) = Function(f) False
     Public ReadOnly Ventana As Global.EventosNet.Principal
+    Private ReadOnly Atendidos As New HashSet(Of Form)
     Private WithEvents Reloj As New Timer With {.Interval = 50}
 
     ''' <summary>Opens Principal on a blank database with the registry sections cleared, the
@@ -32,7 +34,7 @@ Public Class Programa
                         intentos += 1
                         login.txtPassword.Text = clave
                         login.cmdOK.PerformClick()
-                        Return True
+                        Return False
                     End Function
         Ventana = Global.EventosNet.My.Forms.Principal
         Ventana.Show()
@@ -59,8 +61,10 @@ Public Class Programa
                 Dim campo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Mensajes.Add(CStr(campo?.GetValue(f)))
                 f.DialogResult = Respuesta
-            ElseIf f.Modal Then
-                Responder.Invoke(f)
+            ElseIf f.Modal AndAlso Atendidos.Add(f) Then
+                ' Answered from the message loop, not from this tick, so that the ticks go on
+                ' answering what the answer opens.
+                f.BeginInvoke(Sub() Atender(f))
             End If
         Next
     End Sub
@@ -83,6 +87,13 @@ Public Class Programa
         m.UpdateAll(ds)
     End Sub
 
+    ''' <summary>A click on the item as the mouse gives it, Click then MouseUp, without the mouse
+    ''' (used where a dialog opened by a click holds the pointer).</summary>
+    Public Shared Sub Pulsar(item As ToolStripItem)
+        item.PerformClick()
+        GetType(ToolStripItem).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+    End Sub
+
     ''' <summary>Clicks the control at the point with the mouse, as a user would.</summary>
     Public Sub Clic(control As Control, punto As Point)
         Mover(control.PointToScreen(punto))
@@ -103,6 +114,16 @@ Public Class Programa
         Next
     End Sub
 
+    ''' <summary>A failure while answering closes the dialog and is kept in Errores.</summary>
+    Private Sub Atender(f As Form)
+        Try
+            If Not Responder.Invoke(f) Then Atendidos.Remove(f)
+        Catch ex As Exception
+            Errores.Add(ex.ToString())
+            f.Close()
+        End Try
+    End Sub
+
     ''' <summary>Waits, answering dialogs, until the condition holds.</summary>
     Public Sub Esperar(condicion As Func(Of Boolean), Optional segundos As Integer = 10)
         Dim fin = Now.AddSeconds(segundos)
@@ -115,6 +136,7 @@ Public Class Programa
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Reloj.Stop()
+        Assert.Equal("", String.Join(vbLf, Errores))
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
             f.Dispose()

@@ -1,0 +1,58 @@
+Public Class FormManagerTests
+
+    ''' <summary>Opens FormManager as the monthly calendar does, on day 15 of next month, and
+    ''' hands it to trabajo; then gives back the text of that day's cell.</summary>
+    Private Shared Function DesdeElCalendario(p As Programa, trabajo As Action(Of Global.EventosNet.FormManager)) As String
+        Dim mes = New Date(Now.Year, Now.Month, 1).AddMonths(1)
+        p.Respuesta = DialogResult.Yes
+        p.Ventana.CalendarioAnualItem.PerformClick()
+        Dim anual = Global.EventosNet.My.Forms.CalendarioAnual
+        Dim celda As String = Nothing
+        p.Responder = Function(f)
+                          Dim gestor = TryCast(f, Global.EventosNet.FormManager)
+                          If gestor IsNot Nothing Then
+                              trabajo(gestor)
+                              Return True
+                          End If
+                          Dim mensual = TryCast(f, Global.EventosNet.FrmCalendar)
+                          If mensual Is Nothing Then Return False
+                          Dim cal = mensual.WinCalendar1
+                          Dim i = Array.FindIndex(cal.LabelArray, Function(l) l.Text = "15")
+                          p.Clic(cal.TextBoxArray(i), New Point(10, 10))
+                          p.Esperar(Function() Not Application.OpenForms.OfType(Of Global.EventosNet.FormManager).Any())
+                          celda = cal.TextBoxArray(i).Text
+                          mensual.Close()
+                          Return True
+                      End Function
+        Dim etiqueta = anual.JrCalendar2.LabelArray.First(Function(l) l.Text = "15")
+        p.Clic(etiqueta, New Point(etiqueta.Width \ 2, etiqueta.Height \ 2))
+        p.Esperar(Function() celda IsNot Nothing)
+        Return celda
+    End Function
+
+    <Fact>
+    Public Sub ElEventoElegidoSeMuestraYRecalculaSuTotal()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Dim dia = New Date(Now.Year, Now.Month, 15).AddMonths(1)
+            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez", "Nombre", "Ana"},
+                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Tipo Evento", "Boda", "Estado", "Reservado", "Fecha Evento", dia.AddHours(21), "Hora Evento", dia.AddHours(21)})
+            Dim total As New List(Of String), apellido As String = Nothing
+            Dim celda = DesdeElCalendario(p,
+                Sub(f)
+                    apellido = f.ApellidoTextBox.Text
+                    f.MayoresTextBox.Text = "100"
+                    f.Precio_MayoresTextBox.Text = "50"
+                    f.MenoresTextBox.Text = "20"
+                    f.Precio_MenoresTextBox.Text = "25"
+                    f.Precio_SalonTextBox.Text = "1000"
+                    total.Add(f.Precio_Total_PersonasTextBox.Text)
+                    total.Add(f.TotalTextBox.Text)
+                    f.DialogResult = DialogResult.Cancel
+                End Sub)
+            Assert.Equal("Lopez", apellido)
+            Assert.Equal({"5500", "6500"}, total.ToArray())
+            Assert.Contains("Boda", celda)
+        End Using
+    End Sub
+End Class
