@@ -6,6 +6,10 @@ Public Class EnviarInformes
     ReadOnly PagosDeudasClientesdbDatatable As New DataTable
 
     Private Sub EnviarInformes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Hora1.Value = CDate(Now.ToString("dd/MM/yyyy 00:00:00"))
+        Hora2.Value = CDate(Now.ToString("dd/MM/yyyy 23:59:59"))
+        Fecha1.Value = CDate(Now.ToString("dd/MM/yyyy"))
+        Fecha2.Value = CDate(Now.ToString("dd/MM/yyyy"))
         Filtrar()
         Carga()
     End Sub
@@ -47,10 +51,6 @@ Public Class EnviarInformes
 
     Sub Filtrar()
         CambiarCursor()
-        Hora1.Value = CDate(Now.ToString("dd/MM/yyyy 00:00:00"))
-        Hora2.Value = CDate(Now.ToString("dd/MM/yyyy 23:59:59"))
-        Fecha1.Value = CDate(Now.ToString("dd/MM/yyyy"))
-        Fecha2.Value = CDate(Now.ToString("dd/MM/yyyy"))
         ' An empty box adds no condition. Val reads only the leading digits, so "12abc" filters on
         ' 12 and "abc" filters on 0.
         Cadena = IIf(Eventos.Text = "", "", " and Eventos.[Id Evento] = " & Val(Eventos.Text) & "") + IIf(Clientes.Text = "", "", " and Clientes.[Id Cliente] = " & Val(Clientes.Text) & "")

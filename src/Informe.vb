@@ -87,6 +87,7 @@ Public Class Informe
             Dia1 = New Date(Año.Value.Year, 1, 1)
             Dia2 = New Date(Año.Value.Year, 12, 31)
         End If
+        Dia2 = Dia2.Add(Hora2.TimeOfDay)
 
         ' Cadena held the title above and now holds the extra WHERE clauses. An empty box adds no
         ' clause. Val turns non-numeric text into 0, so the filter then matches id 0.

@@ -1,0 +1,110 @@
+Public Class VisoresTests
+
+    Private Shared ReadOnly Mes As Date = New Date(Now.Year, Now.Month, 1).AddMonths(1)
+
+    Private Shared Sub Sembrar()
+        Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Garcia", "Nombre", "Juan", "Email", "juan@correo.example"},
+                         {"Clientes", "Id Cliente", 2, "Apellido", "Perez", "Nombre", "Ana", "Email", "ana@correo.example"},
+                         {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Mes.AddDays(9), "Hora Evento", Mes.AddHours(21), "Total", 1000D},
+                         {"Eventos", "Id Evento", 2, "Id Cliente", 2, "Fecha Evento", Mes.AddDays(19), "Hora Evento", Mes.AddHours(21), "Total", 2000D},
+                         {"Eventos", "Id Evento", 3, "Id Cliente", 1, "Fecha Evento", Mes.AddMonths(1).AddDays(4), "Hora Evento", Mes.AddHours(21), "Total", 500D},
+                         {"Pagos", "Id Pago", 1, "Id Evento", 1, "Fecha Pago", Mes.AddDays(9).AddHours(10), "Pago", 300D},
+                         {"Pagos", "Id Pago", 2, "Id Evento", 2, "Fecha Pago", Mes.AddDays(19).AddHours(10), "Pago", 700D})
+    End Sub
+
+    Private Shared Sub Periodo(fechas As CheckBox, desde As DateTimePicker, hasta As DateTimePicker, h1 As DateTimePicker, h2 As DateTimePicker)
+        fechas.Checked = True
+        desde.Value = Mes
+        hasta.Value = Mes.AddMonths(1).AddDays(-1)
+        h1.Value = Mes
+        h2.Value = Mes.AddSeconds(86399)
+    End Sub
+
+    <Fact>
+    Public Sub LosVisoresFiltranYSuman()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Sembrar()
+            p.Ventana.VisorEventosItem.PerformClick()
+            Dim ve = Global.EventosNet.My.Forms.VisorEventos
+            Periodo(ve.Fechas, ve.Fecha1, ve.Fecha2, ve.Hora1, ve.Hora2)
+            ve.Button1.PerformClick()
+            Assert.Equal(2, ve.grdDataGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            Assert.Equal("Total: " & Format(3000D, "C2"), ve.JrBtnNet4.Texto)
+            ve.Clientes.Text = "1"
+            ve.Button1.PerformClick()
+            Assert.Equal("Total: " & Format(1000D, "C2"), ve.JrBtnNet4.Texto)
+
+            p.Ventana.VisorPagosItem.PerformClick()
+            Dim vp = Global.EventosNet.My.Forms.VisorPagos
+            Periodo(vp.Fechas, vp.Fecha1, vp.Fecha2, vp.Hora1, vp.Hora2)
+            vp.Button1.PerformClick()
+            Assert.Equal("Total: " & Format(1000D, "C2"), vp.JRBtnNet6.Texto)
+            Assert.Equal("Pagos: 2", vp.JrBtnNet1.Texto)
+
+            p.Ventana.VisorClientesItem.PerformClick()
+            Dim vc = Global.EventosNet.My.Forms.VisorClientes
+            Periodo(vc.Fechas, vc.Fecha1, vc.Fecha2, vc.Hora1, vc.Hora2)
+            vc.Button1.PerformClick()
+            Assert.Equal("Clientes: 2", vc.JrBtnNet2.Texto)
+            Assert.Empty(p.Mensajes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElInformeSumaElMesYElDia()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Sembrar()
+            p.Ventana.InformeItem.PerformClick()
+            Dim inf = Global.EventosNet.My.Forms.Informe
+            inf.mensual.Checked = True
+            inf.Mes.Value = Mes
+            inf.CargarInforme()
+            Assert.Equal(Format(3000D, "C2"), inf.JrBtnNet5.Texto)
+            Assert.Equal("2", inf.JrBtnNet2.Texto)
+            Assert.Equal(Format(1000D, "C2"), inf.JrBtnNet8.Texto)
+            Assert.Equal(Format(2000D, "C2"), inf.JrBtnNet36.Texto)
+            inf.diario.Checked = True
+            inf.Dia.Value = Mes.AddDays(19)
+            inf.CargarInforme()
+            Assert.Equal(Format(2000D, "C2"), inf.JrBtnNet5.Texto)
+            Assert.Equal(Format(700D, "C2"), inf.JrBtnNet8.Texto)
+            Assert.Empty(p.Mensajes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElGraficoMuestraLosTotalesDelAnio()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Sembrar()
+            p.Ventana.GraficoItem.PerformClick()
+            Dim g = Global.EventosNet.My.Forms.Grafico
+            g.anual.Checked = True
+            g.montos.Checked = True
+            g.Año.Value = Mes
+            g.CargarGrafico()
+            Dim puntos = g.Chart1.Series(0).Points
+            Assert.Equal(1000D, CDec(puntos(Mes.Month - 1).YValues(0)))
+            Assert.Equal(Format(1000D, "C2"), puntos(Mes.Month - 1).Label)
+            Assert.Empty(p.Mensajes)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EnviarInformesListaLosClientesDelPeriodo()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Sembrar()
+            p.Ventana.EnviarInformesItem.PerformClick()
+            Dim f = Global.EventosNet.My.Forms.EnviarInformes
+            Periodo(f.Fechas, f.Fecha1, f.Fecha2, f.Hora1, f.Hora2)
+            f.Button1.PerformClick()
+            Assert.Equal({"Perez", "Garcia"}, f.grdDataGrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Apellido").Value)).ToArray())
+            f.Clientes.Text = "2"
+            f.Button1.PerformClick()
+            Assert.Equal(1, f.grdDataGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        End Using
+    End Sub
+End Class
