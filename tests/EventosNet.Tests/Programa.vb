@@ -117,6 +117,7 @@ Public Class Programa
     ''' <summary>A failure while answering closes the dialog and is kept in Errores.</summary>
     Private Sub Atender(f As Form)
         Try
+            AddHandler f.FormClosed, Sub() Atendidos.Remove(f)
             If Not Responder.Invoke(f) Then Atendidos.Remove(f)
         Catch ex As Exception
             Errores.Add(ex.ToString())
