@@ -36,6 +36,7 @@ Public Class Programa
                         login.cmdOK.PerformClick()
                         Return False
                     End Function
+        Global.EventosNet.inicio.ModoAdministrador = False
         Ventana = Global.EventosNet.My.Forms.Principal
         Ventana.Show()
         Application.DoEvents()

@@ -1,0 +1,114 @@
+Public Class LicenciaTests
+
+    ''' <summary>Opens the dialog from the menu and hands it to trabajo.</summary>
+    Private Shared Sub Usar(Of T As Form)(p As Programa, item As ToolStripMenuItem, trabajo As Action(Of T))
+        Dim hecho = False
+        p.Responder = Function(f)
+                          If Not TypeOf f Is T Then Return False
+                          trabajo(CType(f, T))
+                          If f.Visible Then f.Close()
+                          hecho = True
+                          Return True
+                      End Function
+        item.PerformClick()
+        p.Esperar(Function() hecho)
+    End Sub
+
+    Private Shared Function Entra(clave As String) As Boolean
+        Using p As New Programa(clave, nuevaBase:=False)
+            Return Global.EventosNet.inicio.ModoAdministrador
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub LaContrasenaSeHabilitaCambiaYDeshabilita()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Usar(Of Global.EventosNet.PassFrm)(p, p.Ventana.PassFrmItem,
+                Sub(f)
+                    Assert.False(f.txtPassword0.Enabled)
+                    f.txtPassword1.Text = "luna"
+                    f.txtPassword2.Text = "luna"
+                    f.cmdOK.PerformClick()
+                End Sub)
+            Assert.Contains("Se ha habilitado la contraseña", p.Mensajes)
+        End Using
+        Assert.False(Entra("sol"))
+        Assert.True(Entra("luna"))
+        Using p As New Programa("luna", nuevaBase:=False)
+            Usar(Of Global.EventosNet.PassFrm)(p, p.Ventana.PassFrmItem,
+                Sub(f)
+                    f.txtPassword0.Text = "sol"
+                    f.cmdOK.PerformClick()
+                    f.txtPassword0.Text = "luna"
+                    f.txtPassword1.Text = "mar"
+                    f.txtPassword2.Text = "mar"
+                    f.cmdOK.PerformClick()
+                End Sub)
+            Assert.Contains("La contraseña no es válida. Vuelva a intentarlo", p.Mensajes)
+            Assert.Contains("La contraseña se ha cambiado con Éxito", p.Mensajes)
+        End Using
+        Assert.False(Entra("luna"))
+        Using p As New Programa("mar", nuevaBase:=False)
+            Usar(Of Global.EventosNet.PassFrm)(p, p.Ventana.PassFrmItem,
+                Sub(f)
+                    f.txtPassword0.Text = "mar"
+                    f.txtPassword1.Text = ""
+                    f.txtPassword2.Text = ""
+                    f.cmdOK.PerformClick()
+                End Sub)
+            Assert.Contains("Se ha deshabilitado la contraseña", p.Mensajes)
+        End Using
+        Assert.True(Entra(""))
+    End Sub
+
+    <Fact>
+    Public Sub RegistrarMuestraElCodigoYRechazaUnaSerieInventada()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Dim codigo As String = Nothing
+            Usar(Of Global.EventosNet.Registrar)(p, p.Ventana.RegistrarItem,
+                Sub(f)
+                    codigo = f.Text1.Text
+                    f.Text2.Text = "ABCDEFGHIJ"
+                    f.Command1.PerformClick()
+                End Sub)
+            Assert.NotEqual("", codigo)
+            Assert.Contains("¡El número de serie no es válido!", p.Mensajes)
+            Assert.Equal("", GetSetting("EventosNet", "EN", "REG", ""))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LaPruebaVencidaAbreRegistrarYTerminaElPrograma()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+        End Using
+        ' The first run's date, stored as the program stores it, moved 100 days back.
+        Dim dia = Now.AddDays(-100)
+        Dim fecha = Format(dia.Month, "00") & Format(dia.Year, "00").Substring(2, 2) & Format(dia.Day, "00")
+        Global.EventosNet.Encriptador.EscribeClave0002(Global.EventosNet.Encriptador.Encript(Global.EventosNet.Encriptador.Encript(fecha, 1), 0))
+        Dim arranque As New ProcessStartInfo("mono", "EventosNet.exe") With {.WorkingDirectory = Programa.Carpeta, .UseShellExecute = False}
+        Dim proceso = Process.Start(arranque)
+        Try
+            Dim ventanas As String = ""
+            Dim fin = Now.AddSeconds(30)
+            While Now < fin AndAlso Not ventanas.Contains("REGISTRAR")
+                Threading.Thread.Sleep(500)
+                Dim buscar = Process.Start(New ProcessStartInfo("xdotool", "search --name REGISTRAR getwindowname") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                ventanas = buscar.StandardOutput.ReadToEnd()
+                buscar.WaitForExit()
+                If Not ventanas.Contains("REGISTRAR") Then Process.Start("xdotool", "key Return").WaitForExit()
+            End While
+            Assert.Contains("REGISTRAR", ventanas)
+            Threading.Thread.Sleep(2000)
+            ' Salir: Command2's centre, at 526,437 of the dialog's 587 by 519, as the dialog is scaled.
+            Dim medida = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name REGISTRAR getwindowgeometry --shell") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim valores = medida.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Split("="c)).ToDictionary(Function(l) l(0), Function(l) CInt(l(1)))
+            Process.Start("xdotool", $"search --onlyvisible --name REGISTRAR mousemove --window %1 {valores("WIDTH") * 526 \ 587} {valores("HEIGHT") * 437 \ 519} click 1").WaitForExit()
+            Assert.True(proceso.WaitForExit(20000))
+        Finally
+            If Not proceso.HasExited Then proceso.Kill()
+        End Try
+    End Sub
+End Class
