@@ -65,6 +65,7 @@ Partial Public Class FormManager
                 EventosBindingSource.AddNew()
                 NuevoEvento()
             End If
+            ValidacionMono.Ajustar(Me)
             CargaPagado()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -30,13 +30,17 @@ Public Class FormManagerTests
         Return celda
     End Function
 
+    Private Shared Sub SembrarEvento()
+        Dim dia = New Date(Now.Year, Now.Month, 15).AddMonths(1)
+        Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez", "Nombre", "Ana"},
+                         {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Tipo Evento", "Boda", "Estado", "Reservado", "Fecha Evento", dia, "Hora Evento", dia.AddHours(21)})
+    End Sub
+
     <Fact>
-    Public Sub ElEventoElegidoSeMuestraYRecalculaSuTotal()
+    Public Sub ElEventoElegidoEnElCalendarioRecalculaSuTotal()
         Programa.BorrarRegistro()
         Using p As New Programa()
-            Dim dia = New Date(Now.Year, Now.Month, 15).AddMonths(1)
-            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez", "Nombre", "Ana"},
-                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Tipo Evento", "Boda", "Estado", "Reservado", "Fecha Evento", dia.AddHours(21), "Hora Evento", dia.AddHours(21)})
+            SembrarEvento()
             Dim total As New List(Of String), apellido As String = Nothing
             Dim celda = DesdeElCalendario(p,
                 Sub(f)
@@ -53,6 +57,42 @@ Public Class FormManagerTests
             Assert.Equal("Lopez", apellido)
             Assert.Equal({"5500", "6500"}, total.ToArray())
             Assert.Contains("Boda", celda)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LosPagosBajanElSaldoYSeRechazaUnImporteVacio()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
+                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date, "Precio Salon", 6500D, "Total", 6500D})
+            Dim saldos As New List(Of String)
+            p.Responder = Function(d)
+                              Dim f = TryCast(d, Global.EventosNet.FormManager)
+                              If f Is Nothing Then Return False
+                              saldos.Add(f.SaldoTextBox.Text)
+                              f.Pago.Text = ""
+                              f.cmdPago.PerformClick()
+                              For Each monto In {"2000", "500"}
+                                  f.Pago.Text = monto
+                                  f.cmdPago.PerformClick()
+                                  saldos.Add(f.SaldoTextBox.Text)
+                              Next
+                              f.DialogResult = DialogResult.Cancel
+                              Return True
+                          End Function
+            ' As the monthly calendar opens it for a day with an event.
+            Global.EventosNet.inicio.IDEvento = 1
+            Using f As New Global.EventosNet.FormManager
+                f.ShowDialog()
+            End Using
+            Assert.Contains("Ingrese un importe válido para el pago", p.Mensajes)
+            Assert.Equal({"6500", "4500", "4000"}, saldos.ToArray())
+            Using g As New Global.EventosNet.FormManager
+                g.Show()
+                Assert.Equal("2500", g.Pagado.Text)
+                Assert.Equal("4000", g.SaldoTextBox.Text)
+            End Using
         End Using
     End Sub
 End Class

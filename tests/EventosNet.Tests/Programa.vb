@@ -106,6 +106,9 @@ Public Class Programa
     End Sub
 
     Private Sub Mover(centro As Point)
+        ' The window is drawn and placed before the mouse goes to it.
+        Dim listo = Now.AddMilliseconds(300)
+        Esperar(Function() Now > listo)
         Dim xdotool = Process.Start("xdotool", $"mousemove {centro.X} {centro.Y} click 1")
         Esperar(Function() xdotool.HasExited)
         For i = 1 To 20
