@@ -27,20 +27,11 @@ Public Class ComercioTests
         Using p As New Programa()
             Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
                              {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date})
-            Dim guardar = Sub(texto As String)
-                              Dim hecho = False
-                              p.Responder = Function(f)
-                                                Dim c = TryCast(f, Global.EventosNet.ConfiguracionComercio)
-                                                If c Is Nothing Then Return False
-                                                c.Logo.Text = texto
-                                                c.Button3.PerformClick()
-                                                c.Close()
-                                                hecho = True
-                                                Return True
-                                            End Function
-                              p.Ventana.ConfiguracionComercioItem.PerformClick()
-                              p.Esperar(Function() hecho)
-                          End Sub
+            Dim guardar = Sub(texto As String) p.Usar(Of Global.EventosNet.ConfiguracionComercio)(p.Ventana.ConfiguracionComercioItem,
+                                                  Sub(c)
+                                                      c.Logo.Text = texto
+                                                      c.Button3.PerformClick()
+                                                  End Sub)
             guardar("")
             Dim sinLogo = CabeceraDelInforme()
             guardar("Salon Luna")

@@ -5,19 +5,9 @@ Public Class HerramientasTests
         Return New Global.EventosNet.EventosDataSetTableAdapters.ClientesTableAdapter().Fill(ds.Clientes)
     End Function
 
-    ''' <summary>Opens the tool from the administrator's menu and clicks its Command25.</summary>
-    Private Shared Sub Usar(p As Programa, item As ToolStripMenuItem, preparar As Action(Of Form))
-        Dim hecho = False
-        p.Responder = Function(f)
-                          If Not TypeOf f Is Global.EventosNet.Back AndAlso Not TypeOf f Is Global.EventosNet.Rest AndAlso Not TypeOf f Is Global.EventosNet.Compact Then Return False
-                          preparar(f)
-                          CallByName(CallByName(f, "Command25", CallType.Get), "PerformClick", CallType.Method)
-                          If f.Visible Then f.Close()
-                          hecho = True
-                          Return True
-                      End Function
-        item.PerformClick()
-        p.Esperar(Function() hecho)
+    Private Shared Sub Copiar(f As Global.EventosNet.Back, carpeta As String)
+        f.Text13.Text = carpeta
+        f.Command25.PerformClick()
     End Sub
 
     <Fact>
@@ -27,30 +17,32 @@ Public Class HerramientasTests
         IO.Directory.CreateDirectory(carpeta)
         Using p As New Programa()
             Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Garcia"})
-            Usar(p, p.Ventana.BackItem, Sub(f) CType(f, Global.EventosNet.Back).Text13.Text = carpeta)
+            p.Usar(Of Global.EventosNet.Back)(p.Ventana.BackItem, Sub(f) Copiar(f, carpeta))
             Dim copia = IO.Path.Combine(carpeta, "E-" & Format(Now, "ddMMyy") & ".accdb")
             Assert.True(IO.File.Exists(copia))
             Assert.Contains("Archivo Copiado", p.Mensajes)
 
             p.Respuesta = DialogResult.No
             IO.File.WriteAllText(copia, "")
-            Usar(p, p.Ventana.BackItem, Sub(f) CType(f, Global.EventosNet.Back).Text13.Text = carpeta)
+            p.Usar(Of Global.EventosNet.Back)(p.Ventana.BackItem, Sub(f) Copiar(f, carpeta))
             Assert.Contains(p.Mensajes, Function(m) m.StartsWith("El Archivo ya existe"))
             Assert.Equal(0, New IO.FileInfo(copia).Length)
             p.Respuesta = DialogResult.Yes
-            Usar(p, p.Ventana.BackItem, Sub(f) CType(f, Global.EventosNet.Back).Text13.Text = carpeta)
+            p.Usar(Of Global.EventosNet.Back)(p.Ventana.BackItem, Sub(f) Copiar(f, carpeta))
             Assert.True(New IO.FileInfo(copia).Length > 0)
 
             Programa.Sembrar({"Clientes", "Id Cliente", 2, "Apellido", "Perez"})
             Assert.Equal(2, Clientes())
-            Usar(p, p.Ventana.RestItem, Sub(f) CType(f, Global.EventosNet.Rest).Text13.Text = copia)
+            p.Usar(Of Global.EventosNet.Rest)(p.Ventana.RestItem, Sub(f)
+                                                                    f.Text13.Text = copia
+                                                                    f.Command25.PerformClick()
+                                                                End Sub)
             Assert.Contains("Archivo Restaurado", p.Mensajes)
             Assert.Equal(1, Clientes())
 
             Dim base = IO.Path.Combine(Programa.Carpeta, "Eventos.accdb")
             Dim antes = New IO.FileInfo(base).Length
-            Usar(p, p.Ventana.CompactItem, Sub(f)
-                                               End Sub)
+            p.Usar(Of Global.EventosNet.Compact)(p.Ventana.CompactItem, Sub(f) f.Command25.PerformClick())
             Assert.Contains("Se ha compactado satisfactoriamente la base de datos.", p.Mensajes)
             Assert.True(New IO.FileInfo(base).Length <= antes)
             Assert.Equal(1, Clientes())

@@ -1,19 +1,5 @@
 Public Class LicenciaTests
 
-    ''' <summary>Opens the dialog from the menu and hands it to trabajo.</summary>
-    Private Shared Sub Usar(Of T As Form)(p As Programa, item As ToolStripMenuItem, trabajo As Action(Of T))
-        Dim hecho = False
-        p.Responder = Function(f)
-                          If Not TypeOf f Is T Then Return False
-                          trabajo(CType(f, T))
-                          If f.Visible Then f.Close()
-                          hecho = True
-                          Return True
-                      End Function
-        item.PerformClick()
-        p.Esperar(Function() hecho)
-    End Sub
-
     Private Shared Function Entra(clave As String) As Boolean
         Using p As New Programa(clave, nuevaBase:=False)
             Return Global.EventosNet.inicio.ModoAdministrador
@@ -24,7 +10,7 @@ Public Class LicenciaTests
     Public Sub LaContrasenaSeHabilitaCambiaYDeshabilita()
         Programa.BorrarRegistro()
         Using p As New Programa()
-            Usar(Of Global.EventosNet.PassFrm)(p, p.Ventana.PassFrmItem,
+            p.Usar(Of Global.EventosNet.PassFrm)(p.Ventana.PassFrmItem,
                 Sub(f)
                     Assert.False(f.txtPassword0.Enabled)
                     f.txtPassword1.Text = "luna"
@@ -36,7 +22,7 @@ Public Class LicenciaTests
         Assert.False(Entra("sol"))
         Assert.True(Entra("luna"))
         Using p As New Programa("luna", nuevaBase:=False)
-            Usar(Of Global.EventosNet.PassFrm)(p, p.Ventana.PassFrmItem,
+            p.Usar(Of Global.EventosNet.PassFrm)(p.Ventana.PassFrmItem,
                 Sub(f)
                     f.txtPassword0.Text = "sol"
                     f.cmdOK.PerformClick()
@@ -50,7 +36,7 @@ Public Class LicenciaTests
         End Using
         Assert.False(Entra("luna"))
         Using p As New Programa("mar", nuevaBase:=False)
-            Usar(Of Global.EventosNet.PassFrm)(p, p.Ventana.PassFrmItem,
+            p.Usar(Of Global.EventosNet.PassFrm)(p.Ventana.PassFrmItem,
                 Sub(f)
                     f.txtPassword0.Text = "mar"
                     f.txtPassword1.Text = ""
@@ -67,7 +53,7 @@ Public Class LicenciaTests
         Programa.BorrarRegistro()
         Using p As New Programa()
             Dim codigo As String = Nothing
-            Usar(Of Global.EventosNet.Registrar)(p, p.Ventana.RegistrarItem,
+            p.Usar(Of Global.EventosNet.Registrar)(p.Ventana.RegistrarItem,
                 Sub(f)
                     codigo = f.Text1.Text
                     f.Text2.Text = "ABCDEFGHIJ"

@@ -18,37 +18,20 @@ Public Class NubeTests
         Try
             Threading.Thread.Sleep(1500)
             Using p As New Programa()
-                Dim hecho = False
-                p.Responder = Function(f)
-                                  Dim c = TryCast(f, Global.EventosNet.ConfiguracionServidor)
-                                  If c Is Nothing Then Return False
-                                  c.servidorftp.Text = $"127.0.0.1:{puerto}"
-                                  c.usuarioftp.Text = "salon"
-                                  c.contraseñaftp.Text = "clave"
-                                  c.servidorhttp.Text = $"127.0.0.1:{puerto}"
-                                  c.Button3.PerformClick()
-                                  c.Close()
-                                  hecho = True
-                                  Return True
-                              End Function
-                p.Ventana.ConfiguracionServidorItem.PerformClick()
-                p.Esperar(Function() hecho)
-
+                p.Usar(Of Global.EventosNet.ConfiguracionServidor)(p.Ventana.ConfiguracionServidorItem,
+                    Sub(c)
+                        c.servidorftp.Text = $"127.0.0.1:{puerto}"
+                        c.usuarioftp.Text = "salon"
+                        c.contraseñaftp.Text = "clave"
+                        c.servidorhttp.Text = $"127.0.0.1:{puerto}"
+                        c.Button3.PerformClick()
+                    End Sub)
                 Dim nombre As String = Nothing
-                Dim subir = Sub()
-                                hecho = False
-                                p.Responder = Function(f)
-                                                  Dim n = TryCast(f, Global.EventosNet.BackUpenlaNube2)
-                                                  If n Is Nothing Then Return False
-                                                  nombre = n.nombrearchup.Text
-                                                  n.Button1.PerformClick()
-                                                  n.Close()
-                                                  hecho = True
-                                                  Return True
-                                              End Function
-                                p.Ventana.BackUpenlaNube2Item.PerformClick()
-                                p.Esperar(Function() hecho, 30)
-                            End Sub
+                Dim subir = Sub() p.Usar(Of Global.EventosNet.BackUpenlaNube2)(p.Ventana.BackUpenlaNube2Item,
+                                Sub(n)
+                                    nombre = n.nombrearchup.Text
+                                    n.Button1.PerformClick()
+                                End Sub, 30)
                 subir()
                 Dim enServidor = IO.Path.Combine(carpeta, nombre & ".accdb")
                 Assert.True(IO.File.Exists(enServidor), String.Join("|", p.Mensajes))

@@ -118,6 +118,21 @@ Public Class Programa
         Next
     End Sub
 
+    ''' <summary>Opens the dialog of type T from the menu item and hands it to trabajo; then it
+    ''' is closed if trabajo left it open.</summary>
+    Public Sub Usar(Of T As Form)(item As ToolStripMenuItem, trabajo As Action(Of T), Optional segundos As Integer = 10)
+        Dim hecho = False
+        Responder = Function(f)
+                        If Not TypeOf f Is T Then Return False
+                        trabajo(CType(f, T))
+                        If f.Visible Then f.Close()
+                        hecho = True
+                        Return True
+                    End Function
+        item.PerformClick()
+        Esperar(Function() hecho, segundos)
+    End Sub
+
     ''' <summary>A failure while answering closes the dialog and is kept in Errores.</summary>
     Private Sub Atender(f As Form)
         Try
