@@ -171,7 +171,7 @@ Namespace Global.System.Data.OleDb
         ''' after their places.</summary>
         Private Function Preparado() As SqliteCommand
             Inner.Connection = _connection.Inner
-            Inner.CommandText = AccessSql.ToSqlite(CommandText)
+            Inner.CommandText = AccessSql.Expandir(AccessSql.ToSqlite(CommandText), _connection.Inner)
             For i As Integer = 0 To Inner.Parameters.Count - 1
                 Dim p As SqliteParameter = Inner.Parameters(i)
                 p.ParameterName = "@p" & i
@@ -203,6 +203,25 @@ Namespace Global.System.Data.OleDb
 
     ''' <summary>What of Access SQL SQLite reads otherwise.</summary>
     Friend Module AccessSql
+        Private ReadOnly SelectTodo As New Regex("^\s*select\s+\*\s+from\s+(.*\sjoin\s.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        Private ReadOnly Tablas As New Regex("(?:from|join)[\s(]+\[?(\w+)", RegexOptions.IgnoreCase)
+
+        ''' <summary>SELECT * over joined tables, with the names Access gives: a column that more
+        ''' than one of the tables has is named Table.Column.</summary>
+        Friend Function Expandir(sql As String, conexion As SqliteConnection) As String
+            Dim partes As Match = SelectTodo.Match(sql)
+            If Not partes.Success Then Return sql
+            Dim columnas As New List(Of String())
+            For Each tabla As String In Tablas.Matches(sql).Cast(Of Match).Select(Function(t) t.Groups(1).Value).Distinct()
+                Using info As New SqliteCommand("PRAGMA table_info([" & tabla & "])", conexion), lector As SqliteDataReader = info.ExecuteReader()
+                    While lector.Read()
+                        columnas.Add({tabla, lector.GetString(1)})
+                    End While
+                End Using
+            Next
+            Return "SELECT " & String.Join(", ", columnas.Select(
+                Function(c) "[" & c(0) & "].[" & c(1) & "]" & If(columnas.Where(Function(o) o(1) = c(1)).Count() > 1, " AS [" & c(0) & "." & c(1) & "]", ""))) & " FROM " & partes.Groups(1).Value
+        End Function
         Private ReadOnly Partes As New Regex("('[^']*')|(""[^""]*"")|(\[[^\]]*\])|#([^#]+)#|(&)|(\?)")
 
         Friend Function Texto(fecha As Date) As String

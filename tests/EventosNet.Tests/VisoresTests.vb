@@ -34,9 +34,14 @@ Public Class VisoresTests
             ve.Clientes.Text = "1"
             ve.Button1.PerformClick()
             Assert.Equal("Total: " & Format(1000D, "C2"), ve.JrBtnNet4.Texto)
+            ve.grdDataGrid.CurrentCell = ve.grdDataGrid.Rows(0).Cells(0)
+            ve.verdetalle()
+            Assert.Equal("1", Global.EventosNet.My.Forms.VisorPagos.Clientes.Text)
 
             p.Ventana.VisorPagosItem.PerformClick()
             Dim vp = Global.EventosNet.My.Forms.VisorPagos
+            vp.Eventos.Text = ""
+            vp.Clientes.Text = ""
             Periodo(vp.Fechas, vp.Fecha1, vp.Fecha2, vp.Hora1, vp.Hora2)
             vp.Button1.PerformClick()
             Assert.Equal("Total: " & Format(1000D, "C2"), vp.JRBtnNet6.Texto)
