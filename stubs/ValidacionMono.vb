@@ -5,9 +5,9 @@
 '   reach the row the forms save. Under Mono, every binding writes its value as soon as it changes.
 ' - A BindingSource whose DataSource is another BindingSource and whose DataMember names a
 '   relation (ClientesEventos, EventosPagos) loses that DataMember when the parent has no rows yet,
-'   as when the designer sets it, and then shows the parent's rows. Under Mono the relation is
-'   given back to it once the parent has rows, and its bindings read their values again whenever
-'   its current row changes.
+'   as when the designer sets it, and then shows the parent's rows. Under Mono it shows no rows
+'   while the parent has none, the relation is given back to it once the parent has rows, and its
+'   bindings read their values again whenever its current row changes.
 Friend Module ValidacionMono
     Private ReadOnly Relacionados As New HashSet(Of BindingSource)
     Private ReadOnly Renovados As New HashSet(Of Binding)
@@ -48,25 +48,48 @@ Friend Module ValidacionMono
     End Sub
 
     Private Sub Relacionar(hijo As BindingSource)
-        If hijo Is Nothing OrElse Not TypeOf hijo.DataSource Is BindingSource OrElse Not Relacionados.Add(hijo) Then Return
+        If hijo Is Nothing OrElse Not TypeOf hijo.DataSource Is BindingSource OrElse Relacionados.Contains(hijo) Then Return
+        Relacionados.Add(hijo)
         Dim padre As BindingSource = CType(hijo.DataSource, BindingSource)
         Relacionar(padre)
-        ' The parent's table has the one relation that the designers name.
-        Dim relaciones As DataRelationCollection = CType(padre.List, DataView).Table.ChildRelations
-        If relaciones.Count <> 1 Then Return
-        Dim relacion As DataRelation = relaciones(0)
+        Dim relacion As DataRelation = RelacionDe(padre)
+        If relacion Is Nothing Then Return
+        Dim vacia As New DataView(relacion.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
         Dim enlazar As System.ComponentModel.ListChangedEventHandler =
             Sub()
-                If hijo.DataMember <> "" OrElse padre.Count = 0 Then Return
-                Try
-                    hijo.DataMember = relacion.RelationName
-                Catch ex As InvalidCastException
-                    ' A binding of Mono's own, without formatting, can't show an empty value; the
-                    ' form's bindings have read theirs by then.
-                End Try
+                If padre.Count = 0 AndAlso hijo.DataSource IsNot vacia Then
+                    ' While the parent has no rows the child shows none, and doesn't listen to it.
+                    Fijar(Sub() hijo.DataSource = vacia)
+                    Fijar(Sub() hijo.DataMember = "")
+                ElseIf padre.Count > 0 AndAlso hijo.DataMember = "" Then
+                    Fijar(Sub() hijo.DataSource = padre)
+                    Fijar(Sub() hijo.DataMember = relacion.RelationName)
+                End If
             End Sub
         AddHandler padre.ListChanged, enlazar
         AddHandler hijo.CurrentChanged, Sub() Renovados.RemoveWhere(Function(b) b.DataSource Is hijo)
         enlazar(Nothing, Nothing)
     End Sub
+
+    Private Sub Fijar(cambio As Action)
+        Try
+            cambio()
+        Catch ex As InvalidCastException
+            ' A binding of Mono's own, without formatting, can't show an empty value; the form's
+            ' bindings read theirs afterwards.
+        End Try
+    End Sub
+
+    ''' <summary>The one relation of the table a BindingSource shows, which the designers name.</summary>
+    Private Function RelacionDe(fuente As BindingSource) As DataRelation
+        Dim tabla As DataTable
+        If TypeOf fuente.DataSource Is DataSet Then
+            tabla = CType(fuente.DataSource, DataSet).Tables(fuente.DataMember)
+        ElseIf TypeOf fuente.DataSource Is BindingSource Then
+            tabla = RelacionDe(CType(fuente.DataSource, BindingSource))?.ChildTable
+        Else
+            Return Nothing
+        End If
+        Return If(tabla IsNot Nothing AndAlso tabla.ChildRelations.Count = 1, tabla.ChildRelations(0), Nothing)
+    End Function
 End Module
