@@ -55,7 +55,7 @@ Friend Module ValidacionMono
         Dim relacion As DataRelation = RelacionDe(padre)
         If relacion Is Nothing Then Return
         Dim vacia As New DataView(relacion.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
-        Dim enlazar As System.ComponentModel.ListChangedEventHandler =
+        Dim enlazar As EventHandler =
             Sub()
                 If padre.Count = 0 AndAlso hijo.DataSource IsNot vacia Then
                     ' While the parent has no rows the child shows none, and doesn't listen to it.
@@ -66,9 +66,12 @@ Friend Module ValidacionMono
                     Fijar(Sub() hijo.DataMember = relacion.RelationName)
                 End If
             End Sub
-        AddHandler padre.ListChanged, enlazar
+        ' Rows come back on the parent's current change, once its position is set.
+        AddHandler padre.CurrentChanged, enlazar
+        AddHandler padre.CurrentItemChanged, enlazar
+        AddHandler padre.ListChanged, Sub() If padre.Count = 0 Then enlazar(Nothing, EventArgs.Empty)
         AddHandler hijo.CurrentChanged, Sub() Renovados.RemoveWhere(Function(b) b.DataSource Is hijo)
-        enlazar(Nothing, Nothing)
+        enlazar(Nothing, EventArgs.Empty)
     End Sub
 
     Private Sub Fijar(cambio As Action)
