@@ -98,3 +98,21 @@ Public Class LicenciaTests
         End Try
     End Sub
 End Class
+
+Public Class AyudaTests
+
+    <Fact>
+    Public Sub AcercaDeMuestraElProgramaYSuAyuda()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Dim descripcion As String = Nothing
+            p.Usar(Of Global.EventosNet.AboutBox)(p.Ventana.AboutBoxItem,
+                Sub(f)
+                    descripcion = f.TextBoxDescription.Text
+                    f.JrBtnNet2.PerformClick()
+                End Sub)
+            Assert.Contains("- Dirección Aplicación: " & Programa.Carpeta, descripcion)
+            Assert.Contains(p.Mensajes, Function(m) m.StartsWith("Los datos del programa pueden y deben ser cargados"))
+        End Using
+    End Sub
+End Class
