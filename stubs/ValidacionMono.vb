@@ -5,9 +5,9 @@
 '   reach the row the forms save. Under Mono, every binding writes its value as soon as it changes.
 ' - A BindingSource whose DataSource is another BindingSource and whose DataMember names a
 '   relation (ClientesEventos, EventosPagos) loses that DataMember when the parent has no rows yet,
-'   as when the designer sets it, and then shows the parent's rows. Under Mono it shows no rows
-'   while the parent has none, the relation is given back to it once the parent has rows, and its
-'   bindings read their values again whenever its current row changes.
+'   as when the designer sets it, and then shows the parent's rows. Under Mono it is given the
+'   related rows of the parent's current row (none while that row has no key yet), follows the
+'   parent as it moves, and its bindings read their values again whenever its current row changes.
 Friend Module ValidacionMono
     Private ReadOnly Relacionados As New HashSet(Of BindingSource)
     Private ReadOnly Renovados As New HashSet(Of Binding)
@@ -32,7 +32,7 @@ Friend Module ValidacionMono
             Dim fuente As BindingSource = TryCast(b.DataSource, BindingSource)
             If Not renovar Then
                 Relacionar(fuente)
-            ElseIf Relacionados.Contains(fuente) AndAlso fuente.DataMember <> "" AndAlso Renovados.Add(b) Then
+            ElseIf Relacionados.Contains(fuente) AndAlso Renovados.Add(b) Then
                 Try
                     b.ReadValue()
                 Catch ex As InvalidCastException
@@ -55,21 +55,20 @@ Friend Module ValidacionMono
         Dim relacion As DataRelation = RelacionDe(padre)
         If relacion Is Nothing Then Return
         Dim vacia As New DataView(relacion.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
+        Dim fila As DataRow = Nothing, clave As Object = Nothing
         Dim enlazar As EventHandler =
             Sub()
-                If padre.Count = 0 AndAlso hijo.DataSource IsNot vacia Then
-                    ' While the parent has no rows the child shows none, and doesn't listen to it.
-                    Fijar(Sub() hijo.DataSource = vacia)
-                    Fijar(Sub() hijo.DataMember = "")
-                ElseIf padre.Count > 0 AndAlso hijo.DataMember = "" Then
-                    Fijar(Sub() hijo.DataSource = padre)
-                    Fijar(Sub() hijo.DataMember = relacion.RelationName)
-                End If
+                Dim actual As DataRowView = TryCast(padre.Current, DataRowView)
+                Dim valor As Object = If(actual Is Nothing, Nothing, actual.Row(relacion.ParentColumns(0)))
+                If actual IsNot Nothing AndAlso actual.Row Is fila AndAlso Equals(valor, clave) Then Return
+                fila = If(actual Is Nothing, Nothing, actual.Row)
+                clave = valor
+                Fijar(Sub() hijo.DataSource = If(actual Is Nothing OrElse IsDBNull(valor), vacia, actual.CreateChildView(relacion)))
+                Fijar(Sub() hijo.DataMember = "")
             End Sub
-        ' Rows come back on the parent's current change, once its position is set.
+        ' The related rows of the parent's current row, followed as it changes.
         AddHandler padre.CurrentChanged, enlazar
         AddHandler padre.CurrentItemChanged, enlazar
-        AddHandler padre.ListChanged, Sub() If padre.Count = 0 Then enlazar(Nothing, EventArgs.Empty)
         AddHandler hijo.CurrentChanged, Sub() Renovados.RemoveWhere(Function(b) b.DataSource Is hijo)
         enlazar(Nothing, EventArgs.Empty)
     End Sub
@@ -88,6 +87,8 @@ Friend Module ValidacionMono
         Dim tabla As DataTable
         If TypeOf fuente.DataSource Is DataSet Then
             tabla = CType(fuente.DataSource, DataSet).Tables(fuente.DataMember)
+        ElseIf TypeOf fuente.DataSource Is DataView Then
+            tabla = CType(fuente.DataSource, DataView).Table
         ElseIf TypeOf fuente.DataSource Is BindingSource Then
             tabla = RelacionDe(CType(fuente.DataSource, BindingSource))?.ChildTable
         Else

@@ -95,4 +95,37 @@ Public Class FormManagerTests
             End Using
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UnClienteYUnEventoNuevosSeGuardanConSusIds()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Dim ids As New List(Of String)
+            p.Responder = Function(d)
+                              Dim f = TryCast(d, Global.EventosNet.FormManager)
+                              If f Is Nothing Then Return False
+                              Programa.Pulsar(f.BindingNavigatorAddNewItem)
+                              ids.Add(f.Id_ClienteTextBox.Text)
+                              f.ApellidoTextBox.Text = "Lopez"
+                              f.ClientesBindingNavigatorSaveItem.PerformClick()
+                              Programa.Pulsar(f.ToolStripButton1)
+                              ids.Add(f.IdTextBox.Text)
+                              ids.Add(f.Id_ClienteTextBox1.Text)
+                              f.Tipo_EventoComboBox.Text = "Boda"
+                              f.ToolStripButton7.PerformClick()
+                              f.DialogResult = DialogResult.Cancel
+                              Return True
+                          End Function
+            Global.EventosNet.inicio.IDEvento = 0
+            Global.EventosNet.inicio.FechaSeleccionada = New Date(2027, 3, 10)
+            Using f As New Global.EventosNet.FormManager
+                f.ShowDialog()
+            End Using
+            Assert.Equal({"1", "1", "1"}, ids.ToArray())
+            Dim ds As New Global.EventosNet.EventosDataSet
+            Call New Global.EventosNet.EventosDataSetTableAdapters.EventosTableAdapter().Fill(ds.Eventos)
+            Assert.Equal(1, ds.Eventos.Rows.Count)
+            Assert.Equal({1, 1, "Boda", New Date(2027, 3, 10)}, {ds.Eventos.Rows(0)("Id Evento"), ds.Eventos.Rows(0)("Id Cliente"), ds.Eventos.Rows(0)("Tipo Evento"), CDate(ds.Eventos.Rows(0)("Fecha Evento")).Date})
+        End Using
+    End Sub
 End Class
