@@ -66,6 +66,9 @@ Partial Public Class FormManager
                 NuevoEvento()
             End If
             ValidacionMono.Ajustar(Me)
+            ' Aceptar and Cancelar close the form, whatever was shown.
+            cmdUpdate.Enabled = True
+            cmdRefresh.Enabled = True
             CargaPagado()
         Catch ex As Exception
             MsgBox(ex.Message)

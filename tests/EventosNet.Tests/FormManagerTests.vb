@@ -78,20 +78,24 @@ Public Class FormManagerTests
                                   f.cmdPago.PerformClick()
                                   saldos.Add(f.SaldoTextBox.Text)
                               Next
-                              f.DialogResult = DialogResult.Cancel
+                              f.NotaTextBox.Text = "Mesa dulce"
+                              f.cmdUpdate.PerformClick()
                               Return True
                           End Function
             ' As the monthly calendar opens it for a day with an event.
             Global.EventosNet.inicio.IDEvento = 1
+            Dim resultado As DialogResult
             Using f As New Global.EventosNet.FormManager
-                f.ShowDialog()
+                resultado = f.ShowDialog()
             End Using
+            Assert.Equal(DialogResult.OK, resultado)
             Assert.Contains("Ingrese un importe válido para el pago", p.Mensajes)
             Assert.Equal({"6500", "4500", "4000"}, saldos.ToArray())
             Using g As New Global.EventosNet.FormManager
                 g.Show()
                 Assert.Equal("2500", g.Pagado.Text)
                 Assert.Equal("4000", g.SaldoTextBox.Text)
+                Assert.Equal("Mesa dulce", g.NotaTextBox.Text)
             End Using
         End Using
     End Sub
