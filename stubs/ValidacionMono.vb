@@ -11,6 +11,7 @@
 Friend Module ValidacionMono
     Private ReadOnly Relacionados As New HashSet(Of BindingSource)
     Private ReadOnly Renovados As New HashSet(Of Binding)
+    Private ReadOnly Rejillas As New HashSet(Of DataGridView)
 
     Friend Sub Instalar()
         AddHandler Application.Idle,
@@ -41,7 +42,17 @@ Friend Module ValidacionMono
             End If
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Next
-        If TypeOf c Is DataGridView Then Relacionar(TryCast(CType(c, DataGridView).DataSource, BindingSource))
+        Dim rejilla As DataGridView = TryCast(c, DataGridView)
+        If rejilla IsNot Nothing Then
+            Dim fuente As BindingSource = TryCast(rejilla.DataSource, BindingSource)
+            If Not renovar Then
+                Relacionar(fuente)
+            ElseIf Relacionados.Contains(fuente) AndAlso Rejillas.Add(rejilla) Then
+                ' The grid took its columns from the parent's rows: it takes them again.
+                rejilla.DataSource = Nothing
+                rejilla.DataSource = fuente
+            End If
+        End If
         For Each h As Control In c.Controls
             Recorrer(h, renovar)
         Next

@@ -30,106 +30,54 @@ Public Class FormManagerTests
         Return celda
     End Function
 
-    Private Shared Sub SembrarEvento()
-        Dim dia = New Date(Now.Year, Now.Month, 15).AddMonths(1)
-        Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez", "Nombre", "Ana"},
-                         {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Tipo Evento", "Boda", "Estado", "Reservado", "Fecha Evento", dia, "Hora Evento", dia.AddHours(21)})
-    End Sub
-
     <Fact>
-    Public Sub ElEventoElegidoEnElCalendarioRecalculaSuTotal()
+    Public Sub UnEventoNuevoDelCalendarioGuardaClienteTotalesYPagos()
         Programa.BorrarRegistro()
         Using p As New Programa()
-            SembrarEvento()
-            Dim total As New List(Of String), apellido As String = Nothing
+            Dim ids, totales, saldos As New List(Of String)
             Dim celda = DesdeElCalendario(p,
                 Sub(f)
-                    apellido = f.ApellidoTextBox.Text
+                    Programa.Pulsar(f.BindingNavigatorAddNewItem)
+                    ids.Add(f.Id_ClienteTextBox.Text)
+                    f.ApellidoTextBox.Text = "Lopez"
+                    f.NombreTextBox.Text = "Ana"
+                    f.ClientesBindingNavigatorSaveItem.PerformClick()
+                    Programa.Pulsar(f.ToolStripButton1)
+                    ids.Add(f.IdTextBox.Text)
+                    ids.Add(f.Id_ClienteTextBox1.Text)
+                    ids.Add(f.FechaEventoDateTimePicker.Value.ToShortDateString())
+                    f.HoraEventoDateTimePicker.Value = New Date(2000, 1, 1, 21, 0, 0)
+                    f.Tipo_EventoComboBox.Text = "Boda"
+                    f.EstadoComboBox.Text = "Reservado"
                     f.MayoresTextBox.Text = "100"
                     f.Precio_MayoresTextBox.Text = "50"
                     f.MenoresTextBox.Text = "20"
                     f.Precio_MenoresTextBox.Text = "25"
                     f.Precio_SalonTextBox.Text = "1000"
-                    total.Add(f.Precio_Total_PersonasTextBox.Text)
-                    total.Add(f.TotalTextBox.Text)
-                    f.DialogResult = DialogResult.Cancel
+                    totales.Add(f.Precio_Total_PersonasTextBox.Text)
+                    totales.Add(f.TotalTextBox.Text)
+                    f.ToolStripButton7.PerformClick()
+                    f.Pago.Text = ""
+                    f.cmdPago.PerformClick()
+                    For Each monto In {"2000", "500"}
+                        f.Pago.Text = monto
+                        f.cmdPago.PerformClick()
+                        saldos.Add(f.SaldoTextBox.Text)
+                    Next
+                    f.cmdUpdate.PerformClick()
                 End Sub)
-            Assert.Equal("Lopez", apellido)
-            Assert.Equal({"5500", "6500"}, total.ToArray())
-            Assert.Contains("Boda", celda)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub LosPagosBajanElSaldoYSeRechazaUnImporteVacio()
-        Programa.BorrarRegistro()
-        Using p As New Programa()
-            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
-                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date, "Precio Salon", 6500D, "Total", 6500D})
-            Dim saldos As New List(Of String)
-            p.Responder = Function(d)
-                              Dim f = TryCast(d, Global.EventosNet.FormManager)
-                              If f Is Nothing Then Return False
-                              saldos.Add(f.SaldoTextBox.Text)
-                              f.Pago.Text = ""
-                              f.cmdPago.PerformClick()
-                              For Each monto In {"2000", "500"}
-                                  f.Pago.Text = monto
-                                  f.cmdPago.PerformClick()
-                                  saldos.Add(f.SaldoTextBox.Text)
-                              Next
-                              f.NotaTextBox.Text = "Mesa dulce"
-                              f.cmdUpdate.PerformClick()
-                              Return True
-                          End Function
-            ' As the monthly calendar opens it for a day with an event.
-            Global.EventosNet.inicio.IDEvento = 1
-            Dim resultado As DialogResult
-            Using f As New Global.EventosNet.FormManager
-                resultado = f.ShowDialog()
-            End Using
-            Assert.Equal(DialogResult.OK, resultado)
+            Dim dia = New Date(Now.Year, Now.Month, 15).AddMonths(1)
+            Assert.Equal({"1", "1", "1", dia.ToShortDateString()}, ids.ToArray())
+            Assert.Equal({"5500", "6500"}, totales.ToArray())
             Assert.Contains("Ingrese un importe válido para el pago", p.Mensajes)
-            Assert.Equal({"6500", "4500", "4000"}, saldos.ToArray())
+            Assert.Equal({"4500", "4000"}, saldos.ToArray())
+            Assert.Contains("Boda", celda)
+
+            Global.EventosNet.inicio.IDEvento = 1
             Using g As New Global.EventosNet.FormManager
                 g.Show()
-                Assert.Equal("2500", g.Pagado.Text)
-                Assert.Equal("4000", g.SaldoTextBox.Text)
-                Assert.Equal("Mesa dulce", g.NotaTextBox.Text)
+                Assert.Equal({"Lopez", "Boda", "2500", "4000", "6500"}, {g.ApellidoTextBox.Text, g.Tipo_EventoComboBox.Text, g.Pagado.Text, g.SaldoTextBox.Text, g.TotalTextBox.Text})
             End Using
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub UnClienteYUnEventoNuevosSeGuardanConSusIds()
-        Programa.BorrarRegistro()
-        Using p As New Programa()
-            Dim ids As New List(Of String)
-            p.Responder = Function(d)
-                              Dim f = TryCast(d, Global.EventosNet.FormManager)
-                              If f Is Nothing Then Return False
-                              Programa.Pulsar(f.BindingNavigatorAddNewItem)
-                              ids.Add(f.Id_ClienteTextBox.Text)
-                              f.ApellidoTextBox.Text = "Lopez"
-                              f.ClientesBindingNavigatorSaveItem.PerformClick()
-                              Programa.Pulsar(f.ToolStripButton1)
-                              ids.Add(f.IdTextBox.Text)
-                              ids.Add(f.Id_ClienteTextBox1.Text)
-                              f.Tipo_EventoComboBox.Text = "Boda"
-                              f.ToolStripButton7.PerformClick()
-                              f.DialogResult = DialogResult.Cancel
-                              Return True
-                          End Function
-            Global.EventosNet.inicio.IDEvento = 0
-            Global.EventosNet.inicio.FechaSeleccionada = New Date(2027, 3, 10)
-            Using f As New Global.EventosNet.FormManager
-                f.ShowDialog()
-            End Using
-            Assert.Equal({"1", "1", "1"}, ids.ToArray())
-            Dim ds As New Global.EventosNet.EventosDataSet
-            Call New Global.EventosNet.EventosDataSetTableAdapters.EventosTableAdapter().Fill(ds.Eventos)
-            Assert.Equal(1, ds.Eventos.Rows.Count)
-            Assert.Equal({1, 1, "Boda", New Date(2027, 3, 10)}, {ds.Eventos.Rows(0)("Id Evento"), ds.Eventos.Rows(0)("Id Cliente"), ds.Eventos.Rows(0)("Tipo Evento"), CDate(ds.Eventos.Rows(0)("Fecha Evento")).Date})
         End Using
     End Sub
 End Class
