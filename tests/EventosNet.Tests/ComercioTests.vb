@@ -2,23 +2,29 @@ Imports System.Drawing.Printing
 
 Public Class ComercioTests
 
-    ''' <summary>The dark pixels of the top band of the first page that FormManager's report draws.</summary>
-    Private Shared Function CabeceraDelInforme() As Integer
+    ''' <summary>The dark pixels of the first page that one of FormManager's prints draws, from
+    ''' the top down to alto.</summary>
+    Private Shared Function Oscuros(impresion As Func(Of Global.EventosNet.FormManager, PrintDocument), Optional alto As Integer = 120) As Integer
         Global.EventosNet.inicio.IDEvento = 1
         Using f As New Global.EventosNet.FormManager
             f.Show()
             Dim vista As New PreviewPrintController
-            f.ImprimirInforme.PrintController = vista
-            f.ImprimirInforme.Print()
+            Dim documento = impresion(f)
+            documento.PrintController = vista
+            documento.Print()
             Dim pagina = CType(vista.GetPreviewPageInfo()(0).Image, Bitmap)
-            Dim oscuros = 0
+            Dim cuenta = 0
             For x = 0 To pagina.Width \ 2 Step 2
-                For y = 0 To 120 Step 2
-                    If pagina.GetPixel(x, y).GetBrightness() < 0.5 Then oscuros += 1
+                For y = 0 To Math.Min(alto, pagina.Height - 1) Step 2
+                    If pagina.GetPixel(x, y).GetBrightness() < 0.5 Then cuenta += 1
                 Next
             Next
-            Return oscuros
+            Return cuenta
         End Using
+    End Function
+
+    Private Shared Function CabeceraDelInforme() As Integer
+        Return Oscuros(Function(f) f.ImprimirInforme)
     End Function
 
     <Fact>
@@ -38,6 +44,9 @@ Public Class ComercioTests
             Assert.Contains("¡Logo Guardado!", p.Mensajes)
             Assert.Equal("Salon Luna", Global.EventosNet.My.Settings.Logo)
             Assert.True(CabeceraDelInforme() > sinLogo + 50)
+            ' The receipt and the kitchen order draw their pages too.
+            Assert.True(Oscuros(Function(f) f.ImprimirRecibo, 2000) > 0)
+            Assert.True(Oscuros(Function(f) f.ImprimirNota, 2000) > 0)
         End Using
     End Sub
 End Class
