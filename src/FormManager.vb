@@ -65,7 +65,6 @@ Partial Public Class FormManager
                 EventosBindingSource.AddNew()
                 NuevoEvento()
             End If
-            ValidacionMono.Ajustar(Me)
             ' Aceptar and Cancelar close the form, whatever was shown.
             cmdUpdate.Enabled = True
             cmdRefresh.Enabled = True
