@@ -1,10 +1,5 @@
 Public Class HerramientasTests
 
-    Private Shared Function Clientes() As Integer
-        Dim ds As New Global.EventosNet.EventosDataSet
-        Return New Global.EventosNet.EventosDataSetTableAdapters.ClientesTableAdapter().Fill(ds.Clientes)
-    End Function
-
     Private Shared Sub Copiar(f As Global.EventosNet.Back, carpeta As String)
         f.Text13.Text = carpeta
         f.Command25.PerformClick()
@@ -32,20 +27,20 @@ Public Class HerramientasTests
             Assert.True(New IO.FileInfo(copia).Length > 0)
 
             Programa.Sembrar({"Clientes", "Id Cliente", 2, "Apellido", "Perez"})
-            Assert.Equal(2, Clientes())
+            Assert.Equal(2, Programa.Clientes())
             p.Usar(Of Global.EventosNet.Rest)(p.Ventana.RestItem, Sub(f)
                                                                     f.Text13.Text = copia
                                                                     f.Command25.PerformClick()
                                                                 End Sub)
             Assert.Contains("Archivo Restaurado", p.Mensajes)
-            Assert.Equal(1, Clientes())
+            Assert.Equal(1, Programa.Clientes())
 
             Dim base = IO.Path.Combine(Programa.Carpeta, "Eventos.accdb")
             Dim antes = New IO.FileInfo(base).Length
             p.Usar(Of Global.EventosNet.Compact)(p.Ventana.CompactItem, Sub(f) f.Command25.PerformClick())
             Assert.Contains("Se ha compactado satisfactoriamente la base de datos.", p.Mensajes)
             Assert.True(New IO.FileInfo(base).Length <= antes)
-            Assert.Equal(1, Clientes())
+            Assert.Equal(1, Programa.Clientes())
         End Using
     End Sub
 End Class

@@ -12,11 +12,6 @@ Public Class NubeTests
         Return Process.Start(New ProcessStartInfo(programa, argumentos) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
     End Function
 
-    Private Shared Function Clientes() As Integer
-        Dim ds As New Global.EventosNet.EventosDataSet
-        Return New Global.EventosNet.EventosDataSetTableAdapters.ClientesTableAdapter().Fill(ds.Clientes)
-    End Function
-
     <Fact>
     Public Sub LaCopiaSubeAlServidorFtpYVuelveDesdeElServidorHttps()
         Programa.BorrarRegistro()
@@ -69,11 +64,11 @@ Public Class NubeTests
                 Assert.Contains(p.Mensajes, Function(m) m.StartsWith("El archivo ya existe. Fecha del Archivo en Servidor: "))
 
                 Programa.Sembrar({"Clientes", "Id Cliente", 9, "Apellido", "Nuevo"})
-                Assert.Equal(1, Clientes())
+                Assert.Equal(1, Programa.Clientes())
                 p.Usar(Of Global.EventosNet.BackUpenlaNube2)(p.Ventana.BackUpenlaNube2Item, Sub(n) n.Button2.PerformClick(), 30)
                 Assert.Contains(p.Mensajes, Function(m) m.StartsWith("Descarga completa"))
                 Assert.True(p.Mensajes.Contains("¡Archivo Restaurado con Éxito!"), String.Join("|", p.Mensajes.Skip(4)))
-                Assert.Equal(0, Clientes())
+                Assert.Equal(0, Programa.Clientes())
             End Using
         Finally
             If Not https.HasExited Then https.Kill()

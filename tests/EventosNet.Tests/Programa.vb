@@ -95,6 +95,12 @@ Public Class Programa
         GetType(ToolStripItem).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
     End Sub
 
+    ''' <summary>How many clients the database holds, read through the program's adapter.</summary>
+    Public Shared Function Clientes() As Integer
+        Dim ds As New Global.EventosNet.EventosDataSet
+        Return New Global.EventosNet.EventosDataSetTableAdapters.ClientesTableAdapter().Fill(ds.Clientes)
+    End Function
+
     ''' <summary>Clicks the control at the point with the mouse, as a user would.</summary>
     Public Sub Clic(control As Control, punto As Point)
         Mover(control.PointToScreen(punto))
