@@ -49,17 +49,23 @@ Public Class LicenciaTests
     End Sub
 
     <Fact>
-    Public Sub RegistrarMuestraElCodigoYRechazaUnaSerieInventada()
+    Public Sub RegistrarMuestraElCodigoRechazaUnaSerieInventadaYPideLaSerie()
         Programa.BorrarRegistro()
         Using p As New Programa()
             Dim codigo As String = Nothing
+            Dim enlaces = Programa.Enlaces()
             p.Usar(Of Global.EventosNet.Registrar)(p.Ventana.RegistrarItem,
                 Sub(f)
                     codigo = f.Text1.Text
                     f.Text2.Text = "ABCDEFGHIJ"
                     f.Command1.PerformClick()
+                    f.Command3.PerformClick()
                 End Sub)
             Assert.NotEqual("", codigo)
+            ' The request by mail carries the code.
+            p.Esperar(Function() IO.File.Exists(enlaces))
+            Assert.StartsWith("mailto:registro@registro-software.example?subject=", IO.File.ReadAllText(enlaces))
+            Assert.Contains("&body=Mi número de identificación es: " & codigo, IO.File.ReadAllText(enlaces))
             Assert.Contains("¡El número de serie no es válido!", p.Mensajes)
             Assert.Equal("", GetSetting("EventosNet", "EN", "REG", ""))
         End Using
@@ -74,24 +80,24 @@ Public Class LicenciaTests
         Dim dia = Now.AddDays(-100)
         Dim fecha = Format(dia.Month, "00") & Format(dia.Year, "00").Substring(2, 2) & Format(dia.Day, "00")
         Global.EventosNet.Encriptador.EscribeClave0002(Global.EventosNet.Encriptador.Encript(Global.EventosNet.Encriptador.Encript(fecha, 1), 0))
-        Dim arranque As New ProcessStartInfo("mono", "EventosNet.exe") With {.WorkingDirectory = Programa.Carpeta, .UseShellExecute = False}
-        Dim proceso = Process.Start(arranque)
+        Dim proceso = Programa.Ejecutar("mono", "EventosNet.exe", Programa.Carpeta)
         Try
             Dim ventanas As String = ""
             Dim fin = Now.AddSeconds(30)
             While Now < fin AndAlso Not ventanas.Contains("REGISTRAR")
                 Threading.Thread.Sleep(500)
-                Dim buscar = Process.Start(New ProcessStartInfo("xdotool", "search --name REGISTRAR getwindowname") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim buscar = Programa.Ejecutar("xdotool", "search --name REGISTRAR getwindowname")
                 ventanas = buscar.StandardOutput.ReadToEnd()
                 buscar.WaitForExit()
-                If Not ventanas.Contains("REGISTRAR") Then Process.Start("xdotool", "key Return").WaitForExit()
+                If Not ventanas.Contains("REGISTRAR") Then Programa.Ejecutar("xdotool", "key Return").WaitForExit()
             End While
             Assert.Contains("REGISTRAR", ventanas)
             Threading.Thread.Sleep(2000)
             ' Salir: Command2's centre, at 526,437 of the dialog's 587 by 519, as the dialog is scaled.
-            Dim medida = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name REGISTRAR getwindowgeometry --shell") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim valores = medida.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Split("="c)).ToDictionary(Function(l) l(0), Function(l) CInt(l(1)))
-            Process.Start("xdotool", $"search --onlyvisible --name REGISTRAR mousemove --window %1 {valores("WIDTH") * 526 \ 587} {valores("HEIGHT") * 437 \ 519} click 1").WaitForExit()
+            Dim medida = Programa.Ejecutar("xdotool", "search --onlyvisible --name REGISTRAR getwindowgeometry --shell")
+            Dim geometria As String = medida.StandardOutput.ReadToEnd()
+            Dim valores = geometria.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Split("="c)).ToDictionary(Function(l) l(0), Function(l) CInt(l(1)))
+            Programa.Ejecutar("xdotool", $"search --onlyvisible --name REGISTRAR mousemove --window %1 {valores("WIDTH") * 526 \ 587} {valores("HEIGHT") * 437 \ 519} click 1").WaitForExit()
             Assert.True(proceso.WaitForExit(20000))
         Finally
             If Not proceso.HasExited Then proceso.Kill()
@@ -113,6 +119,33 @@ Public Class AyudaTests
                 End Sub)
             Assert.Contains("- Dirección Aplicación: " & Programa.Carpeta, descripcion)
             Assert.Contains(p.Mensajes, Function(m) m.StartsWith("Los datos del programa pueden y deben ser cargados"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaEscribeAlSoporteYVersionesDaLaDescarga()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Dim enlaces = Programa.Enlaces()
+            p.Usar(Of Global.EventosNet.Consulta)(p.Ventana.ConsultaItem,
+                Sub(f)
+                    f.nombres.Text = "Ana Perez"
+                    f.comentario.Text = "Hola"
+                    f.Command3.PerformClick()
+                End Sub)
+            Dim version As String = Nothing
+            p.Usar(Of Global.EventosNet.Versiones)(p.Ventana.VersionesItem,
+                Sub(f)
+                    version = f.LabelVersion.Text
+                    f.Button1.PerformClick()
+                End Sub)
+            p.Esperar(Function() IO.File.Exists(enlaces) AndAlso IO.File.ReadAllLines(enlaces).Length >= 7)
+            Dim dados = IO.File.ReadAllText(enlaces)
+            Assert.StartsWith("mailto:soporte@softwarehouse.example?subject=Consulta o Comentario&body=", dados)
+            Assert.Contains(" NOMBRE: Ana Perez", dados)
+            Assert.EndsWith("http://descargas.example/EventosNet.zip" & vbLf, dados)
+            Assert.Equal("Versión Actual: " & Global.EventosNet.My.Application.Info.Version.ToString, version)
+            Assert.Empty(p.Mensajes)
         End Using
     End Sub
 End Class

@@ -8,25 +8,21 @@ Public Class NubeTests
         Return puerto
     End Function
 
-    Private Shared Function Ejecutar(programa As String, argumentos As String) As Process
-        Return Process.Start(New ProcessStartInfo(programa, argumentos) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
-    End Function
-
     <Fact>
     Public Sub LaCopiaSubeAlServidorFtpYVuelveDesdeElServidorHttps()
         Programa.BorrarRegistro()
         Dim carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "ftp" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(carpeta)
         Dim puerto = PuertoLibre()
-        Dim servidor = Ejecutar("/usr/bin/python3", $"-m pyftpdlib -i 127.0.0.1 -p {puerto} -w -d {carpeta} -u salon -P clave")
+        Dim servidor = Programa.Ejecutar("/usr/bin/python3", $"-m pyftpdlib -i 127.0.0.1 -p {puerto} -w -d {carpeta} -u salon -P clave")
         ' The same folder over HTTPS, with a certificate of its own that Mono is told to trust.
         ' Made once for this user and kept, so that Mono's store holds one certificate for 127.0.0.1.
         Dim certificados = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eventosnet-pruebas")
         IO.Directory.CreateDirectory(certificados)
         Dim cert = IO.Path.Combine(certificados, "cert.pem"), clave = IO.Path.Combine(certificados, "key.pem")
         If Not IO.File.Exists(cert) Then
-            Ejecutar("openssl", $"req -x509 -newkey rsa:2048 -nodes -keyout {clave} -out {cert} -days 3650 -subj /CN=127.0.0.1 -addext subjectAltName=IP:127.0.0.1").WaitForExit()
-            Ejecutar("cert-sync", $"--user {cert}").WaitForExit()
+            Programa.Ejecutar("openssl", $"req -x509 -newkey rsa:2048 -nodes -keyout {clave} -out {cert} -days 3650 -subj /CN=127.0.0.1 -addext subjectAltName=IP:127.0.0.1").WaitForExit()
+            Programa.Ejecutar("cert-sync", $"--user {cert}").WaitForExit()
         End If
         IO.File.WriteAllText(IO.Path.Combine(certificados, "servir.py"),
             "import http.server, ssl, sys, os" & vbLf &
@@ -36,7 +32,7 @@ Public Class NubeTests
             "s.socket = c.wrap_socket(s.socket, server_side=True)" & vbLf &
             "s.serve_forever()" & vbLf)
         Dim puertoHttps = PuertoLibre()
-        Dim https = Ejecutar("/usr/bin/python3", $"{IO.Path.Combine(certificados, "servir.py")} {puertoHttps} {carpeta} {cert} {clave}")
+        Dim https = Programa.Ejecutar("/usr/bin/python3", $"{IO.Path.Combine(certificados, "servir.py")} {puertoHttps} {carpeta} {cert} {clave}")
         Try
             Threading.Thread.Sleep(1500)
             Using p As New Programa()

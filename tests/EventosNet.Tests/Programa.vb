@@ -115,7 +115,7 @@ Public Class Programa
         ' The window is drawn and placed before the mouse goes to it.
         Dim listo = Now.AddMilliseconds(300)
         Esperar(Function() Now > listo)
-        Dim xdotool = Process.Start("xdotool", $"mousemove {centro.X} {centro.Y} click 1")
+        Dim xdotool = Ejecutar("xdotool", $"mousemove {centro.X} {centro.Y} click 1")
         Esperar(Function() xdotool.HasExited)
         For i = 1 To 20
             Application.RaiseIdle(EventArgs.Empty)
@@ -159,6 +159,25 @@ Public Class Programa
             Threading.Thread.Sleep(10)
         End While
     End Sub
+
+    ''' <summary>Starts a program of this machine. The name Process is the program's own stand-in
+    ''' (stubs/Process.vb), so the framework's is reached through ProcessStartInfo's assembly.</summary>
+    Public Shared Function Ejecutar(programa As String, argumentos As String, Optional carpeta As String = "") As Object
+        Dim arranque As New ProcessStartInfo(programa, argumentos) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True, .WorkingDirectory = carpeta}
+        Return GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {arranque})
+    End Function
+
+    ''' <summary>What the program hands to xdg-open from now on: an xdg-open of the test's own, first
+    ''' on PATH, writes each link it is given to the file whose path this returns.</summary>
+    Public Shared Function Enlaces() As String
+        Dim carpetaXdg = Path.Combine(Path.GetTempPath(), "xdg" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpetaXdg)
+        Dim archivo = Path.Combine(carpetaXdg, "enlaces.txt")
+        File.WriteAllText(Path.Combine(carpetaXdg, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s\n' ""$1"" >> " & archivo & vbLf)
+        Ejecutar("chmod", "+x " & Path.Combine(carpetaXdg, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", carpetaXdg & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return archivo
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Reloj.Stop()

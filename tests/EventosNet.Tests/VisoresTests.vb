@@ -98,7 +98,7 @@ Public Class VisoresTests
     End Sub
 
     <Fact>
-    Public Sub EnviarInformesListaLosClientesDelPeriodo()
+    Public Sub EnviarInformesListaLosClientesDelPeriodoYLesEscribe()
         Programa.BorrarRegistro()
         Using p As New Programa()
             Sembrar()
@@ -107,6 +107,12 @@ Public Class VisoresTests
             Periodo(f.Fechas, f.Fecha1, f.Fecha2, f.Hora1, f.Hora2)
             f.Button1.PerformClick()
             Assert.Equal({"Perez", "Garcia"}, f.grdDataGrid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Apellido").Value)).ToArray())
+            ' The mail goes to the mail program with the listed clients in bcc.
+            Dim enlaces = Programa.Enlaces()
+            f.EmailTextBox.Text = "salon@correo.example"
+            f.Command3.PerformClick()
+            p.Esperar(Function() IO.File.Exists(enlaces))
+            Assert.StartsWith("mailto:salon@correo.example ?bcc=ana@correo.example; juan@correo.example;  &subject=", IO.File.ReadAllText(enlaces))
             f.Clientes.Text = "2"
             f.Button1.PerformClick()
             Assert.Equal(1, f.grdDataGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
