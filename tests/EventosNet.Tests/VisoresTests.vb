@@ -52,12 +52,16 @@ Public Class VisoresTests
             Periodo(vc.Fechas, vc.Fecha1, vc.Fecha2, vc.Hora1, vc.Hora2)
             vc.Button1.PerformClick()
             Assert.Equal("Clientes: 2", vc.JrBtnNet2.Texto)
+            vc.grdDataGrid.CurrentCell = vc.grdDataGrid.Rows(0).Cells(0)
+            vc.Button8.PerformClick()
+            Assert.Equal(CStr(vc.grdDataGrid.Rows(0).Cells("Id Evento").Value), ve.Eventos.Text)
+            Assert.Equal(CStr(vc.grdDataGrid.Rows(0).Cells("Clientes.Id Cliente").Value), ve.Clientes.Text)
             Assert.Empty(p.Mensajes)
         End Using
     End Sub
 
     <Fact>
-    Public Sub ElInformeSumaElMesYElDia()
+    Public Sub ElInformeSumaElMesElDiaYElAnio()
         Programa.BorrarRegistro()
         Using p As New Programa()
             Sembrar()
@@ -75,6 +79,12 @@ Public Class VisoresTests
             inf.CargarInforme()
             Assert.Equal(Format(2000D, "C2"), inf.JrBtnNet5.Texto)
             Assert.Equal(Format(700D, "C2"), inf.JrBtnNet8.Texto)
+            ' The year holds the third event too, unless it falls in the next year.
+            inf.anual.Checked = True
+            inf.Año.Value = Mes
+            inf.CargarInforme()
+            Assert.Equal(Format(If(Mes.Month < 12, 3500D, 3000D), "C2"), inf.JrBtnNet5.Texto)
+            Assert.Equal(Format(1000D, "C2"), inf.JrBtnNet8.Texto)
             Assert.Empty(p.Mensajes)
         End Using
     End Sub
