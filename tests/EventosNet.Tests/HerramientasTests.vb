@@ -8,8 +8,7 @@ Public Class HerramientasTests
     <Fact>
     Public Sub CopiaRestauraYCompactaLaBase()
         Programa.BorrarRegistro()
-        Dim carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "copias" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(carpeta)
+        Dim carpeta = Programa.CarpetaNueva("copias")
         Using p As New Programa()
             Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Garcia"})
             p.Usar(Of Global.EventosNet.Back)(p.Ventana.BackItem, Sub(f) Copiar(f, carpeta))

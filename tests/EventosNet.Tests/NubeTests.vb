@@ -11,8 +11,7 @@ Public Class NubeTests
     <Fact>
     Public Sub LaCopiaSubeAlServidorFtpYVuelveDesdeElServidorHttps()
         Programa.BorrarRegistro()
-        Dim carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "ftp" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(carpeta)
+        Dim carpeta = Programa.CarpetaNueva("ftp")
         Dim puerto = PuertoLibre()
         Dim servidor = Programa.Ejecutar("/usr/bin/python3", $"-m pyftpdlib -i 127.0.0.1 -p {puerto} -w -d {carpeta} -u salon -P clave")
         ' The same folder over HTTPS, with a certificate of its own that Mono is told to trust.

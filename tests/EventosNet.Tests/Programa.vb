@@ -167,11 +167,15 @@ Public Class Programa
         Return GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {arranque})
     End Function
 
+    ''' <summary>A new empty folder under the temporary folder, its name starting with prefijo.</summary>
+    Public Shared Function CarpetaNueva(prefijo As String) As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), prefijo & Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
     ''' <summary>What the program hands to xdg-open from now on: an xdg-open of the test's own, first
     ''' on PATH, writes each link it is given to the file whose path this returns.</summary>
     Public Shared Function Enlaces() As String
-        Dim carpetaXdg = Path.Combine(Path.GetTempPath(), "xdg" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(carpetaXdg)
+        Dim carpetaXdg = CarpetaNueva("xdg")
         Dim archivo = Path.Combine(carpetaXdg, "enlaces.txt")
         File.WriteAllText(Path.Combine(carpetaXdg, "xdg-open"), "#!/bin/sh" & vbLf & "printf '%s\n' ""$1"" >> " & archivo & vbLf)
         Ejecutar("chmod", "+x " & Path.Combine(carpetaXdg, "xdg-open")).WaitForExit()
