@@ -8,10 +8,23 @@
 '   as when the designer sets it, and then shows the parent's rows. Under Mono it is given the
 '   related rows of the parent's current row (none while that row has no key yet), follows the
 '   parent as it moves, and its bindings read their values again whenever its current row changes.
+' - Binding's constructor drops its formattingEnabled argument (True in every designer), so a value
+'   that can't be shown or parsed, as an empty box bound to a number, throws out of the binding and
+'   ends the program; with formatting on, the binding reports it and keeps the old value. A control
+'   that can't show its row's value (a date picker on an empty date) keeps its own, which Windows'
+'   EndEdit writes into the row: under Mono it is written as soon as the control keeps it.
+' - BindingSource.AddNew leaves the current row where it was; on Windows the new row becomes the
+'   current one, which the navigator shows and the form's boxes then fill.
+' - For a list's first row, CurrencyManager raises PositionChanged before ListChanged, so a grid is
+'   moved to a row it doesn't hold yet, takes it for its own new row and adds another, and fails.
+'   The grid follows the position once it holds the row.
 Friend Module ValidacionMono
     Private ReadOnly Relacionados As New HashSet(Of BindingSource)
     Private ReadOnly Renovados As New HashSet(Of Binding)
     Private ReadOnly Rejillas As New HashSet(Of DataGridView)
+    Private ReadOnly Seguidas As New HashSet(Of BindingSource)
+    Private ReadOnly Formateados As New HashSet(Of Binding)
+    Private ReadOnly Aplazadas As New Dictionary(Of DataGridView, EventHandler)
 
     Friend Sub Instalar()
         AddHandler Application.Idle,
@@ -33,6 +46,11 @@ Friend Module ValidacionMono
             Dim fuente As BindingSource = TryCast(b.DataSource, BindingSource)
             If Not renovar Then
                 Relacionar(fuente)
+                SeguirAltas(fuente)
+                If Formateados.Add(b) Then
+                    AddHandler b.BindingComplete, AddressOf Completada
+                    b.FormattingEnabled = True
+                End If
             ElseIf Relacionados.Contains(fuente) AndAlso Renovados.Add(b) Then
                 Try
                     b.ReadValue()
@@ -52,6 +70,7 @@ Friend Module ValidacionMono
                 rejilla.DataSource = Nothing
                 rejilla.DataSource = fuente
             End If
+            If renovar AndAlso rejilla.DataSource IsNot Nothing Then AplazarPosicion(rejilla)
         End If
         For Each h As Control In c.Controls
             Recorrer(h, renovar)
@@ -82,6 +101,40 @@ Friend Module ValidacionMono
         AddHandler padre.CurrentItemChanged, enlazar
         AddHandler hijo.CurrentChanged, Sub() Renovados.RemoveWhere(Function(b) b.DataSource Is hijo)
         enlazar(Nothing, EventArgs.Empty)
+    End Sub
+
+    Private Sub Completada(sender As Object, e As BindingCompleteEventArgs)
+        If e.BindingCompleteState = BindingCompleteState.Exception AndAlso e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then e.Binding.WriteValue()
+    End Sub
+
+    ''' <summary>The row that AddNew adds, still new (not yet in its table), becomes the current one.</summary>
+    Private Sub SeguirAltas(fuente As BindingSource)
+        If fuente Is Nothing OrElse Not Seguidas.Add(fuente) Then Return
+        AddHandler fuente.ListChanged,
+            Sub(o, e)
+                If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex <> fuente.Position AndAlso e.NewIndex < fuente.Count AndAlso
+                   TryCast(fuente(e.NewIndex), DataRowView)?.IsNew Then fuente.Position = e.NewIndex
+            End Sub
+    End Sub
+
+    ''' <summary>The grid's own PositionChanged handler runs once the grid holds the manager's rows.</summary>
+    Private Sub AplazarPosicion(rejilla As DataGridView)
+        Dim gestor As BindingManagerBase = rejilla.BindingContext(rejilla.DataSource, rejilla.DataMember)
+        Dim propio = CType([Delegate].CreateDelegate(GetType(EventHandler), rejilla, "OnListPositionChanged"), EventHandler)
+        Dim aplazado As EventHandler = Nothing
+        If Not Aplazadas.TryGetValue(rejilla, aplazado) Then
+            aplazado = Sub(o, e)
+                           If rejilla.Rows.Count - If(rejilla.AllowUserToAddRows, 1, 0) >= CType(o, BindingManagerBase).Count Then
+                               propio(o, e)
+                           ElseIf rejilla.IsHandleCreated Then
+                               rejilla.BeginInvoke(propio, o, e)
+                           End If
+                       End Sub
+            Aplazadas(rejilla) = aplazado
+        End If
+        RemoveHandler gestor.PositionChanged, propio
+        RemoveHandler gestor.PositionChanged, aplazado
+        AddHandler gestor.PositionChanged, aplazado
     End Sub
 
     Private Sub Fijar(cambio As Action)
