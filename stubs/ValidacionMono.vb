@@ -24,6 +24,8 @@ Friend Module ValidacionMono
     Private ReadOnly Rejillas As New HashSet(Of DataGridView)
     Private ReadOnly Seguidas As New HashSet(Of BindingSource)
     Private ReadOnly Formateados As New HashSet(Of Binding)
+    Private ReadOnly PosicionDelGestor As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+    Private ReadOnly AnunciarActual As Reflection.MethodInfo = GetType(CurrencyManager).GetMethod("OnCurrentChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly Aplazadas As New Dictionary(Of DataGridView, EventHandler)
 
     Friend Sub Instalar()
@@ -84,7 +86,8 @@ Friend Module ValidacionMono
         Relacionar(padre)
         Dim relacion As DataRelation = RelacionDe(padre)
         If relacion Is Nothing Then Return
-        Dim vacia As New DataView(relacion.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
+        ' No rows by their state, as BindingSource gives a list its own Filter and clears a RowFilter.
+        Dim vacia As New DataView(relacion.ChildTable, "", "", DataViewRowState.None)
         Dim fila As DataRow = Nothing, clave As Object = Nothing
         Dim enlazar As EventHandler =
             Sub()
@@ -93,8 +96,13 @@ Friend Module ValidacionMono
                 If actual IsNot Nothing AndAlso actual.Row Is fila AndAlso Equals(valor, clave) Then Return
                 fila = If(actual Is Nothing, Nothing, actual.Row)
                 clave = valor
-                Fijar(Sub() hijo.DataSource = If(actual Is Nothing OrElse IsDBNull(valor), vacia, actual.CreateChildView(relacion)))
+                Dim lista As DataView = If(actual Is Nothing OrElse IsDBNull(valor), vacia, actual.CreateChildView(relacion))
+                ' Mono's CurrencyManager keeps its position when its list is replaced, past the end
+                ' of a shorter one; as on Windows, the new list is shown from its first row.
+                PosicionDelGestor.SetValue(hijo.CurrencyManager, If(lista.Count > 0, 0, -1))
+                Fijar(Sub() hijo.DataSource = lista)
                 Fijar(Sub() hijo.DataMember = "")
+                AnunciarActual.Invoke(hijo.CurrencyManager, {EventArgs.Empty})
             End Sub
         ' The related rows of the parent's current row, followed as it changes.
         AddHandler padre.CurrentChanged, enlazar
