@@ -1,25 +1,40 @@
 Public Class DatosTests
 
+    ''' <summary>ItemSel's list answered with a click on its row fila.</summary>
+    Friend Shared Function Elegir(p As Programa, fila As Integer) As Func(Of Form, Boolean)
+        Return Function(d)
+                   Dim sel = TryCast(d, Global.EventosNet.ItemSel)
+                   If sel Is Nothing OrElse sel.DataGrid1.RowCount <= fila Then Return False
+                   p.Clic(sel.DataGrid1, sel.DataGrid1.GetCellDisplayRectangle(0, fila, False).Location + New Size(5, 5))
+                   Return True
+               End Function
+    End Function
+
     <Fact>
-    Public Sub ABMEventosAgregaConElSiguienteIdYGuarda()
+    Public Sub ABMEventosAgregaDosEventosUnoTrasOtroYLosEncuentra()
         Programa.BorrarRegistro()
         Using p As New Programa()
             p.Ventana.ABMEventosItem.PerformClick()
             Dim f = Global.EventosNet.My.Forms.ABMEventos
-            p.Clic(f.BindingNavigatorAddNewItem)
-            Assert.Equal("1", f.IdTextBox.Text)
-            f.Id_ClienteTextBox.Text = "7"
-            f.Tipo_EventoTextBox.Text = "Casamiento"
-            f.EventosBindingNavigatorSaveItem.PerformClick()
-            Assert.Contains("Evento Guardado", p.Mensajes)
-            p.Clic(f.BindingNavigatorAddNewItem)
-            Assert.Equal("2", f.IdTextBox.Text)
+            For Each evento In {"Casamiento", "Bautismo"}
+                p.Clic(f.BindingNavigatorAddNewItem)
+                f.Tipo_EventoTextBox.Text = evento
+                f.Id_ClienteTextBox.Text = "7"
+                f.EventosBindingNavigatorSaveItem.PerformClick()
+            Next
+            Assert.Equal({"2", "2"}, {f.IdTextBox.Text, f.BindingNavigatorPositionItem.Text})
+            ' An emptied price box, then the row left: the row keeps its value, as on Windows.
+            f.Precio_MayoresTextBox.Text = ""
+            p.Clic(f.BindingNavigatorMoveFirstItem)
+            p.Clic(f.BindingNavigatorMoveLastItem)
+            Assert.Equal({"Evento Guardado", "Evento Guardado"}, p.Mensajes.ToArray())
+            p.Responder = Elegir(p, 0)
+            f.BtnBuscar.PerformClick()
+            Assert.Equal({"1", "Casamiento"}, {f.IdTextBox.Text, f.Tipo_EventoTextBox.Text})
             f.Close()
             p.Ventana.ABMEventosItem.PerformClick()
             f = Global.EventosNet.My.Forms.ABMEventos
-            Assert.Equal(1, f.EventosDataSet.Eventos.Rows.Count)
-            Assert.Equal("Casamiento", f.EventosDataSet.Eventos.Rows(0)("Tipo Evento"))
-            Assert.Equal(7, f.EventosDataSet.Eventos.Rows(0)("Id Cliente"))
+            Assert.Equal({"1 Casamiento 7", "2 Bautismo 7"}, f.EventosDataSet.Eventos.Rows.Cast(Of DataRow).Select(Function(r) $"{r("Id Evento")} {r("Tipo Evento")} {r("Id Cliente")}").ToArray())
         End Using
     End Sub
 End Class
@@ -27,30 +42,25 @@ End Class
 Public Class PagosTests
 
     <Fact>
-    Public Sub ABMPagosTomaElEventoDeItemSelYGuarda()
+    Public Sub ABMPagosAgregaDosPagosConElEventoDeItemSel()
         Programa.BorrarRegistro()
         Using p As New Programa()
-            Programa.Sembrar({"Eventos", "Id Evento", 4, "Tipo Evento", "Cumpleaños", "Fecha Evento", #3/10/2027#})
+            Programa.Sembrar({"Eventos", "Id Evento", 4, "Tipo Evento", "Cumpleaños", "Fecha Evento", #3/10/2027#},
+                             {"Eventos", "Id Evento", 5, "Tipo Evento", "Boda", "Fecha Evento", #4/10/2027#})
             p.Ventana.ABMPagosItem.PerformClick()
             Dim f = Global.EventosNet.My.Forms.ABMPagos
-            p.Clic(f.BindingNavigatorAddNewItem)
-            Assert.Equal("1", f.IdTextBox.Text)
-            p.Responder = Function(d)
-                              Dim sel = TryCast(d, Global.EventosNet.ItemSel)
-                              If sel Is Nothing OrElse sel.DataGrid1.RowCount = 0 Then Return False
-                              p.Clic(sel.DataGrid1, sel.DataGrid1.GetCellDisplayRectangle(0, 0, False).Location + New Size(5, 5))
-                              Return True
-                          End Function
-            f.Button6.PerformClick()
-            Assert.Equal("4", f.Id_EventoTextBox.Text)
-            f.PagoTextBox.Text = "1500"
-            f.PagosBindingNavigatorSaveItem.PerformClick()
-            Assert.Contains("Pago Guardado", p.Mensajes)
+            For Each pago In {("1500", 0), ("700", 1)}
+                p.Clic(f.BindingNavigatorAddNewItem)
+                p.Responder = DatosTests.Elegir(p, pago.Item2)
+                f.Button6.PerformClick()
+                f.PagoTextBox.Text = pago.Item1
+                f.PagosBindingNavigatorSaveItem.PerformClick()
+            Next
+            Assert.Equal({"Pago Guardado", "Pago Guardado"}, p.Mensajes.ToArray())
             f.Close()
             p.Ventana.ABMPagosItem.PerformClick()
             f = Global.EventosNet.My.Forms.ABMPagos
-            Dim fila = f.EventosDataSet.Pagos.Rows(0)
-            Assert.Equal({1, 4, 1500D}, {fila("Id Pago"), fila("Id Evento"), fila("Pago")})
+            Assert.Equal({"1 5 1500 True", "2 4 700 True"}, f.EventosDataSet.Pagos.Rows.Cast(Of DataRow).Select(Function(r) $"{r("Id Pago")} {r("Id Evento")} {r("Pago")} {TypeOf r("Fecha Pago") Is Date}").ToArray())
         End Using
     End Sub
 End Class

@@ -1,8 +1,8 @@
 Public Class FormManagerTests
 
-    ''' <summary>Opens FormManager as the monthly calendar does, on day 15 of next month, and
+    ''' <summary>Opens FormManager as the monthly calendar does, on that day of next month, and
     ''' hands it to trabajo; then gives back the text of that day's cell.</summary>
-    Private Shared Function DesdeElCalendario(p As Programa, trabajo As Action(Of Global.EventosNet.FormManager)) As String
+    Private Shared Function DesdeElCalendario(p As Programa, trabajo As Action(Of Global.EventosNet.FormManager), Optional dia As Integer = 15) As String
         Dim mes = New Date(Now.Year, Now.Month, 1).AddMonths(1)
         p.Respuesta = DialogResult.Yes
         p.Ventana.CalendarioAnualItem.PerformClick()
@@ -17,14 +17,14 @@ Public Class FormManagerTests
                           Dim mensual = TryCast(f, Global.EventosNet.FrmCalendar)
                           If mensual Is Nothing Then Return False
                           Dim cal = mensual.WinCalendar1
-                          Dim i = Array.FindIndex(cal.LabelArray, Function(l) l.Text = "15")
+                          Dim i = Array.FindIndex(cal.LabelArray, Function(l) l.Text = CStr(dia))
                           p.Clic(cal.TextBoxArray(i), New Point(10, 10))
                           p.Esperar(Function() Not Application.OpenForms.OfType(Of Global.EventosNet.FormManager).Any())
                           celda = cal.TextBoxArray(i).Text
                           mensual.Close()
                           Return True
                       End Function
-        Dim etiqueta = anual.JrCalendar2.LabelArray.First(Function(l) l.Text = "15")
+        Dim etiqueta = anual.JrCalendar2.LabelArray.First(Function(l) l.Text = CStr(dia))
         p.Clic(etiqueta, New Point(etiqueta.Width \ 2, etiqueta.Height \ 2))
         p.Esperar(Function() celda IsNot Nothing)
         Return celda
@@ -78,6 +78,36 @@ Public Class FormManagerTests
                 g.Show()
                 Assert.Equal({"Lopez", "Boda", "2500", "4000", "6500"}, {g.ApellidoTextBox.Text, g.Tipo_EventoComboBox.Text, g.Pagado.Text, g.SaldoTextBox.Text, g.TotalTextBox.Text})
             End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DosClientesConUnEventoCadaUnoEnDosDias()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            For Each dato In {(16, "Lopez", "Boda"), (17, "Perez", "Cumple")}
+                DesdeElCalendario(p,
+                    Sub(f)
+                        Programa.Pulsar(f.BindingNavigatorAddNewItem)
+                        f.ApellidoTextBox.Text = dato.Item2
+                        f.ClientesBindingNavigatorSaveItem.PerformClick()
+                        Programa.Pulsar(f.ToolStripButton1)
+                        f.Tipo_EventoComboBox.Text = dato.Item3
+                        f.ToolStripButton7.PerformClick()
+                        f.cmdUpdate.PerformClick()
+                    End Sub, dato.Item1)
+            Next
+            Dim mes = New Date(Now.Year, Now.Month, 1).AddMonths(1)
+            Dim ds As New Global.EventosNet.EventosDataSet
+            Call New Global.EventosNet.EventosDataSetTableAdapters.EventosTableAdapter().Fill(ds.Eventos)
+            Assert.Equal({$"1 1 {mes.AddDays(15):d}", $"2 2 {mes.AddDays(16):d}"}, ds.Eventos.Rows.Cast(Of DataRow).Select(Function(r) $"{r("Id Evento")} {r("Id Cliente")} {r("Fecha Evento"):d}").ToArray())
+            For Each evento In {(1, "Lopez", "Boda"), (2, "Perez", "Cumple")}
+                Global.EventosNet.inicio.IDEvento = evento.Item1
+                Using g As New Global.EventosNet.FormManager
+                    g.Show()
+                    Assert.Equal({evento.Item2, evento.Item3}, {g.ApellidoTextBox.Text, g.Tipo_EventoComboBox.Text})
+                End Using
+            Next
         End Using
     End Sub
 End Class
