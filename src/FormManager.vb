@@ -65,9 +65,10 @@ Partial Public Class FormManager
                 EventosBindingSource.AddNew()
                 NuevoEvento()
             End If
-            ' Aceptar and Cancelar close the form, whatever was shown.
+            ' Aceptar and Cancelar close the form, whatever was shown; Pago takes the amount typed.
             cmdUpdate.Enabled = True
             cmdRefresh.Enabled = True
+            Pago.ReadOnly = False
             CargaPagado()
         Catch ex As Exception
             MsgBox(ex.Message)

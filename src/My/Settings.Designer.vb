@@ -211,7 +211,8 @@ Namespace My
         End Property
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Microsoft Sans Serif, 30pt")>  _
         Public Property Fuente() As Global.System.Drawing.Font
             Get
                 Return CType(Me("Fuente"),Global.System.Drawing.Font)
