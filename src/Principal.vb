@@ -6,6 +6,8 @@ Public Class Principal
 
     Private Sub Principal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ValidacionMono.Instalar()
+        ImpresionMono.Instalar()
+        ControlesMono.Instalar()
         ' RegAPISPass keeps the password under "EventosNet", Encriptador under NOMBREPrograma.
         inicio.NOMBREPrograma = "EventosNet"
         inicio.Sigla = "EN"

@@ -1,0 +1,43 @@
+Imports System.Reflection
+
+' Stand-in for what Mono's controls draw or take otherwise than Windows':
+' - DateTimePicker takes "M", "MM" and "MMMM" of a custom format for the month, but not "MMM", which
+'   it leaves as inert text, so the arrows, the Up/Down keys and typing change nothing in a picker
+'   shown as "  MMM y" (the month of Informe and Grafico). Whenever a picker has laid out its
+'   format, its "MMM" parts are given the month again.
+' - Label draws its text only in whole lines, so a label lower than its font's line (Versiones'
+'   version, MaximumSize height 17 with a 12-point font) shows nothing; Windows draws the line,
+'   clipped to the label.
+Friend Module ControlesMono
+    Private ReadOnly Partes As FieldInfo = GetType(DateTimePicker).GetField("part_data", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly Formato As FieldInfo = GetType(Label).GetField("string_format", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+    Friend Sub Instalar()
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
+        AddHandler Application.Idle,
+            Sub()
+                For Each f As Form In Application.OpenForms
+                    Recorrer(f)
+                Next
+            End Sub
+    End Sub
+
+    Private Sub Recorrer(c As Control)
+        If TypeOf c Is DateTimePicker Then
+            For Each parte In CType(Partes.GetValue(c), Array)
+                Dim tipo = parte.GetType(), campos = BindingFlags.NonPublic Or BindingFlags.Instance
+                Dim formato = CStr(tipo.GetField("value", campos).GetValue(parte)), clase = tipo.GetField("date_time_part", campos)
+                If formato = "MMM" Then clase.SetValue(parte, [Enum].Parse(clase.FieldType, "Month"))
+            Next
+        ElseIf TypeOf c Is Label Then
+            Dim lineas = CType(Formato.GetValue(c), StringFormat)
+            If lineas.FormatFlags.HasFlag(StringFormatFlags.LineLimit) Then
+                lineas.FormatFlags = lineas.FormatFlags And Not StringFormatFlags.LineLimit
+                c.Invalidate()
+            End If
+        End If
+        For Each h As Control In c.Controls
+            Recorrer(h)
+        Next
+    End Sub
+End Module
