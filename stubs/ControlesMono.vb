@@ -13,13 +13,7 @@ Friend Module ControlesMono
     Private ReadOnly Formato As FieldInfo = GetType(Label).GetField("string_format", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     Friend Sub Instalar()
-        If Type.GetType("Mono.Runtime") Is Nothing Then Return
-        AddHandler Application.Idle,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    Recorrer(f)
-                Next
-            End Sub
+        ValidacionMono.EnLaEspera(AddressOf Recorrer)
     End Sub
 
     Private Sub Recorrer(c As Control)

@@ -17,13 +17,7 @@ Friend Module ImpresionMono
     Private ReadOnly AreaImprimible As FieldInfo = GetType(PageSettings).GetField("printableArea", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     Friend Sub Instalar()
-        If Type.GetType("Mono.Runtime") Is Nothing Then Return
-        AddHandler Application.Idle,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    If Vistos.Add(f) Then Ajustar(f)
-                Next
-            End Sub
+        ValidacionMono.EnLaEspera(Sub(f) If Vistos.Add(f) Then Ajustar(f))
     End Sub
 
     ''' <summary>The form's print documents and preview dialogs, held in its fields.</summary>

@@ -29,10 +29,16 @@ Friend Module ValidacionMono
     Private ReadOnly Aplazadas As New Dictionary(Of DataGridView, EventHandler)
 
     Friend Sub Instalar()
+        EnLaEspera(AddressOf Ajustar)
+    End Sub
+
+    ''' <summary>Under Mono, hands each open form to ajuste whenever the program waits for input.</summary>
+    Friend Sub EnLaEspera(ajuste As Action(Of Form))
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return
         AddHandler Application.Idle,
             Sub()
                 For Each f As Form In Application.OpenForms
-                    Ajustar(f)
+                    ajuste(f)
                 Next
             End Sub
     End Sub

@@ -57,10 +57,10 @@ Public Class FormManagerTests
                     totales.Add(f.Precio_Total_PersonasTextBox.Text)
                     totales.Add(f.TotalTextBox.Text)
                     f.ToolStripButton7.PerformClick()
-                    f.Pago.Text = ""
                     f.cmdPago.PerformClick()
                     For Each monto In {"2000", "500"}
-                        f.Pago.Text = monto
+                        p.Clic(f.Pago, New Point(5, 5))
+                        p.Teclas("type " & monto)
                         f.cmdPago.PerformClick()
                         saldos.Add(f.SaldoTextBox.Text)
                     Next

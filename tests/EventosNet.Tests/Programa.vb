@@ -115,7 +115,13 @@ Public Class Programa
         ' The window is drawn and placed before the mouse goes to it.
         Dim listo = Now.AddMilliseconds(300)
         Esperar(Function() Now > listo)
-        Dim xdotool = Ejecutar("xdotool", $"mousemove {centro.X} {centro.Y} click 1")
+        Teclas($"mousemove {centro.X} {centro.Y} click 1")
+    End Sub
+
+    ''' <summary>Runs xdotool on the display, as a user's keys or mouse ("type 2000", "key Up"),
+    ''' and lets the program take what it did.</summary>
+    Public Sub Teclas(argumentos As String)
+        Dim xdotool = Ejecutar("xdotool", argumentos)
         Esperar(Function() xdotool.HasExited)
         For i = 1 To 20
             Application.RaiseIdle(EventArgs.Empty)

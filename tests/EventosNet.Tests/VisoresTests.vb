@@ -68,7 +68,9 @@ Public Class VisoresTests
             p.Ventana.InformeItem.PerformClick()
             Dim inf = Global.EventosNet.My.Forms.Informe
             inf.mensual.Checked = True
-            inf.Mes.Value = Mes
+            ' Next month, as a user takes it: the month in the picker, then the Up key.
+            p.Clic(inf.Mes, New Point(35, inf.Mes.Height \ 2))
+            p.Teclas("key Up")
             inf.CargarInforme()
             Assert.Equal(Format(3000D, "C2"), inf.JrBtnNet5.Texto)
             Assert.Equal("2", inf.JrBtnNet2.Texto)
