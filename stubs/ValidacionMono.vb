@@ -17,7 +17,8 @@
 '   current one, which the navigator shows and the form's boxes then fill.
 ' - For a list's first row, CurrencyManager raises PositionChanged before ListChanged, so a grid is
 '   moved to a row it doesn't hold yet, takes it for its own new row and adds another, and fails.
-'   The grid follows the position once it holds the row.
+'   And a saved new row is announced as added again, which the grid showed a second time, blank.
+'   The grid follows the position once it holds the row, and adds no row that it holds.
 Friend Module ValidacionMono
     Private ReadOnly Relacionados As New HashSet(Of BindingSource)
     Private ReadOnly Renovados As New HashSet(Of Binding)
@@ -26,7 +27,7 @@ Friend Module ValidacionMono
     Private ReadOnly Formateados As New HashSet(Of Binding)
     Private ReadOnly PosicionDelGestor As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly AnunciarActual As Reflection.MethodInfo = GetType(CurrencyManager).GetMethod("OnCurrentChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-    Private ReadOnly Aplazadas As New Dictionary(Of DataGridView, EventHandler)
+    Private ReadOnly Seguidores As New Dictionary(Of DataGridView, (Posicion As EventHandler, Lista As ComponentModel.ListChangedEventHandler))
 
     Friend Sub Instalar()
         EnLaEspera(AddressOf Ajustar)
@@ -78,7 +79,7 @@ Friend Module ValidacionMono
                 rejilla.DataSource = Nothing
                 rejilla.DataSource = fuente
             End If
-            If renovar AndAlso rejilla.DataSource IsNot Nothing Then AplazarPosicion(rejilla)
+            If renovar AndAlso rejilla.DataSource IsNot Nothing Then SeguirLista(rejilla)
         End If
         For Each h As Control In c.Controls
             Recorrer(h, renovar)
@@ -131,24 +132,34 @@ Friend Module ValidacionMono
             End Sub
     End Sub
 
-    ''' <summary>The grid's own PositionChanged handler runs once the grid holds the manager's rows.</summary>
-    Private Sub AplazarPosicion(rejilla As DataGridView)
-        Dim gestor As BindingManagerBase = rejilla.BindingContext(rejilla.DataSource, rejilla.DataMember)
-        Dim propio = CType([Delegate].CreateDelegate(GetType(EventHandler), rejilla, "OnListPositionChanged"), EventHandler)
-        Dim aplazado As EventHandler = Nothing
-        If Not Aplazadas.TryGetValue(rejilla, aplazado) Then
-            aplazado = Sub(o, e)
-                           If rejilla.Rows.Count - If(rejilla.AllowUserToAddRows, 1, 0) >= CType(o, BindingManagerBase).Count Then
-                               propio(o, e)
+    ''' <summary>The grid's own handlers of its manager's PositionChanged and ListChanged go only
+    ''' as far as the grid holds the manager's rows: it moves once it holds the row, and adds no row
+    ''' that it holds already.</summary>
+    Private Sub SeguirLista(rejilla As DataGridView)
+        Dim gestor = CType(rejilla.BindingContext(rejilla.DataSource, rejilla.DataMember), CurrencyManager)
+        Dim posicion = CType([Delegate].CreateDelegate(GetType(EventHandler), rejilla, "OnListPositionChanged"), EventHandler)
+        Dim lista = CType([Delegate].CreateDelegate(GetType(ComponentModel.ListChangedEventHandler), rejilla, "OnListChanged"), ComponentModel.ListChangedEventHandler)
+        Dim filas As Func(Of Integer) = Function() rejilla.Rows.Count - If(rejilla.NewRowIndex >= 0, 1, 0)
+        Dim propios As (Posicion As EventHandler, Lista As ComponentModel.ListChangedEventHandler) = Nothing
+        If Not Seguidores.TryGetValue(rejilla, propios) Then
+            propios = (Sub(o, e)
+                           If filas() >= CType(o, BindingManagerBase).Count Then
+                               posicion(o, e)
                            ElseIf rejilla.IsHandleCreated Then
-                               rejilla.BeginInvoke(propio, o, e)
+                               rejilla.BeginInvoke(posicion, o, e)
                            End If
-                       End Sub
-            Aplazadas(rejilla) = aplazado
+                       End Sub,
+                       Sub(o, e)
+                           If e.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse filas() < CType(o, BindingManagerBase).Count Then lista(o, e)
+                       End Sub)
+            Seguidores(rejilla) = propios
         End If
-        RemoveHandler gestor.PositionChanged, propio
-        RemoveHandler gestor.PositionChanged, aplazado
-        AddHandler gestor.PositionChanged, aplazado
+        RemoveHandler gestor.PositionChanged, posicion
+        RemoveHandler gestor.PositionChanged, propios.Posicion
+        AddHandler gestor.PositionChanged, propios.Posicion
+        RemoveHandler gestor.ListChanged, lista
+        RemoveHandler gestor.ListChanged, propios.Lista
+        AddHandler gestor.ListChanged, propios.Lista
     End Sub
 
     Private Sub Fijar(cambio As Action)

@@ -23,6 +23,8 @@ Public Class DatosTests
                 f.EventosBindingNavigatorSaveItem.PerformClick()
             Next
             Assert.Equal({"2", "2"}, {f.IdTextBox.Text, f.BindingNavigatorPositionItem.Text})
+            ' The grid: the two events and its line for a new one.
+            Assert.Equal(3, f.EventosDataGridView.RowCount)
             ' An emptied price box, then the row left: the row keeps its value, as on Windows.
             f.Precio_MayoresTextBox.Text = ""
             p.Clic(f.BindingNavigatorMoveFirstItem)
