@@ -118,6 +118,7 @@ Friend Module ValidacionMono
         enlazar(Nothing, EventArgs.Empty)
     End Sub
 
+    ''' <summary>A value the control can't show leaves it its own, which is written into the row.</summary>
     Private Sub Completada(sender As Object, e As BindingCompleteEventArgs)
         If e.BindingCompleteState = BindingCompleteState.Exception AndAlso e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then e.Binding.WriteValue()
     End Sub
