@@ -61,11 +61,8 @@ Friend Module ValidacionMono
                     b.FormattingEnabled = True
                 End If
             ElseIf Relacionados.Contains(fuente) AndAlso Renovados.Add(b) Then
-                Try
-                    b.ReadValue()
-                Catch ex As InvalidCastException
-                    ' An empty value, which Mono can't show in the control: it keeps its own.
-                End Try
+                ' With formatting on, an empty value the control can't show is reported, not thrown.
+                b.ReadValue()
             End If
             b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Next
