@@ -10,6 +10,10 @@ Imports System.Reflection
 '   clipped to the label.
 Friend Module ControlesMono
     Private ReadOnly Partes As FieldInfo = GetType(DateTimePicker).GetField("part_data", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly TipoDeParte As Type = GetType(DateTimePicker).GetNestedType("PartData", BindingFlags.NonPublic)
+    Private ReadOnly FormatoDeParte As FieldInfo = TipoDeParte?.GetField("value", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly ClaseDeParte As FieldInfo = TipoDeParte?.GetField("date_time_part", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly ElMes As Object = If(ClaseDeParte Is Nothing, Nothing, [Enum].Parse(ClaseDeParte.FieldType, "Month"))
     Private ReadOnly Formato As FieldInfo = GetType(Label).GetField("string_format", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     Friend Sub Instalar()
@@ -19,9 +23,7 @@ Friend Module ControlesMono
     Private Sub Recorrer(c As Control)
         If TypeOf c Is DateTimePicker Then
             For Each parte In CType(Partes.GetValue(c), Array)
-                Dim tipo = parte.GetType(), campos = BindingFlags.NonPublic Or BindingFlags.Instance
-                Dim formato = CStr(tipo.GetField("value", campos).GetValue(parte)), clase = tipo.GetField("date_time_part", campos)
-                If formato = "MMM" Then clase.SetValue(parte, [Enum].Parse(clase.FieldType, "Month"))
+                If CStr(FormatoDeParte.GetValue(parte)) = "MMM" Then ClaseDeParte.SetValue(parte, ElMes)
             Next
         ElseIf TypeOf c Is Label Then
             Dim lineas = CType(Formato.GetValue(c), StringFormat)

@@ -27,7 +27,7 @@ Friend Module ValidacionMono
     Private ReadOnly Formateados As New HashSet(Of Binding)
     Private ReadOnly PosicionDelGestor As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly AnunciarActual As Reflection.MethodInfo = GetType(CurrencyManager).GetMethod("OnCurrentChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-    Private ReadOnly Seguidores As New Dictionary(Of DataGridView, (Posicion As EventHandler, Lista As ComponentModel.ListChangedEventHandler))
+    Private ReadOnly Seguidores As New Dictionary(Of DataGridView, Manejadores)
 
     Friend Sub Instalar()
         EnLaEspera(AddressOf Ajustar)
@@ -135,30 +135,38 @@ Friend Module ValidacionMono
     ''' that it holds already.</summary>
     Private Sub SeguirLista(rejilla As DataGridView)
         Dim gestor = CType(rejilla.BindingContext(rejilla.DataSource, rejilla.DataMember), CurrencyManager)
-        Dim posicion = CType([Delegate].CreateDelegate(GetType(EventHandler), rejilla, "OnListPositionChanged"), EventHandler)
-        Dim lista = CType([Delegate].CreateDelegate(GetType(ComponentModel.ListChangedEventHandler), rejilla, "OnListChanged"), ComponentModel.ListChangedEventHandler)
-        Dim filas As Func(Of Integer) = Function() rejilla.Rows.Count - If(rejilla.NewRowIndex >= 0, 1, 0)
-        Dim propios As (Posicion As EventHandler, Lista As ComponentModel.ListChangedEventHandler) = Nothing
-        If Not Seguidores.TryGetValue(rejilla, propios) Then
-            propios = (Sub(o, e)
-                           If filas() >= CType(o, BindingManagerBase).Count Then
-                               posicion(o, e)
-                           ElseIf rejilla.IsHandleCreated Then
-                               rejilla.BeginInvoke(posicion, o, e)
-                           End If
-                       End Sub,
-                       Sub(o, e)
-                           If e.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse filas() < CType(o, BindingManagerBase).Count Then lista(o, e)
-                       End Sub)
-            Seguidores(rejilla) = propios
+        Dim d As Manejadores = Nothing
+        If Not Seguidores.TryGetValue(rejilla, d) Then
+            Dim posicion = CType([Delegate].CreateDelegate(GetType(EventHandler), rejilla, "OnListPositionChanged"), EventHandler)
+            Dim lista = CType([Delegate].CreateDelegate(GetType(ComponentModel.ListChangedEventHandler), rejilla, "OnListChanged"), ComponentModel.ListChangedEventHandler)
+            Dim filas As Func(Of Integer) = Function() rejilla.Rows.Count - If(rejilla.NewRowIndex >= 0, 1, 0)
+            d = New Manejadores With {
+                .PropioPosicion = posicion, .PropioLista = lista,
+                .Posicion = Sub(o, e)
+                                If filas() >= CType(o, BindingManagerBase).Count Then
+                                    posicion(o, e)
+                                ElseIf rejilla.IsHandleCreated Then
+                                    rejilla.BeginInvoke(posicion, o, e)
+                                End If
+                            End Sub,
+                .Lista = Sub(o, e)
+                             If e.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse filas() < CType(o, BindingManagerBase).Count Then lista(o, e)
+                         End Sub}
+            Seguidores(rejilla) = d
         End If
-        RemoveHandler gestor.PositionChanged, posicion
-        RemoveHandler gestor.PositionChanged, propios.Posicion
-        AddHandler gestor.PositionChanged, propios.Posicion
-        RemoveHandler gestor.ListChanged, lista
-        RemoveHandler gestor.ListChanged, propios.Lista
-        AddHandler gestor.ListChanged, propios.Lista
+        RemoveHandler gestor.PositionChanged, d.PropioPosicion
+        RemoveHandler gestor.PositionChanged, d.Posicion
+        AddHandler gestor.PositionChanged, d.Posicion
+        RemoveHandler gestor.ListChanged, d.PropioLista
+        RemoveHandler gestor.ListChanged, d.Lista
+        AddHandler gestor.ListChanged, d.Lista
     End Sub
+
+    ''' <summary>A grid's own handlers of its manager, and those that run them as far as it holds the rows.</summary>
+    Private Class Manejadores
+        Public PropioPosicion, Posicion As EventHandler
+        Public PropioLista, Lista As ComponentModel.ListChangedEventHandler
+    End Class
 
     Private Sub Fijar(cambio As Action)
         Try
