@@ -53,10 +53,10 @@ Partial Public Class FormManager
 
     Private Sub FormManager_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
+            ValidacionMono.Ajustar(Me)
             Me.ClientesTableAdapter.Fill(Me.EventosDataSet.Clientes)
             Me.EventosTableAdapter.Fill(Me.EventosDataSet.Eventos)
             Me.PagosTableAdapter.Fill(Me.EventosDataSet.Pagos)
-            ValidacionMono.Ajustar(Me)
             If inicio.IDEvento <> 0 Then
                 Dim Evento As DataRow = Me.EventosDataSet.Eventos.Rows.Find(inicio.IDEvento)
                 ClientesBindingSource.Position = ClientesBindingSource.Find("Id Cliente", Evento("Id Cliente"))

@@ -29,9 +29,11 @@ Public Class Principal
         Next
     End Sub
 
-    ''' <summary>Shows a screen as a child window of Principal.</summary>
+    ''' <summary>Shows a screen as a child window of Principal, its bindings adjusted to Mono before
+    ''' its Load fills them.</summary>
     Private Sub Abrir(pantalla As Form)
         pantalla.MdiParent = Me
+        ValidacionMono.Ajustar(pantalla)
         pantalla.Show()
         pantalla.BringToFront()
     End Sub

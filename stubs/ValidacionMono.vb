@@ -9,16 +9,20 @@
 '   related rows of the parent's current row (none while that row has no key yet), follows the
 '   parent as it moves, and its bindings read their values again whenever its current row changes.
 ' - Binding's constructor drops its formattingEnabled argument (True in every designer), so a value
-'   that can't be shown or parsed, as an empty box bound to a number, throws out of the binding and
-'   ends the program; with formatting on, the binding reports it and keeps the old value. A control
-'   that can't show its row's value (a date picker on an empty date) keeps its own, which Windows'
-'   EndEdit writes into the row: under Mono it is written as soon as the control keeps it.
+'   that can't be shown or parsed, as an empty number, throws out of the binding: out of a form's
+'   Load, where the table's fill swallows it and the grid and the navigator never hear of the rows,
+'   or out of a keystroke, ending the program. Formatting is on before a form opened from Principal
+'   loads: the binding reports such a value and the row keeps its own, and an emptied box stores its
+'   DataSourceNullValue (DBNull for a number), as on Windows. A control that can't show its row's
+'   value (a date picker on an empty date) keeps its own, which Windows' EndEdit writes into the
+'   row: under Mono it is written as soon as the control keeps it.
 ' - BindingSource.AddNew leaves the current row where it was; on Windows the new row becomes the
 '   current one, which the navigator shows and the form's boxes then fill.
-' - For a list's first row, CurrencyManager raises PositionChanged before ListChanged, so a grid is
-'   moved to a row it doesn't hold yet, takes it for its own new row and adds another, and fails.
-'   And a saved new row is announced as added again, which the grid showed a second time, blank.
-'   The grid follows the position once it holds the row, and adds no row that it holds.
+' - For a list's first row, or for the rows a table is filled with as its form loads,
+'   CurrencyManager raises PositionChanged before ListChanged, so a grid is moved to a row it doesn't
+'   hold yet, takes it for its own new row and adds another, and fails. And a saved new row is
+'   announced as added again, which the grid showed a second time, blank. Each time the grid binds,
+'   it follows the position once it holds the row, and adds no row that it holds.
 Friend Module ValidacionMono
     Private ReadOnly Relacionados As New HashSet(Of BindingSource)
     Private ReadOnly Renovados As New HashSet(Of Binding)
@@ -58,6 +62,7 @@ Friend Module ValidacionMono
                 SeguirAltas(fuente)
                 If Formateados.Add(b) Then
                     AddHandler b.BindingComplete, AddressOf Completada
+                    AddHandler b.Parse, AddressOf Vaciada
                     b.FormattingEnabled = True
                 End If
             ElseIf Relacionados.Contains(fuente) AndAlso Renovados.Add(b) Then
@@ -76,7 +81,7 @@ Friend Module ValidacionMono
                 rejilla.DataSource = Nothing
                 rejilla.DataSource = fuente
             End If
-            If renovar AndAlso rejilla.DataSource IsNot Nothing Then SeguirLista(rejilla)
+            If renovar AndAlso rejilla.DataSource IsNot Nothing AndAlso Not Seguidores.ContainsKey(rejilla) Then SeguirLista(rejilla)
         End If
         For Each h As Control In c.Controls
             Recorrer(h, renovar)
@@ -120,6 +125,11 @@ Friend Module ValidacionMono
         If e.BindingCompleteState = BindingCompleteState.Exception AndAlso e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then e.Binding.WriteValue()
     End Sub
 
+    ''' <summary>An emptied box bound to other than text stores the binding's DataSourceNullValue.</summary>
+    Private Sub Vaciada(sender As Object, e As ConvertEventArgs)
+        If Equals(e.Value, "") AndAlso e.DesiredType IsNot GetType(String) Then e.Value = CType(sender, Binding).DataSourceNullValue
+    End Sub
+
     ''' <summary>The row that AddNew adds, still new (not yet in its table), becomes the current one.</summary>
     Private Sub SeguirAltas(fuente As BindingSource)
         If fuente Is Nothing OrElse Not Seguidas.Add(fuente) Then Return
@@ -153,6 +163,9 @@ Friend Module ValidacionMono
                              If e.ListChangedType <> ComponentModel.ListChangedType.ItemAdded OrElse filas() < CType(o, BindingManagerBase).Count Then lista(o, e)
                          End Sub}
             Seguidores(rejilla) = d
+            ' Each binding of the grid, as when its form is created before its Load, takes its own
+            ' handlers again.
+            AddHandler rejilla.DataBindingComplete, Sub() SeguirLista(rejilla)
         End If
         RemoveHandler gestor.PositionChanged, d.PropioPosicion
         RemoveHandler gestor.PositionChanged, d.Posicion

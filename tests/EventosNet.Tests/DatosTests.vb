@@ -25,8 +25,6 @@ Public Class DatosTests
             Assert.Equal({"2", "2"}, {f.IdTextBox.Text, f.BindingNavigatorPositionItem.Text})
             ' The grid: the two events and its line for a new one.
             Assert.Equal(3, f.EventosDataGridView.RowCount)
-            ' An emptied price box, then the row left: the row keeps its value, as on Windows.
-            f.Precio_MayoresTextBox.Text = ""
             p.Clic(f.BindingNavigatorMoveFirstItem)
             p.Clic(f.BindingNavigatorMoveLastItem)
             Assert.Equal({"Evento Guardado", "Evento Guardado"}, p.Mensajes.ToArray())
@@ -38,6 +36,39 @@ Public Class DatosTests
             f = Global.EventosNet.My.Forms.ABMEventos
             Assert.Equal({"1 Casamiento 7", "2 Bautismo 7"}, f.EventosDataSet.Eventos.Rows.Cast(Of DataRow).Select(Function(r) $"{r("Id Evento")} {r("Tipo Evento")} {r("Id Cliente")}").ToArray())
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ABMEventosYABMPagosAbrenSobreDosFilasGuardadas()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Programa.Sembrar({"Eventos", "Id Evento", 1, "Tipo Evento", "Boda", "Precio Mayores", 100D}, {"Eventos", "Id Evento", 2, "Tipo Evento", "Cumple"},
+                             {"Pagos", "Id Pago", 1, "Id Evento", 1, "Pago", 500D}, {"Pagos", "Id Pago", 2, "Id Evento", 2, "Pago", 700D})
+            p.Ventana.ABMEventosItem.PerformClick()
+            Dim f = Global.EventosNet.My.Forms.ABMEventos
+            Recorrer(p, f.EventosBindingNavigator, f.EventosDataGridView, f.IdTextBox)
+            ' A price box emptied by its keys saves its column empty, as on Windows.
+            p.Clic(f.Precio_MayoresTextBox, New Point(40, 5))
+            p.Teclas("key End BackSpace BackSpace BackSpace")
+            f.EventosBindingNavigatorSaveItem.PerformClick()
+            Dim ds As New Global.EventosNet.EventosDataSet
+            Call New Global.EventosNet.EventosDataSetTableAdapters.EventosTableAdapter().Fill(ds.Eventos)
+            Assert.True(IsDBNull(ds.Eventos.Rows(0)("Precio Mayores")))
+            p.Ventana.ABMPagosItem.PerformClick()
+            Dim g = Global.EventosNet.My.Forms.ABMPagos
+            Recorrer(p, g.PagosBindingNavigator, g.PagosDataGridView, g.IdTextBox)
+        End Using
+    End Sub
+
+    ''' <summary>A form opened on two saved rows shows the first in its navigator, its grid and its
+    ''' boxes; the navigator's buttons go to the last row and back to the first, adding none.</summary>
+    Private Shared Sub Recorrer(p As Programa, navegador As BindingNavigator, rejilla As DataGridView, id As TextBox)
+        Dim estado = Function() $"{navegador.PositionItem.Text} {navegador.CountItem.Text.Split(" "c).Last()} {rejilla.RowCount} {id.Text}"
+        Assert.Equal("1 2 3 1", estado())
+        p.Clic(navegador.MoveLastItem)
+        Assert.Equal("2 2 3 2", estado())
+        p.Clic(navegador.MoveFirstItem)
+        Assert.Equal("1 2 3 1", estado())
     End Sub
 End Class
 

@@ -105,7 +105,7 @@ Public Class FormManagerTests
                 Global.EventosNet.inicio.IDEvento = evento.Item1
                 Using g As New Global.EventosNet.FormManager
                     g.Show()
-                    Assert.Equal({evento.Item2, evento.Item3}, {g.ApellidoTextBox.Text, g.Tipo_EventoComboBox.Text})
+                    Assert.Equal({evento.Item2, evento.Item3, CStr(evento.Item1)}, {g.ApellidoTextBox.Text, g.Tipo_EventoComboBox.Text, g.BindingNavigatorPositionItem.Text})
                 End Using
             Next
         End Using
