@@ -5,11 +5,12 @@ Imports System.Reflection
 ' - PageSettings.PrintableArea is never filled ({0,0,0,0}); on Windows it is the page less the
 '   printer's unprintable edge, on which the prints centre their lines and break their pages. Each
 '   page's settings are given it as the document asks for them.
-' - A printer's page is drawn in points whatever its PageUnit and PageScale, where Windows draws it
-'   in hundredths of an inch, the unit of the page's bounds and of Font.GetHeight: the page came out
-'   1.39 times too large, its right side off the paper. Each document prints through Impresora,
-'   which scales the page to that unit; only a transform reaches the drawing, so the text, sized
-'   in points, is scaled with it, to 72 % of its size on Windows.
+' - A printer's page draws its text in points whatever its PageUnit and PageScale, and its shapes
+'   and images in its PageUnit, where Windows draws all three in hundredths of an inch, the unit of
+'   the page's bounds and of Font.GetHeight: no one scale puts them together (the text came out
+'   1.39 times too far, or the boxes, lines and pictures at 72 % of their place). Each document
+'   prints through Impresora, which has the page drawn as the preview draws it, on a picture in
+'   hundredths of an inch at three dots each, and puts the picture on the printer's page.
 ' - PrintPreviewDialog leaves its own preview controller on the document, so a later Print goes to
 '   the preview; on Windows the document gets its controller back.
 Friend Module ImpresionMono
@@ -45,23 +46,29 @@ Friend Module ImpresionMono
         AreaImprimible.SetValue(e.PageSettings, New RectangleF(x, y, ancho - 2 * x, alto - 2 * y))
     End Sub
 
-    ''' <summary>Mono's printer, its pages in hundredths of an inch.</summary>
+    ''' <summary>Mono's printer, its pages drawn on a picture in hundredths of an inch.</summary>
     Private Class Impresora
         Inherits PrintController
         Private ReadOnly Estandar As New StandardPrintController
+        Private Hoja As Graphics, Imagen As Bitmap
 
         Public Overrides Sub OnStartPrint(document As PrintDocument, e As PrintEventArgs)
             Estandar.OnStartPrint(document, e)
         End Sub
 
         Public Overrides Function OnStartPage(document As PrintDocument, e As PrintPageEventArgs) As Graphics
-            Dim hoja = Estandar.OnStartPage(document, e)
-            hoja.ResetTransform()
-            hoja.ScaleTransform(0.72F, 0.72F)
-            Return hoja
+            Hoja = Estandar.OnStartPage(document, e)
+            Imagen = New Bitmap(e.PageBounds.Width * 3, e.PageBounds.Height * 3)
+            Dim dibujo = Graphics.FromImage(Imagen)
+            dibujo.Clear(Color.White)
+            dibujo.ScaleTransform(3, 3)
+            Return dibujo
         End Function
 
         Public Overrides Sub OnEndPage(document As PrintDocument, e As PrintPageEventArgs)
+            e.Graphics.Dispose()
+            Hoja.DrawImage(Imagen, e.PageBounds)
+            Imagen.Dispose()
             Estandar.OnEndPage(document, e)
         End Sub
 

@@ -2,9 +2,8 @@ Imports System.Drawing.Printing
 
 Public Class ComercioTests
 
-    ''' <summary>The dark pixels of the first page that one of FormManager's prints draws, from
-    ''' the top down to alto, in the left half of the page or, with derecha, the right half.</summary>
-    Private Shared Function Oscuros(impresion As Func(Of Global.EventosNet.FormManager, PrintDocument), Optional alto As Integer = 120, Optional derecha As Boolean = False) As Integer
+    ''' <summary>The first page that one of FormManager's prints draws for event 1, previewed.</summary>
+    Private Shared Function Pagina(impresion As Func(Of Global.EventosNet.FormManager, PrintDocument)) As Bitmap
         Global.EventosNet.inicio.IDEvento = 1
         Using f As New Global.EventosNet.FormManager
             f.Show()
@@ -13,27 +12,25 @@ Public Class ComercioTests
             Dim documento = impresion(f)
             documento.PrintController = vista
             documento.Print()
-            Dim pagina = CType(vista.GetPreviewPageInfo()(0).Image, Bitmap)
-            Dim cuenta = 0
-            For x = If(derecha, pagina.Width \ 2, 0) To If(derecha, pagina.Width - 1, pagina.Width \ 2) Step 2
-                For y = 0 To Math.Min(alto, pagina.Height - 1) Step 2
-                    If pagina.GetPixel(x, y).GetBrightness() < 0.5 Then cuenta += 1
-                Next
-            Next
-            Return cuenta
+            Return CType(vista.GetPreviewPageInfo()(0).Image, Bitmap)
         End Using
+    End Function
+
+    ''' <summary>The dark pixels of the first page that one of FormManager's prints draws, from
+    ''' the top down to alto, in the left half of the page or, with derecha, the right half.</summary>
+    Private Shared Function Oscuros(impresion As Func(Of Global.EventosNet.FormManager, PrintDocument), Optional alto As Integer = 120, Optional derecha As Boolean = False) As Integer
+        Dim hoja = Pagina(impresion)
+        Dim cuenta = 0
+        For x = If(derecha, hoja.Width \ 2, 0) To If(derecha, hoja.Width - 1, hoja.Width \ 2) Step 2
+            For y = 0 To Math.Min(alto, hoja.Height - 1) Step 2
+                If hoja.GetPixel(x, y).GetBrightness() < 0.5 Then cuenta += 1
+            Next
+        Next
+        Return cuenta
     End Function
 
     Private Shared Function CabeceraDelInforme() As Integer
         Return Oscuros(Function(f) f.ImprimirInforme)
-    End Function
-
-    ''' <summary>How many print jobs CUPS has completed.</summary>
-    Private Shared Function Trabajos() As Integer
-        Dim lpstat = Programa.Ejecutar("lpstat", "-W completed -o")
-        Dim salida As String = lpstat.StandardOutput.ReadToEnd()
-        lpstat.WaitForExit()
-        Return salida.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
     End Function
 
     <Fact>
@@ -59,7 +56,7 @@ Public Class ComercioTests
             Assert.True(CabeceraDelInforme() > sinLogo + 50)
 
             ' The report's preview, then its print, which reaches the printer.
-            Dim antes = Trabajos()
+            Dim antes = Programa.Trabajos()
             p.Responder = Function(d)
                               If TypeOf d Is PrintPreviewDialog Then d.Close() : Return True
                               If d.AcceptButton Is Nothing Then Return False
@@ -72,8 +69,32 @@ Public Class ComercioTests
                 f.Button8.PerformClick()
                 f.Button6.PerformClick()
             End Using
-            p.Esperar(Function() Trabajos() > antes, 30)
-            Assert.Equal(antes + 1, Trabajos())
+            p.Esperar(Function() Programa.Trabajos() > antes, 30)
+            Assert.Equal(antes + 1, Programa.Trabajos())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElReciboLlegaALaImpresoraConSuLineaRojaDeLadoALado()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
+                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date},
+                             {"Pagos", "Id Pago", 1, "Id Evento", 1, "Fecha Pago", Now, "Pago", 500D})
+            Global.EventosNet.inicio.IDEvento = 1
+            Using f As New Global.EventosNet.FormManager, hoja = p.Impreso(
+                Sub()
+                    f.Show()
+                    Application.RaiseIdle(EventArgs.Empty)
+                    f.Button1.PerformClick()
+                End Sub)
+                Dim rojos = Enumerable.Range(0, hoja.Height).Max(Function(y) Enumerable.Range(0, hoja.Width).Count(
+                    Function(x)
+                        Dim c = hoja.GetPixel(x, y)
+                        Return c.R > 200 AndAlso c.G < 100 AndAlso c.B < 100
+                    End Function))
+                Assert.True(rojos > hoja.Width * 0.95, $"{rojos} of {hoja.Width}")
+            End Using
         End Using
     End Sub
 End Class

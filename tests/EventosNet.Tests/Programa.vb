@@ -189,6 +189,34 @@ Public Class Programa
         Return archivo
     End Function
 
+    ''' <summary>How many print jobs CUPS has completed.</summary>
+    Public Shared Function Trabajos() As Integer
+        Dim lpstat = Ejecutar("lpstat", "-W completed -o")
+        Dim salida As String = lpstat.StandardOutput.ReadToEnd()
+        lpstat.WaitForExit()
+        Return salida.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+    End Function
+
+    ''' <summary>Runs imprimir, accepting the dialogs it opens with a click, and gives back the page of the PDF that
+    ''' the README's printer writes of it, as a picture at 50 dots per inch.</summary>
+    Public Function Impreso(imprimir As Action, Optional pagina As Integer = 1) As Bitmap
+        Dim carpetaPdf = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim previos = If(Directory.Exists(carpetaPdf), Directory.GetFiles(carpetaPdf), {})
+        Dim antes = Trabajos()
+        Responder = Function(d)
+                        Dim aceptar = TryCast(d.AcceptButton, Control)
+                        If aceptar Is Nothing Then Return False
+                        Clic(aceptar, New Point(5, 5))
+                        Return True
+                    End Function
+        imprimir()
+        Esperar(Function() Trabajos() > antes, 30)
+        Dim pdf = Directory.GetFiles(carpetaPdf).Except(previos).Single()
+        Dim png = Path.Combine(CarpetaNueva("pagina"), "pagina.png")
+        Ejecutar("gs", $"-q -dNOPAUSE -dBATCH -sDEVICE=png16m -r50 -dFirstPage={pagina} -dLastPage={pagina} -sOutputFile={png} {pdf}").WaitForExit()
+        Return New Bitmap(png)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Reloj.Stop()
         Assert.Equal("", String.Join(vbLf, Errores))
