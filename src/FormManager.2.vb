@@ -172,10 +172,10 @@ Partial Public Class FormManager
 
         End If
         pfd.Alignment = StringAlignment.Near
-        ' Linea_Pago survives across pages, so the next page resumes with the payment after the
-        ' last one drawn. The local Linea starts at 0 on every page. For example, with 3 grid rows
-        ' this draws rows 0, 1 and 2, then stops once Linea reaches 2.
-        While Linea < PagosDataGridView.RowCount - 1
+        ' Linea_Pago counts the payments drawn and survives across pages, so the next page resumes
+        ' with the payment after the last one drawn. For example, with 3 grid rows this draws rows
+        ' 0, 1 and 2, then stops once Linea_Pago reaches 3.
+        While Linea_Pago < PagosDataGridView.RowCount
             Linea_Pago += 1
             Linea = Linea_Pago - 1
 

@@ -29,6 +29,19 @@ Public Class ComercioTests
         Return cuenta
     End Function
 
+    ''' <summary>The lines of text of the report's first page in the column of the payments' amounts.</summary>
+    Private Shared Function RenglonesDePagos() As Integer
+        Dim hoja = Pagina(Function(f) f.ImprimirInforme)
+        Dim renglones = 0, anterior = False
+        For y = 0 To hoja.Height - 1
+            Dim fila = y
+            Dim oscuro = Enumerable.Range(495, 45).Any(Function(x) hoja.GetPixel(x, fila).GetBrightness() < 0.5)
+            If oscuro AndAlso Not anterior Then renglones += 1
+            anterior = oscuro
+        Next
+        Return renglones
+    End Function
+
     Private Shared Function CabeceraDelInforme() As Integer
         Return Oscuros(Function(f) f.ImprimirInforme)
     End Function
@@ -71,6 +84,19 @@ Public Class ComercioTests
             End Using
             p.Esperar(Function() Programa.Trabajos() > antes, 30)
             Assert.Equal(antes + 1, Programa.Trabajos())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElInformeListaCadaPagoUnaVez()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
+                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date},
+                             {"Pagos", "Id Pago", 1, "Id Evento", 1, "Fecha Pago", Now, "Pago", 500D})
+            Dim conUno = RenglonesDePagos()
+            Programa.Sembrar({"Pagos", "Id Pago", 2, "Id Evento", 1, "Fecha Pago", Now, "Pago", 700D})
+            Assert.Equal(conUno + 1, RenglonesDePagos())
         End Using
     End Sub
 
