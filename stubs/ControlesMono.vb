@@ -8,6 +8,10 @@ Imports System.Reflection
 ' - Label draws its text only in whole lines, so a label lower than its font's line (Versiones'
 '   version, MaximumSize height 17 with a 12-point font) shows nothing; Windows draws the line,
 '   clipped to the label.
+' - A modal dialog that closes leaves its pixels on the screen until the windows under it are
+'   painted again, where Windows shows those windows at once: a copy of the screen made right after
+'   the dialog (Grafico's chart, copied as its print starts) took the dialog's pixels. When a
+'   dialog closes, the program's windows are painted again before the code after it runs.
 Friend Module ControlesMono
     Private ReadOnly Partes As FieldInfo = GetType(DateTimePicker).GetField("part_data", BindingFlags.NonPublic Or BindingFlags.Instance)
     Private ReadOnly TipoDeParte As Type = GetType(DateTimePicker).GetNestedType("PartData", BindingFlags.NonPublic)
@@ -16,8 +20,31 @@ Friend Module ControlesMono
     Private ReadOnly ElMes As Object = If(ClaseDeParte Is Nothing, Nothing, [Enum].Parse(ClaseDeParte.FieldType, "Month"))
     Private ReadOnly Formato As FieldInfo = GetType(Label).GetField("string_format", BindingFlags.NonPublic Or BindingFlags.Instance)
 
+    Private ReadOnly Dialogos As New HashSet(Of Form)
+
     Friend Sub Instalar()
         ValidacionMono.EnLaEspera(AddressOf Recorrer)
+        ValidacionMono.EnLaEspera(
+            Sub(f)
+                If f.Modal AndAlso Dialogos.Add(f) Then
+                    AddHandler f.HandleDestroyed,
+                        Sub()
+                            For Each o As Form In Application.OpenForms
+                                If o IsNot f AndAlso o.Parent Is Nothing Then Pintar(o)
+                            Next
+                        End Sub
+                End If
+            End Sub)
+    End Sub
+
+    ''' <summary>The control and those it holds, painted now.</summary>
+    Private Sub Pintar(c As Control)
+        If Not c.Visible Then Return
+        c.Invalidate()
+        c.Update()
+        For Each h As Control In c.Controls
+            Pintar(h)
+        Next
     End Sub
 
     Private Sub Recorrer(c As Control)

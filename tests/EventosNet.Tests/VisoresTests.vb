@@ -110,6 +110,28 @@ Public Class VisoresTests
     End Sub
 
     <Fact>
+    Public Sub ElGraficoImpresoEsElDeLaPantallaNoElDelDialogo()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Sembrar()
+            p.Ventana.GraficoItem.PerformClick()
+            Dim g = Global.EventosNet.My.Forms.Grafico
+            ' Its second page holds the chart's picture, 800 by 400 hundredths of an inch: at 50 dots
+            ' per inch, 400 by 200 dots, most of them the chart's own colour.
+            Using hoja = p.Impreso(Sub() g.Button6.PerformClick(), 2)
+                Dim fondo = 0
+                For x = 0 To hoja.Width - 1
+                    For y = 0 To hoja.Height - 1
+                        Dim c = hoja.GetPixel(x, y)
+                        If Math.Abs(c.R - 192) < 16 AndAlso Math.Abs(c.G - 192) < 16 AndAlso c.B > 235 Then fondo += 1
+                    Next
+                Next
+                Assert.True(fondo > 0.7 * 400 * 200, $"{fondo}")
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EnviarInformesListaLosClientesDelPeriodoYLesEscribe()
         Programa.BorrarRegistro()
         Using p As New Programa()
