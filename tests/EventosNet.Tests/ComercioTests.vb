@@ -87,13 +87,18 @@ Public Class ComercioTests
         End Using
     End Sub
 
+    ''' <summary>Client 1, its event 1 today and the event's payment 1 of 500.</summary>
+    Private Shared Sub UnEventoConUnPago()
+        Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
+                         {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date},
+                         {"Pagos", "Id Pago", 1, "Id Evento", 1, "Fecha Pago", Now, "Pago", 500D})
+    End Sub
+
     <Fact>
     Public Sub ElInformeListaCadaPagoUnaVez()
         Programa.BorrarRegistro()
         Using p As New Programa()
-            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
-                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date},
-                             {"Pagos", "Id Pago", 1, "Id Evento", 1, "Fecha Pago", Now, "Pago", 500D})
+            UnEventoConUnPago()
             Dim conUno = RenglonesDePagos()
             Programa.Sembrar({"Pagos", "Id Pago", 2, "Id Evento", 1, "Fecha Pago", Now, "Pago", 700D})
             Assert.Equal(conUno + 1, RenglonesDePagos())
@@ -104,9 +109,7 @@ Public Class ComercioTests
     Public Sub ElReciboLlegaALaImpresoraConSuLineaRojaDeLadoALado()
         Programa.BorrarRegistro()
         Using p As New Programa()
-            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Lopez"},
-                             {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", Now.Date},
-                             {"Pagos", "Id Pago", 1, "Id Evento", 1, "Fecha Pago", Now, "Pago", 500D})
+            UnEventoConUnPago()
             Global.EventosNet.inicio.IDEvento = 1
             Using f As New Global.EventosNet.FormManager, hoja = p.Impreso(
                 Sub()
