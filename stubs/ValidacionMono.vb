@@ -11,9 +11,9 @@
 ' - Binding's constructor drops its formattingEnabled argument (True in every designer), so a value
 '   that can't be shown or parsed, as an empty number, throws out of the binding: out of a form's
 '   Load, where the table's fill swallows it and the grid and the navigator never hear of the rows,
-'   or out of a keystroke, ending the program. Formatting is on before a form opened from Principal
-'   loads: the binding reports such a value and the row keeps its own, and an emptied box stores its
-'   DataSourceNullValue (DBNull for a number), as on Windows. A control that can't show its row's
+'   or out of a keystroke, ending the program. Formatting is on before a form fills its tables
+'   (Principal.Abrir, FormManager's Load): the binding reports such a value and the row keeps its
+'   own, and an emptied box stores its DataSourceNullValue (DBNull for a number), as on Windows. A control that can't show its row's
 '   value (a date picker on an empty date) keeps its own, which Windows' EndEdit writes into the
 '   row: under Mono it is written as soon as the control keeps it.
 ' - BindingSource.AddNew leaves the current row where it was; on Windows the new row becomes the
