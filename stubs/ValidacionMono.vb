@@ -2,7 +2,12 @@
 ' Windows:
 ' - ContainerControl.Validate is not implemented there, and BindingSource.EndEdit does not pull
 '   the controls' values into the data source, so a value typed or set in a bound box would not
-'   reach the row the forms save. Under Mono, every binding writes its value as soon as it changes.
+'   reach the row the forms save. Under Mono, every binding writes its value as soon as its control
+'   changes, without the row showing itself again in the other boxes, where one that the same
+'   keystroke changed (FormManager's quantity, whose handler sets the total first) would lose what
+'   was typed. A box that a handler changes while bindings are showing a row's values (FormManager's
+'   totals, worked out from boxes of the old row and of the new) is written once the move is done,
+'   as Windows' EndEdit writes it, not into the new row halfway.
 ' - A BindingSource whose DataSource is another BindingSource and whose DataMember names a
 '   relation (ClientesEventos, EventosPagos) loses that DataMember when the parent has no rows yet,
 '   as when the designer sets it, and then shows the parent's rows. Under Mono it is given the
@@ -32,6 +37,8 @@ Friend Module ValidacionMono
     Private ReadOnly PosicionDelGestor As Reflection.FieldInfo = GetType(CurrencyManager).GetField("listposition", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly AnunciarActual As Reflection.MethodInfo = GetType(CurrencyManager).GetMethod("OnCurrentChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     Private ReadOnly Seguidores As New Dictionary(Of DataGridView, Manejadores)
+    Private ReadOnly Mostrando As New Stack(Of Binding)
+    Private ReadOnly Pendientes As New List(Of Binding)
 
     Friend Sub Instalar()
         EnLaEspera(AddressOf Ajustar)
@@ -63,13 +70,15 @@ Friend Module ValidacionMono
                 If Formateados.Add(b) Then
                     AddHandler b.BindingComplete, AddressOf Completada
                     AddHandler b.Parse, AddressOf Vaciada
+                    AddHandler b.Format, Sub() Mostrando.Push(b)
+                    ComponentModel.TypeDescriptor.GetEvents(b.Control).Find(b.PropertyName & "Changed", False)?.AddEventHandler(b.Control, New EventHandler(Sub() Cambiada(b)))
                     b.FormattingEnabled = True
+                    b.DataSourceUpdateMode = DataSourceUpdateMode.Never
                 End If
             ElseIf Relacionados.Contains(fuente) AndAlso Renovados.Add(b) Then
                 ' With formatting on, an empty value the control can't show is reported, not thrown.
                 b.ReadValue()
             End If
-            b.DataSourceUpdateMode = DataSourceUpdateMode.OnPropertyChanged
         Next
         Dim rejilla As DataGridView = TryCast(c, DataGridView)
         If rejilla IsNot Nothing Then
@@ -122,7 +131,46 @@ Friend Module ValidacionMono
 
     ''' <summary>A value the control can't show leaves it its own, which is written into the row.</summary>
     Private Sub Completada(sender As Object, e As BindingCompleteEventArgs)
-        If e.BindingCompleteState = BindingCompleteState.Exception AndAlso e.BindingCompleteContext = BindingCompleteContext.ControlUpdate Then e.Binding.WriteValue()
+        If e.BindingCompleteContext <> BindingCompleteContext.ControlUpdate Then Return
+        If e.BindingCompleteState = BindingCompleteState.Exception Then e.Binding.WriteValue()
+        Mostrando.Pop()
+    End Sub
+
+    ''' <summary>A control's value is written into its row; while bindings are showing a row's
+    ''' values, once the program has done with what it is doing (the move that showed them); not
+    ''' while its own binding is showing it.</summary>
+    Private Sub Cambiada(b As Binding)
+        If Mostrando.Count = 0 Then
+            Escribir(b)
+        ElseIf Mostrando.Peek() IsNot b AndAlso Not Pendientes.Contains(b) Then
+            Pendientes.Add(b)
+            If Pendientes.Count = 1 Then Threading.SynchronizationContext.Current.Post(AddressOf EscribirPendientes, Nothing)
+        End If
+    End Sub
+
+    Private Sub EscribirPendientes(estado As Object)
+        Do While Pendientes.Count > 0
+            Dim b As Binding = Pendientes(0)
+            Pendientes.RemoveAt(0)
+            Escribir(b)
+        Loop
+    End Sub
+
+    ''' <summary>The row takes the control's value without its bindings showing it again: a box
+    ''' that the same keystroke changed and that is not written yet (FormManager's quantity, whose
+    ''' handler sets the total first) keeps what was typed.</summary>
+    Private Sub Escribir(b As Binding)
+        Dim enlaces As Binding() = b.BindingManagerBase.Bindings.Cast(Of Binding).ToArray()
+        For Each x As Binding In enlaces
+            x.ControlUpdateMode = ControlUpdateMode.Never
+        Next
+        Try
+            b.WriteValue()
+        Finally
+            For Each x As Binding In enlaces
+                x.ControlUpdateMode = ControlUpdateMode.OnPropertyChanged
+            Next
+        End Try
     End Sub
 
     ''' <summary>An emptied box bound to other than text stores the binding's DataSourceNullValue.</summary>

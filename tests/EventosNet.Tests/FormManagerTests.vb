@@ -110,4 +110,44 @@ Public Class FormManagerTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ElNavegadorDeClientesMuestraYGuardaElTotalDeCadaEvento()
+        Programa.BorrarRegistro()
+        Using p As New Programa()
+            Dim mes = New Date(Now.Year, Now.Month, 1).AddMonths(1)
+            Programa.Sembrar({"Clientes", "Id Cliente", 1, "Apellido", "Gomez", "Nombre", "Ana"}, {"Clientes", "Id Cliente", 2, "Apellido", "Perez", "Nombre", "Luis"},
+                {"Eventos", "Id Evento", 1, "Id Cliente", 1, "Fecha Evento", mes.AddDays(19), "Mayores", 100, "Precio Mayores", 50, "Menores", 20, "Precio Menores", 25, "Precio Salon", 1000, "Precio Total Personas", 5500, "Total", 6500},
+                {"Eventos", "Id Evento", 2, "Id Cliente", 2, "Fecha Evento", mes.AddDays(27), "Mayores", 80, "Precio Mayores", 60, "Menores", 10, "Precio Menores", 30, "Precio Salon", 2000, "Precio Total Personas", 5100, "Total", 7100},
+                {"Pagos", "Id Pago", 1, "Id Evento", 1, "Pago", 2000}, {"Pagos", "Id Pago", 2, "Id Evento", 1, "Pago", 500}, {"Pagos", "Id Pago", 3, "Id Evento", 2, "Pago", 1000})
+            Dim vistos As New List(Of String)
+            DesdeElCalendario(p,
+                Sub(f)
+                    For Each boton In {f.BindingNavigatorMoveNextItem, f.BindingNavigatorMovePreviousItem}
+                        p.Clic(boton)
+                        vistos.Add($"{f.ApellidoTextBox.Text} {f.TotalTextBox.Text} {f.SaldoTextBox.Text}")
+                    Next
+                    p.Clic(f.BindingNavigatorMoveNextItem)
+                    f.cmdUpdate.PerformClick()
+                End Sub, 20)
+            Assert.Equal({"Perez 7100 6100", "Gomez 6500 4000"}, vistos.ToArray())
+            Dim ds As New Global.EventosNet.EventosDataSet
+            Call New Global.EventosNet.EventosDataSetTableAdapters.EventosTableAdapter().Fill(ds.Eventos)
+            Assert.Equal({"6500", "7100"}, ds.Eventos.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("Total")).ToString("0")).ToArray())
+
+            ' A quantity typed into the saved event stays in its box and reaches the row with its total.
+            DesdeElCalendario(p,
+                Sub(f)
+                    p.Clic(f.MayoresTextBox, New Point(5, 5))
+                    p.Teclas("key ctrl+a")
+                    p.Teclas("type 90")
+                    vistos.Add($"{f.MayoresTextBox.Text} {f.TotalTextBox.Text} {f.SaldoTextBox.Text}")
+                    f.cmdUpdate.PerformClick()
+                End Sub, 28)
+            Call New Global.EventosNet.EventosDataSetTableAdapters.EventosTableAdapter().Fill(ds.Eventos)
+            Assert.Equal("90 7700 6700", vistos.Last())
+            Dim evento2 = ds.Eventos.Rows.Find(2)
+            Assert.Equal("90 7700", $"{evento2("Mayores")} {CDec(evento2("Total")):0}")
+        End Using
+    End Sub
 End Class
