@@ -56,9 +56,9 @@ Public Class ABMEventos
             CambiarCursor()
             If Buscar.Text <> "" Then
                 A = EventosBindingSource.Find("Id Evento", Buscar.Text)
-                EventosBindingSource.Position = A
-                MOk()
+                If A >= 0 Then EventosBindingSource.Position = A
             End If
+            MOk()
         Catch
             MOk()
             MsgBox(Err.Description)
