@@ -73,9 +73,14 @@ Public Class ABMPagos
             If Buscar.Text <> "" Then
                 ' Find returns -1 when no payment has that number.
                 IndicePagos = PagosBindingSource.Find("Id Pago", Buscar.Text)
+                If IndicePagos = -1 Then
+                    MOk()
+                    MsgBox("Pago no encontrado")
+                    Exit Sub
+                End If
                 PagosBindingSource.Position = IndicePagos
-                MOk()
             End If
+            MOk()
         Catch
             MOk()
             MsgBox(Err.Description)
