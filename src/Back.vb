@@ -56,13 +56,15 @@ Friend Class Back
 			Dim ProgramHandle As Integer = OpenProcess(PROCESS_QUERY_INFORMATION, 0, ProcessID) 'Get TaskHandle
 			
 			Dim ExitCode As Integer
+			Me.Enabled = False
 			Do
 				GetExitCodeProcess(ProgramHandle, ExitCode) 'Get exit code
-				' DoEvents keeps the form painting while it waits, but it also lets the form's
-				' buttons take clicks before the job ends.
+				' DoEvents keeps the form painting while it waits; the form is disabled so its
+				' buttons take no clicks before the job ends.
 				Application.DoEvents() 'Gives resources to other applications
 				Sleep(100) 'Give a little cpu time (sleep 100 msec)
 			Loop While ExitCode = STILL_ACTIVE 'Repeat the loop while program running
+			Me.Enabled = True
 			CloseHandle(ProgramHandle)
 			ShellAndLoop = ExitCode
 		End If
@@ -107,7 +109,7 @@ Friend Class Back
 		If File_f <> "" Then
 			Me.Cursor = Cursors.Default
 			' MsgBox returns 7 when the user answers No.
-			accion = MsgBox("El Archivo ya existe" & Chr(13) & "¿Desea Reemplazarlo?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Backup")
+			accion = MsgBox("El Archivo ya existe" & Chr(13) & "¿Desea Reemplazarlo?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Backup")
 			'Respuesta de pregunto reemplazar al MsgBox
 			If accion = 7 Then 'Si en repuesta a la pregunta responde No
 				Me.Cursor = Cursors.Default
@@ -129,7 +131,11 @@ Friend Class Back
 		If Me._Option1_0.Checked Then
 			' This blocks until winrar95, which must sit in the application folder, exits. The
 			' success message therefore appears only after archiving ends.
-			ShellAndLoop(My.Application.Info.DirectoryPath & "\winrar95 a -o+ -vd -rr4 -m2 -mdd -tk -v """ & FileSalida & """ """ & strArch & """", AppWinStyle.NormalFocus)
+			If ShellAndLoop(My.Application.Info.DirectoryPath & "\winrar95 a -o+ -vd -rr4 -m2 -mdd -tk -v """ & FileSalida & """ """ & strArch & """", AppWinStyle.NormalFocus) <> 0 Then
+				Me.Cursor = Cursors.Default
+				MsgBox("No se pudo comprimir el Archivo", MsgBoxStyle.Critical, "Backup")
+				Exit Sub
+			End If
 			Me.Cursor = Cursors.Default
 			MsgBox("Archivo Copiado", MsgBoxStyle.Information)
 		Else
@@ -170,10 +176,10 @@ Err_Command25_Click:
 	Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
 		FolderBrowserDialog1.SelectedPath = PathArchivo
 		FolderBrowserDialog1.Description = "Realizar Back Up de Eventos.accdb"
-		FolderBrowserDialog1.ShowDialog()
-		' If the dialog is cancelled, SelectedPath keeps PathArchivo, so anything typed in Text13
-		' is replaced.
-		Text13.Text = FolderBrowserDialog1.SelectedPath
+		' If the dialog is cancelled, anything typed in Text13 is kept.
+		If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+			Text13.Text = FolderBrowserDialog1.SelectedPath
+		End If
 	End Sub
 	
 End Class
