@@ -118,10 +118,11 @@ Public Class BackUpenlaNube2
                         MsgBox("Descarga completa en: " & Format((DateAndTime.Timer - start) \ 60, "0") & " min. " & Format((DateAndTime.Timer - start) Mod 60, "0") & " seg.")
 
                         Dim ultimafecha3 As String
-                        ultimafecha3 = My.Computer.FileSystem.GetFileInfo(ArchivoDestino).LastAccessTime
+                        ultimafecha3 = fech1
                         Dim resultado As Integer
                         resultado = MsgBox("El Archivo Descargado a sido modificado en la fecha: " & ultimafecha3 & " si Continua reemplazará a la base de datos Eventos.accdb ¿continuar?", vbYesNo)
                         If resultado = 7 Then
+                            descargando.Visible = False
                             Exit Sub
                         Else
 
