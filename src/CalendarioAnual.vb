@@ -21,6 +21,10 @@ Public Class CalendarioAnual
         ds.Clear()
         'Y rellenamos el dataset con los eventos gracias al dataadapter
         Adaptador.Fill(ds)
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+            Err.Clear()
+        End If
         DoEvents()
         'Pasamos el dataset a la propiedad Datos de los calendarios creados
         'Aqui debes de pasarlo a cada calendario que tengas en tu formulario
