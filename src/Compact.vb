@@ -27,6 +27,7 @@ Partial Friend Class Compact
 
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
 
             ' Prefers the inner exception's message when one exists.
             If ex.InnerException Is Nothing Then
