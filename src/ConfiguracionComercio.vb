@@ -1,6 +1,6 @@
 Public Class ConfiguracionComercio
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        FontDialog1.ShowDialog()
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Return
         ' Only the family name is kept; size is forced to 28 points and style to regular, whatever
         ' the dialog returned.
         Dim FD1 As New Font(FontDialog1.Font.Name, 28, FontStyle.Regular)
