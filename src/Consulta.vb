@@ -20,7 +20,7 @@ Public Class Consulta
 
             Dim AdjuntoEmail As String = ""
 
-            LinkEmail = Destinatario & "?subject=" & AsuntoEmail & "&body=" & CuerpoEmail &
+            LinkEmail = Destinatario & "?subject=" & Uri.EscapeDataString(AsuntoEmail) & "&body=" & Uri.EscapeDataString(CuerpoEmail) &
                         "&Attachment=" & AdjuntoEmail
             ' Opens the mailto link with the default mail program; the e-mail is only pre-filled,
             ' never sent from here.
