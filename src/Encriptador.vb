@@ -116,7 +116,7 @@ Module Encriptador
     End Function
 
     Public Function ColorFromnARBG(ByVal ColorA As Byte, ByVal ColorR As Byte, ByVal ColorG As Byte, ByVal ColorB As Byte) As Color
-        Return Color.FromArgb(CInt(Val(255)), CInt(Val(ColorR)), CInt(Val(ColorG)), CInt(Val(ColorB)))
+        Return Color.FromArgb(CInt(Val(ColorA)), CInt(Val(ColorR)), CInt(Val(ColorG)), CInt(Val(ColorB)))
     End Function
 
     '------------------------------------------------------------------------
