@@ -8,6 +8,7 @@ Public Class FrmCalendar
     Private ReadOnly dbDataset As DataSet = New DataSet
     Private ReadOnly dbDataTable As DataTable = New DataTable
     Private ReadOnly dbDataRow As DataRow
+    Private ReadOnly eventFont As New System.Drawing.Font("Microsoft Sans Serif", 9, System.Drawing.FontStyle.Bold)
 
     Public Sub New()
         MyBase.New()
@@ -16,26 +17,19 @@ Public Class FrmCalendar
 
     Private Sub BtnNext_Click(sender As Object, e As EventArgs) Handles BtnNext.Click
         With WinCalendar1
-            Dim SelectedDate As Date
-            SelectedDate = New Date(m_SelectedDate.Year, m_SelectedDate.Month, 1)
-            SelectedDate = DateAdd(DateInterval.Month, 1, SelectedDate)
-            SelectedDate = DateAdd(DateInterval.Day, -1, SelectedDate)
-            ' The length of the current month is added to the OLE Automation date, a day-based
-            ' double, so the time of day is kept. For 15 January, adding 31 days gives 15
+            ' One calendar month is added, so the time of day is kept and the day is limited
+            ' to the length of the next month. For 15 January this gives 15
             ' February.
-            .SelectedDate = DateTime.FromOADate(Me.m_SelectedDate.ToOADate + CDbl(SelectedDate.Day))
+            .SelectedDate = DateAdd(DateInterval.Month, 1, Me.m_SelectedDate)
             GetMonth(.SelectedDate)
         End With
     End Sub
 
     Private Sub BtnPrev_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnPrev.Click
         With WinCalendar1
-            Dim SelectedDate As Date
-            SelectedDate = New Date(m_SelectedDate.Year, m_SelectedDate.Month, 1, 0, 0, 0)
-            SelectedDate = DateAdd(DateInterval.Day, -1, SelectedDate)
-            ' Subtracting the length of the previous month steps back one month. For 15 March in a
-            ' year where February has 28 days, going back 28 days gives 15 February.
-            .SelectedDate = DateTime.FromOADate(Me.m_SelectedDate.ToOADate - CDbl(SelectedDate.Day))
+            ' Subtracting one calendar month steps back one month, limiting the day to the length
+            ' of the previous month. For 15 March this gives 15 February.
+            .SelectedDate = DateAdd(DateInterval.Month, -1, Me.m_SelectedDate)
             GetMonth(.SelectedDate)
         End With
     End Sub
@@ -44,6 +38,7 @@ Public Class FrmCalendar
         On Error Resume Next
         Me.PagosTableAdapter.Fill(Me.EventosDataSet.Pagos)
         Me.EventosTableAdapter.Fill(Me.EventosDataSet.Eventos)
+        If Err.Number <> 0 Then MessageBox.Show(Err.Description) : Err.Clear()
         Dim MyDir As New System.IO.DirectoryInfo(Application.StartupPath)
         Dim MyPath As String = My.Application.Info.DirectoryPath
         strFilePath = MyDir.Parent.FullName
@@ -90,14 +85,14 @@ Public Class FrmCalendar
             WinCalendar1.LabelArray(intCounter).Text = ""
             WinCalendar1.TextBoxArray(intCounter).BackColor = Color.White
             WinCalendar1.TextBoxArray(intCounter).Text = ""
+            ' Nothing gives the cell back the calendar's own font.
+            WinCalendar1.TextBoxArray(intCounter).Font = Nothing
             WinCalendar1.PicArray(intCounter).Visible = False
         Next
 
         'Get total days for the month
         Total = DateTime.DaysInMonth(Data.Year, Data.Month)
-        ' The string is built day first, so it relies on a current culture that reads dates as
-        ' day/month/year.
-        Dim FirstOfMonth As Date = CDate(1 & "/" & Data.Month & "/" & Data.Year)
+        Dim FirstOfMonth As Date = New Date(Data.Year, Data.Month, 1)
         'Start intCounter at 1 so don't print out blank days
         intCount = 1
         'Get appts for the month
@@ -112,7 +107,7 @@ Public Class FrmCalendar
             'Populate label with day number
             WinCalendar1.LabelArray(intCounter).Text = intCount
             'Highlight today on current month
-            If m_SelectedDate.Month = Now.Month Then
+            If m_SelectedDate.Month = Now.Month AndAlso m_SelectedDate.Year = Now.Year Then
                 If intCount = Now.Day Then
                     WinCalendar1.TextBoxArray(intCounter).BackColor = Color.LightBlue
                     TodayIndex = intCounter
@@ -145,7 +140,7 @@ Public Class FrmCalendar
                         ' text and Tag come from the last matching row, and the count line appears
                         ' from the second event on.
                         WinCalendar1.TextBoxArray(intCounter).Text = Format((rowAppointment("Hora Evento")), "HH:mm:ss") & vbCrLf & rowAppointment("Tipo Evento") & vbCrLf & rowAppointment("Estado") & vbCrLf & IIf(count > 1, count & " Eventos", "")
-                        WinCalendar1.TextBoxArray(intCounter).Font = New System.Drawing.Font("Microsoft Sans Serif", 9, System.Drawing.FontStyle.Bold)
+                        WinCalendar1.TextBoxArray(intCounter).Font = eventFont
                         WinCalendar1.TextBoxArray(intCounter).Tag = rowAppointment("Id Evento")
                         'Clear Dirty flag so that it is not saved
                         WinCalendar1.IsDirty = False

@@ -43,6 +43,27 @@ Public Class CalendarioTests
             Assert.Contains("Bautismo", dia20)
             Dim Titulo = Function(d As Date) Format(d, "MMMM") & " de " & d.Year
             Assert.Equal({Titulo(mes), Titulo(mes.AddMonths(1)), Titulo(mes.AddMonths(-1))}, titulos.ToArray())
+
+            ' From the 31st of a month between two shorter ones (in the first three columns, the ones on
+            ' screen), each arrow shows the month beside it.
+            Dim k = Enumerable.Range(1, 12).First(Function(i) i Mod 4 <> 0 AndAlso {3, 5, 10}.Contains(mes.AddMonths(i - 2).Month))
+            Dim largo = mes.AddMonths(k - 2)
+            Dim calendario = CType(anual.Controls.Find("JrCalendar" & k, True).Single(), Global.EventosNet.JRCalendar)
+            titulos.Clear()
+            For Each flecha In {"BtnNext", "BtnPrev"}
+                p.Responder = Function(f)
+                                  Dim mensual = TryCast(f, Global.EventosNet.FrmCalendar)
+                                  If mensual Is Nothing Then Return False
+                                  CType(CallByName(mensual, flecha, CallType.Get), Button).PerformClick()
+                                  titulos.Add(mensual.LblSelDate.Texto)
+                                  mensual.Close()
+                                  Return True
+                              End Function
+                Dim dia31 = Celda(calendario.LabelArray, 31)
+                p.Clic(dia31, New Point(dia31.Width \ 2, dia31.Height \ 2))
+                p.Esperar(Function() titulos.Count = If(flecha = "BtnNext", 1, 2))
+            Next
+            Assert.Equal({Titulo(largo.AddMonths(1)), Titulo(largo.AddMonths(-1))}, titulos.ToArray())
         End Using
     End Sub
 End Class
