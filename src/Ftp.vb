@@ -36,6 +36,7 @@ Public Class Ftp
         Try
             Dim response As FtpWebResponse = CType(request.GetResponse, FtpWebResponse)
             Fecha = response.LastModified
+            response.Close()
             Return True
         Catch ex As Exception
             If Not Nomesage Then MsgBox(ex.Message)
@@ -54,6 +55,7 @@ Public Class Ftp
         request.UsePassive = False
         Try
             Dim response As FtpWebResponse = CType(request.GetResponse, FtpWebResponse)
+            response.Close()
             Return True
         Catch ex As Exception
             Return False
@@ -71,6 +73,7 @@ Public Class Ftp
 
         Dim response As FtpWebResponse = CType(request.GetResponse, FtpWebResponse)
         Fecha = response.LastModified
+        response.Close()
 
         Return True
     End Function
@@ -121,10 +124,11 @@ Public Class Ftp
         'Leemos del fichero
         Dim fs As System.IO.FileStream = input.OpenRead()
 
+        Dim stream As System.IO.Stream = Nothing
         ' Copiamos el fichero en el servidor FTP
         Try
             '   Stream al servidor FTP
-            Dim stream As System.IO.Stream = request.GetRequestStream()
+            stream = request.GetRequestStream()
             '   Leemos del fichero
             Dim contentLen As Integer = fs.Read(buff, 0, buffLength)
             ' Read returns 0 only at end of file. The loop sends the file in chunks of up to 2048
@@ -137,6 +141,13 @@ Public Class Ftp
             fs.Close()
             Return String.Empty
         Catch ex As Exception
+            fs.Close()
+            If stream IsNot Nothing Then
+                Try
+                    stream.Close()
+                Catch
+                End Try
+            End If
             Return ex.Message
         End Try
     End Function
@@ -153,6 +164,7 @@ Public Class Ftp
 
             Dim SR As StreamReader = New StreamReader(solicitud.GetResponse().GetResponseStream())
             Dim contenido As String = SR.ReadToEnd()
+            SR.Close()
             ' The local name gets ".txt" appended, so "socios.csv" becomes "socios.csv.txt". An
             ' existing file with that name is overwritten, and the text is written in the system
             ' default encoding.
@@ -163,7 +175,6 @@ Public Class Ftp
             SW.Write(contenido)
 
             SW.Close()
-            SR.Close()
 
             Return True
 
@@ -188,12 +199,14 @@ Public Class Ftp
         'Obtengo la respuesta  
         Dim Flujo As StreamReader = New StreamReader(Solicitud.GetResponse().GetResponseStream())
 
-        'Leo el contenido de la respuesta hasta el final  
-        Dim Resultado As String = Flujo.ReadToEnd()
-        ' The listing is only written to the console. Nothing is returned to the caller.
-        Console.WriteLine(Resultado)
-
-        Flujo.Close()
+        Try
+            'Leo el contenido de la respuesta hasta el final  
+            Dim Resultado As String = Flujo.ReadToEnd()
+            ' The listing is only written to the console. Nothing is returned to the caller.
+            Console.WriteLine(Resultado)
+        Finally
+            Flujo.Close()
+        End Try
 
     End Sub
 End Class
