@@ -324,15 +324,19 @@ Public Class Grafico
             pagina = 1
             ' Pasar al PrintDocument las opciones (propiedades) elegidas para imprimir 
             ImprimirInforme.PrinterSettings = PrintDialog1.PrinterSettings
+            copias_pedidas = ImprimirInforme.PrinterSettings.Copies
+            ImprimirInforme.PrinterSettings.Copies = 1
             ' The image for page 2 must exist before Print starts.
             Call copiarGrafico()
             ' Imprimir
             ImprimirInforme.Print()
+            ImprimirInforme.PrinterSettings.Copies = CShort(copias_pedidas)
         End If
     End Sub
     Dim linea_actual As Integer = 0
     Dim pagina As Integer = 1
     Dim copias As Integer = 1
+    Dim copias_pedidas As Integer = 1
     Dim img As Bitmap
 
     ''' <summary>
@@ -380,9 +384,9 @@ Public Class Grafico
             Next
             e.Graphics.DrawString(" Total", letra_body, Brushes.Red, 10, espaciado * linea_actual)
             If cantidad.Checked = True Then
-                e.Graphics.DrawString(CStr(IIf(Total_Anual = 0, "#", Format(Total_Anual, "#"))), letra_cabecera, Brushes.Red, 100, espaciado * linea_actual)
+                e.Graphics.DrawString(CStr(IIf(Total_Anual = 0, "0", Format(Total_Anual, "#"))), letra_cabecera, Brushes.Red, 100, espaciado * linea_actual)
             ElseIf CantidadEventos.Checked Then
-                e.Graphics.DrawString(CStr(IIf(Total_Anual = 0, "#", Format(Total_Anual, "#"))), letra_cabecera, Brushes.Red, 100, espaciado * linea_actual)
+                e.Graphics.DrawString(CStr(IIf(Total_Anual = 0, "0", Format(Total_Anual, "#"))), letra_cabecera, Brushes.Red, 100, espaciado * linea_actual)
             ElseIf montos.Checked = True Then
                 e.Graphics.DrawString(CStr(IIf(Total_Anual = 0, "", Format(Total_Anual, "C2"))), letra_cabecera, Brushes.Red, 100, espaciado * linea_actual)
             End If
@@ -400,7 +404,7 @@ Public Class Grafico
         End If
         ' When more copies are due the cycle starts again at page 1. Otherwise the counters are
         ' reset so the next print starts clean.
-        If pagina = 2 And copias < ImprimirInforme.PrinterSettings.Copies Then
+        If pagina = 2 And copias < copias_pedidas Then
             copias += 1
             linea_actual = 0
             pagina = 0 'Lo vuelve a pagina 1 + 1, al sumar 1 abajo
@@ -412,6 +416,8 @@ Public Class Grafico
             pagina = 0
         End If
         pagina += 1
+        letra_cabecera.Dispose()
+        letra_body.Dispose()
     End Sub
     ''' <summary>
     ''' The chart is copied from the pixels on screen, not rendered off screen, so it must be
@@ -424,6 +430,9 @@ Public Class Grafico
         Dim imagen2 As Graphics = Graphics.FromImage(huecoB)
         imagen2.CopyFromScreen((Principal.Location.X + Me.Location.X) + (Chart1.Location.X) + 15, (Principal.Location.Y + Me.Location.Y) + (Chart1.Location.Y) + 85 + CInt(IIf(Me.WindowState = FormWindowState.Maximized, 20, 0)) _
                       , 0, 0, Chart1.Size)
+        imagen2.Dispose()
+        grafico.Dispose()
+        If img IsNot Nothing Then img.Dispose()
         img = huecoB
     End Sub
 
