@@ -267,6 +267,7 @@ Public Class Informe
             ' stopped.
             linea_actual = 0
             ImprimirInforme.PrinterSettings = PrintDialog1.PrinterSettings
+            copias = ImprimirInforme.PrinterSettings.Copies
             ImprimirInforme.Print()
         End If
 
@@ -320,7 +321,8 @@ Public Class Informe
             e.HasMorePages = True
         End If
 
-        ' Extra copies are printed as further pages of the same document. The counter and line
+        ' In a preview, extra copies are shown as further pages of the same document; a print
+        ' leaves them to the printer. The counter and line
         ' position reset on the last one, so the next print or preview starts clean.
         If copias < ImprimirInforme.PrinterSettings.Copies Then
             copias += 1
@@ -331,6 +333,8 @@ Public Class Informe
             linea_actual = 0
             copias = 1
         End If
+        fuente.Dispose()
+        fuente2.Dispose()
 
     End Sub
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
