@@ -296,6 +296,12 @@ Friend Class ItemSel
                             DataGrid1.Rows(Fila).Cells(0).Selected = True
                             Exit For
                         End If
+                    ElseIf PorDocumento.Checked Then
+                        If UCase(DataGrid1.Rows(Fila).Cells("Documento").Value.ToString) Like UCase(inicio.Cadena) Then
+                            DataGrid1.Refresh()
+                            DataGrid1.Rows(Fila).Cells(0).Selected = True
+                            Exit For
+                        End If
                     Else
                         If UCase(DataGrid1.Rows(Fila).Cells("Apellido y Nombre").Value.ToString) Like UCase(inicio.Cadena) Then
                             DataGrid1.Refresh()
@@ -395,6 +401,7 @@ Friend Class ItemSel
     End Sub
 
     Private Sub DataGrid1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid1.CellClick
+        If e.RowIndex < 0 OrElse DataGrid1.CurrentRow Is Nothing Then Exit Sub
         Seleccion()
         inicio.Salida = True
         Me.Close()
