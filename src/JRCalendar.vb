@@ -15,6 +15,8 @@ Imports System.Text
     Private ReadOnly xmlFile As String = "Appointments.xml"
     Private TodayIndex As Integer
     Private dbDataset As DataSet = New DataSet
+    Private dayFont As System.Drawing.Font
+    Private ReadOnly eventFont As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
 
     Public Property Datos() As DataSet
         Get
@@ -139,14 +141,15 @@ Imports System.Text
         ' The month name follows the current culture, e.g. "mayo de 2016".
         lblSelDate.Texto = Format(Data, "MMMM") + " de " & Data.Year
         m_SelectedDate = Data
+        If dayFont Is Nothing Then dayFont = LabelArray(0).Font
         For ctr = 0 To 41
             LabelArray(ctr).Text = ""
             LabelArray(ctr).BackColor = Color.White
+            LabelArray(ctr).Font = dayFont
         Next
         [DIM] = DateTime.DaysInMonth(Data.Year, Data.Month)
-        ' The string is read in the current culture's date order; it must come out as the first of
-        ' Data's month for the cell offset below to hold.
-        CurDate = 1 & "/" & Data.Month & "/" & Data.Year
+        ' CurDate must be the first of Data's month for the cell offset below to hold.
+        CurDate = New Date(Data.Year, Data.Month, 1)
         ctr1 = 1
         Dim lstADia As ArrayList = TriggerDays(Data)
         Dim DateCell As Date
@@ -186,7 +189,7 @@ Imports System.Text
 
                         iCont = iCont + 1
                         ' Days with an event get a larger font.
-                        LabelArray(ctr).Font = New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+                        LabelArray(ctr).Font = eventFont
                         IsDirty = False
 
                         sb = Nothing
