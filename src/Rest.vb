@@ -116,19 +116,17 @@ Public Class Rest
                 ArchivoDestino = PathArchivo + "\Eventos.accdb"
                 ArchivoOrigen = Text13.Text
 
-                ' EndsWith is case-sensitive here, so a name ending in ".RAR" takes the plain copy
+                ' EndsWith ignores case here, so a name ending in ".RAR" also takes the archive
                 ' branch.
-                If Text13.Text.EndsWith(".rar") Then
-                    Compa = True
-                End If
+                Compa = Text13.Text.EndsWith(".rar", StringComparison.OrdinalIgnoreCase)
                 ' Dir returns an empty string when no file matches the path.
                 Archivo = Dir(Text13.Text)
                 Dim x As String
                 If Archivo <> "" Then ''SI EXISTE EL ARCHIVO DE ORIGEN,LO COPIA AL DESTINO 
                     Cursor = Cursors.Default
-                    ' The last access time of the backup is shown as its date, converted to text
+                    ' The last write time of the backup is shown as its date, converted to text
                     ' in the current culture.
-                    x = My.Computer.FileSystem.GetFileInfo(ArchivoOrigen).LastAccessTime
+                    x = My.Computer.FileSystem.GetFileInfo(ArchivoOrigen).LastWriteTime
                     Resp = MsgBox("La Base de Datos Existente será reemplazada por la copia de seguridad con Fecha: " & x & Chr(13) & "¿Está seguro que desea Reemplazarla?", CType(MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, MsgBoxStyle), "Restaurar Backup")
                     If Resp = CType(MsgBoxResult.No, MsgBoxResult) Then Cursor = Cursors.Default : Exit Sub
 
@@ -154,8 +152,15 @@ Public Class Rest
                     ' The "e" command extracts without folder paths, and -y answers yes to
                     ' overwrite prompts. The extracted file keeps the name it has inside the
                     ' archive.
-                    ShellAndLoop(My.Application.Info.DirectoryPath & "\winrar95 e -y " & Chr(34) & ArchivoOrigen & Chr(34) & " " & PathArchivo & "\", AppWinStyle.NormalFocus)
+                    Dim RetRar As Integer
+                    Command25.Enabled = False
+                    RetRar = ShellAndLoop(Chr(34) & My.Application.Info.DirectoryPath & "\winrar95" & Chr(34) & " e -y " & Chr(34) & ArchivoOrigen & Chr(34) & " " & Chr(34) & PathArchivo & "\" & Chr(34), AppWinStyle.NormalFocus)
+                    Command25.Enabled = True
                     Cursor = Cursors.Default
+                    If RetRar <> 0 Then
+                        MsgBox("No se pudo restaurar el Archivo", MsgBoxStyle.Critical, "Restaurar Backup")
+                        Exit Sub
+                    End If
                     MsgBox("Archivo Restaurado")
                 Else
                     objFSO = CreateObject("Scripting.FileSystemObject")

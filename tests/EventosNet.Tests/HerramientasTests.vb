@@ -33,6 +33,15 @@ Public Class HerramientasTests
                                                                 End Sub)
             Assert.Contains("Archivo Restaurado", p.Mensajes)
             Assert.Equal(1, Programa.Clientes())
+            ' An archive, its extension in capitals, goes to the extractor (absent here), not over the database.
+            Dim archivo = IO.Path.Combine(carpeta, "E-" & Format(Now, "ddMMyy") & ".RAR")
+            IO.File.WriteAllText(archivo, "Rar!")
+            p.Usar(Of Global.EventosNet.Rest)(p.Ventana.RestItem, Sub(f)
+                                                                    f.Text13.Text = archivo
+                                                                    f.Command25.PerformClick()
+                                                                End Sub)
+            Assert.Contains("No se pudo restaurar el Archivo", p.Mensajes)
+            Assert.Equal(1, Programa.Clientes())
 
             Dim base = IO.Path.Combine(Programa.Carpeta, "Eventos.accdb")
             Dim antes = New IO.FileInfo(base).Length
