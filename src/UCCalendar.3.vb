@@ -170,8 +170,9 @@ Partial Public Class UCCalendar
         ' returns a value.
         OpenManager = DialogResult.No
         If Not IsInitializing Then
-            Dim F As New FormManager
-            OpenManager = F.ShowDialog()
+            Using F As New FormManager
+                OpenManager = F.ShowDialog()
+            End Using
 
         End If
     End Function
