@@ -22,7 +22,7 @@ Public Class Versiones
     End Sub
 
     Private Sub Download(ByRef archivoHTTP As String)
-        On Error Resume Next
+        On Error GoTo ErrorDescarga
 
         Dim Start As Integer
 
@@ -36,5 +36,8 @@ Public Class Versiones
             ' Finaliza el conteo de tiempo.
             MsgBox("Descarga completa en: " & Format((DateAndTime.Timer - Start) \ 60, "0") & " min. " & Format((DateAndTime.Timer - Start) Mod 60, "0") & " seg.")
         End If
+        Exit Sub
+ErrorDescarga:
+        MsgBox("Error en la descarga: " & Err.Description)
     End Sub
 End Class
