@@ -21,8 +21,8 @@ Public Class VisorEventos
 
     Private Sub VisorPagosClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Only the time of day matters here, giving 00:00:00 to 23:59:59 for the whole day.
-        Hora1.Value = Now.ToString("dd/MM/yyyy 00:00:00")
-        Hora2.Value = Now.ToString("dd/MM/yyyy 23:59:59")
+        Hora1.Value = Today
+        Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
 
 
         Call CargarGrilla()
@@ -37,10 +37,10 @@ Public Class VisorEventos
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Hora1.Value = Now.ToString("dd/MM/yyyy 00:00:00")
-        Hora2.Value = Now.ToString("dd/MM/yyyy 23:59:59")
-        Fecha1.Value = Now.ToString("dd/MM/yyyy")
-        Fecha2.Value = Now.ToString("dd/MM/yyyy")
+        Hora1.Value = Today
+        Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
+        Fecha1.Value = Today
+        Fecha2.Value = Today
         Clientes.Text = ""
         Eventos.Text = ""
 
@@ -147,7 +147,7 @@ Public Class VisorEventos
         Hora2.Value = DateAdd(DateInterval.Second, 1, grdDataGrid.CurrentRow.Cells("Fecha Evento").Value)
         Fecha1.Value = grdDataGrid.CurrentRow.Cells("Fecha Evento").Value
         Fecha2.Value = grdDataGrid.CurrentRow.Cells("Fecha Evento").Value
-        Clientes.Text = grdDataGrid.CurrentRow.Cells("Id Cliente").Value
+        Clientes.Text = grdDataGrid.CurrentRow.Cells("Clientes.Id Cliente").Value
 
         CargarGrilla()
     End Sub
