@@ -28,10 +28,8 @@ Public Class VisorPagos
 
     Private Sub VisorPagos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' The string is converted to Date with the current culture. The Try keeps a failed
-            ' conversion from stopping the load, and the grid is still filled.
-            Hora1.Value = Now.ToString("dd/MM/yyyy 00:00:00")
-            Hora2.Value = Now.ToString("dd/MM/yyyy 23:59:59")
+            Hora1.Value = Today
+            Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -57,10 +55,10 @@ Public Class VisorPagos
         CargarGrilla()
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Hora1.Value = Now.ToString("dd/MM/yyyy 00:00:00")
-        Hora2.Value = Now.ToString("dd/MM/yyyy 23:59:59")
-        Fecha1.Value = Now.ToString("dd/MM/yyyy")
-        Fecha2.Value = Now.ToString("dd/MM/yyyy")
+        Hora1.Value = Today
+        Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
+        Fecha1.Value = Today
+        Fecha2.Value = Today
         Eventos.Text = ""
         Clientes.Text = ""
         Pagos.Text = ""
@@ -90,7 +88,7 @@ Public Class VisorPagos
         ' time from Hora1 or Hora2. When Fechas is unchecked, "[Fecha Pago]>=0" still gives a
         ' condition that the " and ..." fragments in Cadena can follow.
         Cadena2 = IIf(Fechas.Checked, "([Fecha Pago] >=#" & Fecha1.Value.ToString("MM/dd/yyyy") & " " & Hora1.Value.ToString("HH:mm:ss") & "# ) and ([Fecha Pago] <=#" & Fecha2.Value.ToString("MM/dd/yyyy") & " " & Hora2.Value.ToString("HH:mm:ss") & "# )", "[Fecha Pago]>=0")
-        Dim cmd As New OleDbCommand("SELECT  Pagos.[Id Pago], Pagos.[Id Evento], Pagos.[Fecha Pago], Pagos.[Saldo Anterior], Pagos.Pago, Pagos.Saldo, Clientes.Apellido, Clientes.Nombre, Clientes.Direccion, Clientes.Documento, Clientes.[Telefono Fijo], Clientes.Celular FROM ((Pagos INNER JOIN  Eventos ON Pagos.[Id Evento] = Eventos.[Id Evento]) INNER JOIN  Clientes ON Eventos.[Id Cliente] = Clientes.[Id Cliente]) where " & Cadena2 & Cadena & " order by Pagos.[Fecha Pago] Desc", dbConnection)
+        Dim cmd As New OleDbCommand("SELECT  Pagos.[Id Pago], Pagos.[Id Evento], Eventos.[Id Cliente], Pagos.[Fecha Pago], Pagos.[Saldo Anterior], Pagos.Pago, Pagos.Saldo, Clientes.Apellido, Clientes.Nombre, Clientes.Direccion, Clientes.Documento, Clientes.[Telefono Fijo], Clientes.Celular FROM ((Pagos INNER JOIN  Eventos ON Pagos.[Id Evento] = Eventos.[Id Evento]) INNER JOIN  Clientes ON Eventos.[Id Cliente] = Clientes.[Id Cliente]) where " & Cadena2 & Cadena & " order by Pagos.[Fecha Pago] Desc", dbConnection)
         ' Fill adds to the rows already there, so the table is cleared before each load.
         PagosdbDatatable.Clear()
         PagosdbAdapter.SelectCommand = cmd
@@ -202,6 +200,7 @@ Public Class VisorPagos
                 Resultado = True
             Catch ex As Exception
                 Resultado = False
+                dbConnection.Close()
                 MsgBox(ex.Message)
                 Dim Reintento As MsgBoxResult
                 Reintento = MsgBox("Error al guardar Saldo Cliente, ¿Reintentar?", vbYesNo)
@@ -211,8 +210,8 @@ Public Class VisorPagos
     End Sub
     ''' <summary>
     ''' Reloads all clients and looks the code up through a primary key on Codigo. It returns the
-    ''' value in column index 10. It returns 0 when that value is Null, when no client matches, or
-    ''' when any error occurs.
+    ''' value in column index 10. It returns 0 when that value is Null or when no client matches.
+    ''' Any error is shown and then raised to the caller.
     ''' </summary>
     Public Function SaldoCliente(CodCliente As Integer) As Decimal
         Try
@@ -222,7 +221,7 @@ Public Class VisorPagos
             ClientesdbAdapter.Fill(ClientesdbDatatable)
             ClientesdbDatatable.Clear()
             ClientesdbAdapter.Fill(ClientesdbDatatable)
-            Dim dtableKeyColumns(1) As DataColumn
+            Dim dtableKeyColumns(0) As DataColumn
             dtableKeyColumns(0) = ClientesdbDatatable.Columns("Codigo")
             ClientesdbDatatable.PrimaryKey = dtableKeyColumns
             Dim found As DataRowCollection = ClientesdbDatatable.Rows
@@ -236,7 +235,7 @@ Public Class VisorPagos
             Return SaldoDeuda
         Catch ex As Exception
             MsgBox(ex.Message)
-            Return 0
+            Throw
         End Try
     End Function
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
