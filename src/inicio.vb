@@ -142,6 +142,7 @@ Module inicio
 
         ' Cases are tested top-down, so exact values must stay above the Is < ranges that would
         ' otherwise capture them.
+        value = Int(value)
         Select Case value
 
             Case 0 : Num2Text = "CERO"

@@ -124,6 +124,9 @@ Public Class ComercioTests
                     End Function))
                 Assert.True(rojos > hoja.Width * 0.95, $"{rojos} of {hoja.Width}")
             End Using
+            ' The last payment, the one the receipt writes in words, has cents.
+            Programa.Sembrar({"Pagos", "Id Pago", 2, "Id Evento", 1, "Fecha Pago", Now, "Pago", 1500.5D})
+            Assert.True(Oscuros(Function(f) f.ImprimirRecibo) > 0)
         End Using
     End Sub
 End Class
