@@ -6,10 +6,10 @@ Public Class EnviarInformes
     ReadOnly PagosDeudasClientesdbDatatable As New DataTable
 
     Private Sub EnviarInformes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Hora1.Value = CDate(Now.ToString("dd/MM/yyyy 00:00:00"))
-        Hora2.Value = CDate(Now.ToString("dd/MM/yyyy 23:59:59"))
-        Fecha1.Value = CDate(Now.ToString("dd/MM/yyyy"))
-        Fecha2.Value = CDate(Now.ToString("dd/MM/yyyy"))
+        Hora1.Value = Today
+        Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
+        Fecha1.Value = Today
+        Fecha2.Value = Today
         Filtrar()
         Carga()
     End Sub
@@ -102,8 +102,8 @@ Public Class EnviarInformes
                 ' is opened. The sender goes in To and the clients in bcc.
                 sEmailLink = "mailto:" & sSujeto & _
                                                       " ?bcc=" & sEmail _
-                                                            & " &subject=" & sSubject _
-                                                            & " &body=" & sBody _
+                                                            & " &subject=" & Uri.EscapeDataString(sSubject) _
+                                                            & " &body=" & Uri.EscapeDataString(sBody) _
                                                    & "&Attachment=" & sFiles
             Next
             If Veces > 0 Then Process.Start(sEmailLink)
