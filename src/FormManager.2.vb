@@ -8,7 +8,6 @@ Partial Public Class FormManager
 #Region "Impresion Informe"
 
     Private Sub ImprimirInforme_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles ImprimirInforme.PrintPage
-        Dim PrintFont As New Font("Forte", 28, FontStyle.Regular)
         Dim texto As String
         Dim fuenteTexto As New Font("arial", 12, FontStyle.Bold)
         Dim Altura As Integer
@@ -195,6 +194,7 @@ Partial Public Class FormManager
                 ' The next page starts from the top. The logo and page number are redrawn there,
                 ' but the client and price section is skipped because pagina is no longer 1.
                 linea_actual = 0
+                fuenteTexto.Dispose()
                 Exit Sub
             End If
 
@@ -236,6 +236,7 @@ Partial Public Class FormManager
         e.Graphics.DrawString(texto, fuenteTexto, Brushes.Black, e.PageSettings.PrintableArea.Right - (texto.Length * fuenteTexto.SizeInPoints), linea_actual * Altura, pfd)
         ' The totals and signature mark the end of the report, so no further page is requested.
         e.HasMorePages = False
+        fuenteTexto.Dispose()
     End Sub
 
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
@@ -260,7 +261,6 @@ Partial Public Class FormManager
     End Sub
 
     Private Sub ImprimirRecibo_PrintPage(sender As System.Object, e As System.Drawing.Printing.PrintPageEventArgs) Handles ImprimirRecibo.PrintPage
-        Dim PrintFont As New Font("Forte", 28, FontStyle.Regular)
         Dim texto As String
         Dim Fuente1 As New Font("arial", 50, FontStyle.Regular)
         Dim Fuente2 As New Font("arial", 20, FontStyle.Regular)
@@ -366,7 +366,7 @@ Partial Public Class FormManager
 
             e.Graphics.DrawLine(Pluma_Rojo, e.PageSettings.PrintableArea.Left, (linea_actual * Altura), e.PageSettings.PrintableArea.Right, (linea_actual * Altura))
         Next
-
+        Fuente1.Dispose() : Fuente2.Dispose() : Fuente3.Dispose() : Fuente4.Dispose() : Pluma_Rojo.Dispose()
 
     End Sub
 
@@ -417,7 +417,6 @@ Partial Public Class FormManager
     ''' followed by the note text.
     ''' </summary>
     Private Sub ImprimirNota_PrintPage(sender As Object, e As PrintPageEventArgs) Handles ImprimirNota.PrintPage
-        Dim PrintFont As New Font("Forte", 28, FontStyle.Regular)
         Dim texto As String
         Dim fuenteTexto As New Font("arial", 12, FontStyle.Bold)
         Dim Altura As Integer
@@ -483,6 +482,7 @@ Partial Public Class FormManager
         texto = NotaTextBox.Text
         e.Graphics.DrawString(texto, fuenteTexto, Brushes.Black, 200, linea_actual * Altura, pfd)
         e.HasMorePages = False
+        fuenteTexto.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
