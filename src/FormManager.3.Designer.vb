@@ -1,4 +1,0 @@
-Partial Class FormManager
-    Inherits System.Windows.Forms.Form
-
-End Class
