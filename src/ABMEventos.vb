@@ -17,7 +17,7 @@ Public Class ABMEventos
         End Try
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ABMEventos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.EventosTableAdapter.Fill(Me.EventosDataSet.Eventos)
         Catch ex As Exception

@@ -4,7 +4,7 @@ Public Class CalendarioAnual
     ''' it by one month and then reload the whole view.
     ''' </summary>
     Public Fecha As Date
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub CalendarioAnual_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Now includes the time of day, and that time is carried into every date derived from
         ' Fecha.
         Fecha = Now

@@ -19,7 +19,7 @@ Public Class VisorEventos
 
     Private Total As Decimal
 
-    Private Sub VisorPagosClientes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub VisorEventos_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Only the time of day matters here, giving 00:00:00 to 23:59:59 for the whole day.
         Hora1.Value = Today
         Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
@@ -119,7 +119,7 @@ Public Class VisorEventos
         Call inicio.MOk()
     End Sub
 
-    Private Sub VisorPagosClientes_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub VisorEventos_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Call inicio.MOk()
     End Sub
 

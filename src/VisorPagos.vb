@@ -122,7 +122,7 @@ Public Class VisorPagos
         JrBtnNet2.Texto = "Eventos: " & Format(Total, "0")
         MOk()
     End Sub
-    Private Sub VisorPagosVentas_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+    Private Sub VisorPagos_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         MOk()
     End Sub
     Private Sub Button8_Click(sender As Object, e As EventArgs)
