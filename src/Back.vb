@@ -108,10 +108,9 @@ Friend Class Back
 		File_f = Dir(FileSalida) 'ESTO SIRVE PARA BUSCAR SI EXISTE EL ARCHIVO
 		If File_f <> "" Then
 			Me.Cursor = Cursors.Default
-			' MsgBox returns 7 when the user answers No.
 			accion = MsgBox("El Archivo ya existe" & Chr(13) & "¿Desea Reemplazarlo?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Backup")
 			'Respuesta de pregunto reemplazar al MsgBox
-			If accion = 7 Then 'Si en repuesta a la pregunta responde No
+			If accion = MsgBoxResult.No Then 'Si en repuesta a la pregunta responde No
 				Me.Cursor = Cursors.Default
 				Exit Sub
 			End If

@@ -67,7 +67,7 @@ Public Class BackUpenlaNube2
 
                     Dim resultado As Integer
                     resultado = MsgBox("El archivo ya existe. Fecha del Archivo en Servidor: " & fech & " ¿Desea sobreescribirlo?", vbYesNo)
-                    If resultado = 6 Then
+                    If resultado = MsgBoxResult.Yes Then
                         'Cargar archivo
                         start = DateAndTime.Timer
                         subiendo.Visible = True
@@ -121,7 +121,7 @@ Public Class BackUpenlaNube2
                         ultimafecha3 = fech1
                         Dim resultado As Integer
                         resultado = MsgBox("El Archivo Descargado a sido modificado en la fecha: " & ultimafecha3 & " si Continua reemplazará a la base de datos Eventos.accdb ¿continuar?", vbYesNo)
-                        If resultado = 7 Then
+                        If resultado = MsgBoxResult.No Then
                             descargando.Visible = False
                             Exit Sub
                         Else

@@ -158,7 +158,7 @@ Public Class Ftp
             Dim solicitud As FtpWebRequest = CType(FtpWebRequest.Create(ficFTP), FtpWebRequest)
 
             Dim credencial As New NetworkCredential(user, pass)
-            solicitud.Credentials = CType(credencial, ICredentials)
+            solicitud.Credentials = credencial
 
             solicitud.Method = WebRequestMethods.Ftp.DownloadFile
 
@@ -190,7 +190,7 @@ Public Class Ftp
         Dim Solicitud As FtpWebRequest = CType(FtpWebRequest.Create(dir), FtpWebRequest)
 
         Dim Credencial As NetworkCredential = New NetworkCredential(user, pass)
-        Solicitud.Credentials = CType(Credencial, ICredentials)
+        Solicitud.Credentials = Credencial
 
         'Defino el tipo de solicitud como directorio  
         Solicitud.Method = WebRequestMethods.Ftp.ListDirectoryDetails

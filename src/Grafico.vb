@@ -399,7 +399,7 @@ Public Class Grafico
         If pagina = 2 Then
             e.Graphics.DrawString(JrBtnNet20.Texto, letra_body, Brushes.Black, 100, espaciado * linea_actual) : linea_actual += 1 : linea_actual += 1
             ' The captured image is drawn at 800 x 400, whatever the chart's size on screen.
-            e.Graphics.DrawImage(img, CInt(10), espaciado * linea_actual, 800, 400)
+            e.Graphics.DrawImage(img, 10, espaciado * linea_actual, 800, 400)
             e.HasMorePages = False
         End If
         ' When more copies are due the cycle starts again at page 1. Otherwise the counters are

@@ -102,7 +102,7 @@ Public Class Rest
         ' Resp is declared just above, so it is always 0 here and execution goes on to the Case
         ' Else branch.
         Select Case Resp
-            Case 7
+            Case MsgBoxResult.No
                 Cursor = Cursors.Default
                 Exit Sub
             Case Else
@@ -128,7 +128,7 @@ Public Class Rest
                     ' in the current culture.
                     x = My.Computer.FileSystem.GetFileInfo(ArchivoOrigen).LastWriteTime
                     Resp = MsgBox("La Base de Datos Existente será reemplazada por la copia de seguridad con Fecha: " & x & Chr(13) & "¿Está seguro que desea Reemplazarla?", CType(MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, MsgBoxStyle), "Restaurar Backup")
-                    If Resp = CType(MsgBoxResult.No, MsgBoxResult) Then Cursor = Cursors.Default : Exit Sub
+                    If Resp = MsgBoxResult.No Then Cursor = Cursors.Default : Exit Sub
 
                 Else ''SI NO Existe el archivo de origen, MENSAJE DE ERROR y SALE
                     Cursor = Cursors.Default
