@@ -27,12 +27,8 @@ Public Class VisorPagos
     Dim ClientesdbDataRow As DataRow
 
     Private Sub VisorPagos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Try
-            Hora1.Value = Today
-            Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
+        Hora1.Value = Today
+        Hora2.Value = Today.Add(New TimeSpan(23, 59, 59))
         CargarGrilla()
         CambiarCursor()
     End Sub
