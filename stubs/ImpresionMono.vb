@@ -13,6 +13,8 @@ Imports System.Reflection
 '   hundredths of an inch at three dots each, and puts the picture on the printer's page.
 ' - PrintPreviewDialog leaves its own preview controller on the document, so a later Print goes to
 '   the preview; on Windows the document gets its controller back.
+' - PrintPreviewDialog's print button only writes "do print here"; on Windows it prints the
+'   document.
 Friend Module ImpresionMono
     Private ReadOnly Vistos As New HashSet(Of Form)
     Private ReadOnly AreaImprimible As FieldInfo = GetType(PageSettings).GetField("printableArea", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -35,6 +37,12 @@ Friend Module ImpresionMono
                 AddHandler vista.FormClosed,
                     Sub()
                         If TypeOf vista.Document?.PrintController Is PrintControllerWithStatusDialog Then vista.Document.PrintController = New Impresora
+                    End Sub
+                AddHandler vista.Controls.OfType(Of ToolBar)().First().ButtonClick,
+                    Sub(barra As Object, boton As ToolBarButtonClickEventArgs)
+                        If Not boton.Button.Tag.Equals(0) Then Return
+                        vista.Document.PrintController = New Impresora
+                        vista.Document.Print()
                     End Sub
             End If
         Next
