@@ -234,16 +234,20 @@ Partial Public Class FormManager
         ' The offset is the character count times the point size. For "Firma" at 12 points that is
         ' 60 units, so it ends 60 units in from the right edge, below the dotted line.
         e.Graphics.DrawString(texto, fuenteTexto, Brushes.Black, e.PageSettings.PrintableArea.Right - (texto.Length * fuenteTexto.SizeInPoints), linea_actual * Altura, pfd)
-        ' The totals and signature mark the end of the report, so no further page is requested.
+        ' The totals and signature mark the end of the report, so no further page is requested,
+        ' and the counters go back to the start, so that the next print or preview, such as the
+        ' preview's own print button, starts clean.
         e.HasMorePages = False
+        linea_actual = 0
+        pagina = 1
+        Linea_Pago = 0
         fuenteTexto.Dispose()
     End Sub
 
     Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
 
-        ' These fields must be reset here because PrintPage keeps adding to them. Otherwise a
-        ' second preview would start part-way down the page, on a later page number, after
-        ' payments already drawn.
+        ' PrintPage keeps adding to these fields and resets them only when the report ends, so
+        ' they are reset here too, in case an earlier run stopped part-way.
         linea_actual = 0
         pagina = 1
         Linea_Pago = 0

@@ -84,6 +84,23 @@ Public Class ComercioTests
             End Using
             p.Esperar(Function() Programa.Trabajos() > antes, 30)
             Assert.Equal(antes + 1, Programa.Trabajos())
+
+            ' The preview's own print button prints the report from the top of the page.
+            Using f As New Global.EventosNet.FormManager
+                f.Show()
+                Application.RaiseIdle(EventArgs.Empty)
+                Using hoja = p.Impreso(Sub()
+                                           p.Responder = Function(d)
+                                                             Dim barra = d.Controls.OfType(Of ToolBar)().First()
+                                                             p.Clic(barra, barra.Buttons(0).Rectangle.Location + New Size(5, 5))
+                                                             d.Close()
+                                                             Return True
+                                                         End Function
+                                           f.Button8.PerformClick()
+                                       End Sub)
+                    Assert.Contains(Enumerable.Range(0, 100), Function(y) Enumerable.Range(0, hoja.Width).Any(Function(x) hoja.GetPixel(x, y).GetBrightness() < 0.5))
+                End Using
+            End Using
         End Using
     End Sub
 
