@@ -337,11 +337,13 @@ Public Class Grafico
     Dim pagina As Integer = 1
     Dim copias As Integer = 1
     Dim copias_pedidas As Integer = 1
+    Dim periodo As Integer = 0
     Dim img As Bitmap
 
     ''' <summary>
-    ''' Page 1 prints the table and total, page 2 prints the chart image. Copies are produced by
-    ''' repeating that two-page cycle here. For example, 3 copies give 6 pages.
+    ''' Page 1 prints the table and total, on as many sheets as they take, page 2 prints the chart
+    ''' image. Copies are produced by repeating that cycle here. For example, 3 copies of the year
+    ''' view give 6 pages.
     ''' </summary>
     Private Sub ImprimirInforme_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles ImprimirInforme.PrintPage
         Dim letra_cabecera As Font = New Font("arial", 10, FontStyle.Regular)
@@ -359,7 +361,17 @@ Public Class Grafico
             End If
             e.Graphics.DrawString(JrBtnNet20.Texto, letra_body, Brushes.Black, 10, espaciado * linea_actual) : linea_actual += 1
             e.Graphics.DrawString(Cadena, letra_body, Brushes.Black, 10, espaciado * linea_actual) : linea_actual += 1 : linea_actual += 1
-            For I As Byte = 0 To Contador - 1
+            For I As Byte = periodo To Contador - 1
+                ' A period that, with the total below it, would pass the bottom margin starts the
+                ' next page, below the titles again.
+                If (linea_actual + 4) * espaciado > e.MarginBounds.Bottom Then
+                    periodo = I
+                    linea_actual = 0
+                    e.HasMorePages = True
+                    letra_cabecera.Dispose()
+                    letra_body.Dispose()
+                    Exit Sub
+                End If
                 If anual.Checked = True Then
                     ' In the year view the month name and its value share one line. The day and
                     ' hour views put the value on the line below the label.
@@ -378,6 +390,7 @@ Public Class Grafico
                 End If
                 linea_actual += 1
             Next
+            periodo = 0
             Dim Total_Anual = CDbl(0)
             For I As Byte = 0 To Contador - 1
                 Total_Anual = Total_Anual + Totales(I)

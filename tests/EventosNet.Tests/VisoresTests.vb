@@ -116,9 +116,10 @@ Public Class VisoresTests
             Sembrar()
             p.Ventana.GraficoItem.PerformClick()
             Dim g = Global.EventosNet.My.Forms.Grafico
-            ' Its second page holds the chart's picture, 800 by 400 hundredths of an inch: at 50 dots
-            ' per inch, 400 by 200 dots, most of them the chart's own colour.
-            Using hoja = p.Impreso(Sub() g.Button6.PerformClick(), 2)
+            ' The day view's 24 hours take two pages; the third holds the chart's picture, 800 by 400
+            ' hundredths of an inch: at 50 dots per inch, 400 by 200 dots, most of them the chart's
+            ' own colour.
+            Using hoja = p.Impreso(Sub() g.Button6.PerformClick(), 3)
                 Dim fondo = 0
                 For x = 0 To hoja.Width - 1
                     For y = 0 To hoja.Height - 1
@@ -127,6 +128,20 @@ Public Class VisoresTests
                     Next
                 Next
                 Assert.True(fondo > 0.7 * 400 * 200, $"{fondo}")
+            End Using
+            ' The month view's days take two pages, the second ending with the total in red.
+            g.mensual.Checked = True
+            g.Mes.Value = Mes
+            g.CargarGrafico()
+            Using hoja = p.Impreso(Sub() g.Button6.PerformClick(), 2)
+                Dim rojos = 0
+                For x = 0 To hoja.Width \ 4
+                    For y = 0 To hoja.Height - 1
+                        Dim c = hoja.GetPixel(x, y)
+                        If c.R > 200 AndAlso c.G < 100 AndAlso c.B < 100 Then rojos += 1
+                    Next
+                Next
+                Assert.True(rojos > 0)
             End Using
         End Using
     End Sub
