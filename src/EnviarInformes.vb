@@ -23,8 +23,11 @@ Public Class EnviarInformes
     End Sub
 
     Sub Memoriza()
-        ' CDec throws on empty or non-numeric text before Save runs, so nothing is written to
-        ' disk.
+        ' A price that is empty or not a number leaves every setting as it was.
+        If Not (IsNumeric(Precio_MayoresTextBox.Text) And IsNumeric(Precio_MenoresTextBox.Text) And IsNumeric(Precio_BrindisTextBox.Text) And IsNumeric(Precio_Mayor_BarraTextBox.Text)) Then
+            MsgBox("Ingrese precios válidos", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         My.MySettings.Default.Mayores = CDec(Precio_MayoresTextBox.Text)
         My.MySettings.Default.Menores = CDec(Precio_MenoresTextBox.Text)
         My.MySettings.Default.Brindis = CDec(Precio_BrindisTextBox.Text)

@@ -165,6 +165,13 @@ Public Class VisoresTests
             f.Clientes.Text = "2"
             f.Button1.PerformClick()
             Assert.Equal(1, f.grdDataGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+            ' A price left empty saves none of them, and says so.
+            Dim mayores = Global.EventosNet.My.Settings.Mayores
+            f.Precio_MayoresTextBox.Text = mayores + 1
+            f.Precio_MenoresTextBox.Text = ""
+            f.Button3.PerformClick()
+            Assert.Contains("Ingrese precios válidos", p.Mensajes)
+            Assert.Equal(mayores, Global.EventosNet.My.Settings.Mayores)
         End Using
     End Sub
 End Class
